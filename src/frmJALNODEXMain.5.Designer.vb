@@ -1,0 +1,53 @@
+Partial Class frmJALNODEXMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PurpleOn16 As System.Windows.Forms.PictureBox
+    Friend WithEvents BACnetTimeoutGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManualOverrideButtonTimer As System.Windows.Forms.Timer
+    Friend WithEvents FirmwareUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DebugLabel As System.Windows.Forms.Label
+    Friend WithEvents PORToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParametersFailure As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Stage1EnableDisableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Stage2EnableDisableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InputSignalsGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndoorFanGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ObjectsStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents rxstatelabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TimerStateLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents RxTimeoutLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents PCcommandsList As System.Windows.Forms.ListBox
+    Friend WithEvents ClearCommands As System.Windows.Forms.Button
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SerialBytesToReadStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MODBUSstatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ATWCOperationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SNLabel As System.Windows.Forms.Label
+    Friend WithEvents SerNumLabel As System.Windows.Forms.Label
+    Friend WithEvents SelfTestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EraseAllDatalogsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DatalogPageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdvancedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ObjectsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SystemTimersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JumpersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParametersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EEV_PID_ParamtetersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DebugModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalibrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ServiceModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Stage1ServiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Stage2ServiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents PortStatusTimer As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EEVTestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManualOverrideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RTDResistanceCheckToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PressureTestGraphsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
