@@ -7,7 +7,7 @@ Partial Public Class frmAlarms
     ''' Sets up the alarm screen when it opens: parents it, hides the disable lamps and loads
     ''' parameters if needed.
     ''' </summary>
-    Private Sub Alarms_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Alarms_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form becomes a child window of the main form. That form must be an MDI container, or
         ' setting MdiParent throws an ArgumentException.
         Me.MdiParent = frmJALNODEXMain

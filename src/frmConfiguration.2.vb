@@ -7,7 +7,7 @@ Partial Public Class frmConfiguration
 
 #Region "Module Level Events"
 
-    Private Sub Configuration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Configuration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The form becomes an MDI child of the main window before any of its controls are filled.
         MdiParent = frmJALNODEXMain

@@ -1153,8 +1153,8 @@ Partial Public Class frmConfiguration
         ChangeParameterValue(49, 10)
         ChangeParameterValue(50, 3)
         ChangeParameterValue(51, 3)
-        ' Parameter 17 is written as 20 first, and the PC and pool branch below replaces it with
-        ' 4. Every other series keeps 20.
+        ' Parameter 17 is written as 20 first, and the PC, APC and pool branch below replaces it
+        ' with 4. Every other series keeps 20.
         ChangeParameterValue(17, 20)
         ' The text tests here and below compare against the dropdown item text. An item whose text
         ' matches none of the strings falls to the final Else.
@@ -1167,7 +1167,7 @@ Partial Public Class frmConfiguration
         Else
             ' This branch writes no parameter 15, so for these series parameter 15 keeps its
             ' previous value. The other two branches write 10.
-            If (ModelSeriesDropBox.SelectedItem = "PC") Or (ModelSeriesDropBox.SelectedItem = "WP (Pool)") Or (ModelSeriesDropBox.SelectedItem = "APC - Future USe") Then
+            If (ModelSeriesDropBox.SelectedItem = "PC") Or (ModelSeriesDropBox.SelectedItem = "WP (Pool)") Or (ModelSeriesDropBox.SelectedItem = "APC - Future Use") Then
                 ChangeParameterValue(12, 80)
                 ChangeParameterValue(13, 2)
                 ChangeParameterValue(14, 80)
@@ -1349,9 +1349,9 @@ Partial Public Class frmConfiguration
         ChangeParameterValue(136, 40)
         ChangeParameterValue(137, 0)
 
-        ' Only ATW2 gets the four extra groups 138 to 149, each written as 4, 40 and 0 like groups
-        ' 132 and 135 above.
-        If (ModelSeriesDropBox.SelectedItem = "ATW2") Or (ModelSeriesDropBox.SelectedItem = "ATWC - Future USe") Then
+        ' Only ATW2 and ATWC get the four extra groups 138 to 149, each written as 4, 40 and 0
+        ' like groups 132 and 135 above.
+        If (ModelSeriesDropBox.SelectedItem = "ATW2") Or (ModelSeriesDropBox.SelectedItem = "ATWC - Future Use") Then
             ChangeParameterValue(138, 4)
             ChangeParameterValue(139, 40)
             ChangeParameterValue(140, 0)

@@ -3663,7 +3663,7 @@ Partial Class frmConfiguration
     Friend WithEvents Label44 As Label
     Friend WithEvents Stage2EnableChkBox As CheckBox
     Friend WithEvents Stage1EnableChkBox As CheckBox
-    Private WithEvents ParametersLED As PictureBox
+    Friend WithEvents ParametersLED As PictureBox
     Private WithEvents DelaySendReadParametersTimer As Timer
     Friend WithEvents AlarmsDelaysTab As TabPage
     Friend WithEvents CMDLabel As Label
@@ -3784,7 +3784,7 @@ Partial Class frmConfiguration
     Private WithEvents ModelSizeDropBox As ComboBox
     Friend WithEvents ModelSeriesLabel As Label
     Private WithEvents GrnOff16 As PictureBox
-    Private WithEvents ModelSeriesDropBox As ComboBox
+    Friend WithEvents ModelSeriesDropBox As ComboBox
     Private WithEvents GrnOn16 As PictureBox
     Private WithEvents BlueOff16 As PictureBox
     Private WithEvents RedOn16 As PictureBox

@@ -36,7 +36,7 @@ Partial Public Class frmEEVParameters
     Private OldParameterChanged As UShort
     Private MeOldText As String
 
-    Private Sub EEV1_Load(sender As Object, e As EventArgs)
+    Private Sub EEV1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' frmJALNODEXMain must be an MDI container, or setting MdiParent throws ArgumentException.
         Me.MdiParent = frmJALNODEXMain
         ' Starts two above ParameterChanged (e.g. 7 gives 9), so the stored value never equals the

@@ -5,7 +5,7 @@ Imports ALLETO.Gen2_Objects
 Partial Public Class frmJALNODEXMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub JALNODEXMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JALNODEXMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         originalme_text = Me.Text
         ' This needs at least four items in GraphRefreshRate, or setting SelectedIndex throws.
         GraphRefreshRate.SelectedIndex = 3

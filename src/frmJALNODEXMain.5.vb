@@ -82,7 +82,7 @@ Partial Public Class frmJALNODEXMain
                         ElseIf currentItem(0) = "frmSeries_Residential" Then
                             frmSeries_Residential.Show()
                             frmSeries_Residential.Location = New System.Drawing.Point(0, 0)
-                        ElseIf currentItem(0) = "ViewHP_ComW" Then
+                        ElseIf currentItem(0) = "frmViewHP_ComW" Then
                             frmViewHP_ComW.Show()
                             frmViewHP_ComW.Location = New System.Drawing.Point(xPosition, yPosition)
                         ElseIf currentItem(0) = "frmViewHP_ATWC" Then

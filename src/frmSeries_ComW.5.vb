@@ -6,7 +6,7 @@ Imports ALLETO.Module2
 Partial Public Class frmSeries_ComW
     Inherits System.Windows.Forms.Form
 
-    Private Sub ComW_Display_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComW_Display_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Set parent form
         Me.MdiParent = frmJALNODEXMain

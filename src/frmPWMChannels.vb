@@ -1,0 +1,51 @@
+Public Class frmPWMChannels
+    ''' <summary>
+    ''' The four PWM outputs and the PWM input, in %. An A_ box (Tag = object name) takes a channel
+    ''' out of service; its box then sends the typed value.
+    ''' </summary>
+    Private ReadOnly Property Autos As CheckBox()
+        Get
+            Return New CheckBox() {A_PWM_1, A_PWM_2, A_PWM_3, A_PWM_4, A_PWM_IN}
+        End Get
+    End Property
+    Private ReadOnly Property Values As TextBox()
+        Get
+            Return New TextBox() {PWM_1, PWM_2, PWM_3, PWM_4, PWM_IN}
+        End Get
+    End Property
+
+    Private Sub frmPWMChannels_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.MdiParent = frmJALNODEXMain
+        ' A window opened during Manual Override gets its buttons enabled like the others.
+        If frmJALNODEXMain.ManualOverrideButton.Checked Then frmJALNODEXMain.Enable_Auto_Buttons()
+        UpdateForm()
+    End Sub
+
+    Private Sub Auto_Click(sender As Object, e As EventArgs) Handles A_PWM_1.Click, A_PWM_2.Click, A_PWM_3.Click, A_PWM_4.Click, A_PWM_IN.Click
+        SendBoolean("OS", sender.Tag, Not sender.Checked)
+        frmSeries_Residential.ShowAuto(sender, sender.Checked)
+    End Sub
+
+    Private Sub Value_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles PWM_1.Validating, PWM_2.Validating,
+        PWM_3.Validating, PWM_4.Validating, PWM_IN.Validating
+        Dim a As CheckBox = Autos(Array.IndexOf(Values, sender))
+        If a.Checked OrElse Not frmSeries_Residential.ValueInRange(sender, 0, 100) Then Exit Sub
+        SendFloat("OP", a.Tag, Val(sender.Text))
+    End Sub
+
+    Private Sub Value_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PWM_1.KeyPress, PWM_2.KeyPress,
+        PWM_3.KeyPress, PWM_4.KeyPress, PWM_IN.KeyPress
+        frmSeries_Residential.NumberKey(Me, e)
+    End Sub
+
+    Sub UpdateForm()
+        Dim a() As CheckBox = Autos
+        Dim v() As TextBox = Values
+        For n As Integer = 0 To a.Length - 1
+            Dim i As Integer = frmSeries_Residential.ObjIndex(a(n).Tag)
+            frmSeries_Residential.ShowAuto(a(n), Not IsOutOfService(i))
+            ' A manual value being typed stays until the channel is back in automatic.
+            If a(n).Checked Then v(n).Text = FormatNumber(obj(i).SingleValue, 1)
+        Next
+    End Sub
+End Class

@@ -1,0 +1,35 @@
+''' <summary>
+''' The board's system timers (SysTimers, seconds), named from STIMERS_E. Typing a new number of
+''' seconds sets that timer on the board (WT) and reads it back (RTX).
+''' </summary>
+Public Class frmSystemTimers
+    ' RT returns 48 timers.
+    Const TIMER_COUNT As Integer = 48
+
+    Private Sub frmSystemTimers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.MdiParent = frmJALNODEXMain
+        TimerList.Rows.Clear()
+        For t As Integer = 0 To Math.Min(TIMER_COUNT, SysTimers.Length) - 1
+            ' Timers without a STIMERS_E member get an empty name.
+            TimerList.Rows.Add(t, [Enum].GetName(GetType(STIMERS_E), t), "", "")
+        Next
+        UpdateForm()
+    End Sub
+
+    Public Sub UpdateForm()
+        For t As Integer = 0 To TimerList.Rows.Count - 1
+            ' The cell being typed in is left alone.
+            If TimerList.IsCurrentCellInEditMode AndAlso TimerList.CurrentCell.RowIndex = t Then Continue For
+            TimerList.Rows(t).Cells(2).Value = SysTimers(t)
+            TimerList.Rows(t).Cells(3).Value = TimeToStrHours(SysTimers(t))
+        Next
+    End Sub
+
+    Private Sub TimerList_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles TimerList.CellEndEdit
+        Dim t As Integer = e.RowIndex
+        Dim v As Long = Val(TimerList.Rows(t).Cells(2).Value)
+        If v < 0 Then v = 0
+        PushComd("WT", "WT " & Str(t) & " " & Str(v))
+        PushComd("RTX", "RTX " & Trim(Str(t)))
+    End Sub
+End Class

@@ -1,0 +1,128 @@
+''' <summary>
+''' Commercial W operation: the values of frmViewHP_ATWC (same objects) as one list, a column per
+''' stage.
+''' </summary>
+Public Class frmViewHP_ComW
+
+    Dim RowNames() As String = {"System mode", "Compressor", "Suction pressure (LP)", "Discharge pressure (HP)",
+        "Superheat (SH)", "Evaporating temp (EV)", "Condensing temp (CD)", "Vapor line temp (SL)",
+        "Current (AI)", "EEV1 / EEV2 position", "EEV3 / EEV4 position", "Indoor water in / out",
+        "Indoor water delta", "Outdoor temp", "OD fan speed"}
+
+    Private Sub ViewHP_ComW_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.MdiParent = frmJALNODEXMain
+        Dim i As Integer
+        ' Cleared first: under Mono, Load runs again when MdiParent is set.
+        ValueList.Items.Clear()
+        For i = 0 To RowNames.Length - 1
+            With ValueList.Items.Add(RowNames(i))
+                .UseItemStyleForSubItems = False
+                .SubItems.Add("")
+                .SubItems.Add("")
+                .SubItems.Add("")
+            End With
+        Next
+        UpdateForm()
+    End Sub
+
+    ''' <summary>
+    ''' Writes one row: the stage 1 and stage 2 columns and the unit.
+    ''' </summary>
+    Private Sub ShowRow(ByVal row As Integer, ByVal s1 As String, ByVal s2 As String, ByVal unit As String)
+        ValueList.Items(row).SubItems(1).Text = s1
+        ValueList.Items(row).SubItems(2).Text = s2
+        ValueList.Items(row).SubItems(3).Text = unit
+    End Sub
+
+    ''' <summary>
+    ''' Gauge pressure in psig, or absolute kPa when metric, as frmViewHP_ATWC shows it. Zero and
+    ''' negative readings show "0" ("0.0" for suction in psig).
+    ''' </summary>
+    Private Function Pressure(ByVal psig As Single, ByVal metric As Boolean, ByVal suction As Boolean) As String
+        If psig <= 0 Then
+            If suction And Not metric Then Return "0.0"
+            Return "0"
+        End If
+        If metric Then Return Format((psig + 14.7) * 6.89475729, "####")
+        If suction Then Return FormatNumber(psig, 1)
+        Return Format(psig, "####")
+    End Function
+
+    ''' <summary>
+    ''' A temperature in °F, or °C when metric.
+    ''' </summary>
+    Private Function Temp(ByVal f As Single, ByVal metric As Boolean) As String
+        If metric Then Return FormatNumber((f - 32) * 5 / 9, 1)
+        Return FormatNumber(f, 1)
+    End Function
+
+    ''' <summary>
+    ''' Rewrites every value from obj on each call. Bit 9 of parameter 6 set means metric units.
+    ''' </summary>
+    Public Sub UpdateForm()
+        ' Rows are added in Load; before that there is nothing to show.
+        If ValueList.Items.Count < RowNames.Length Then Exit Sub
+
+        Dim metric As Boolean = CheckBitParameter(6, 9)
+        Dim tUnit As String = IIf(metric, "°C", "°F")
+        Dim pUnit As String = IIf(metric, "kPa", "PSIG")
+
+        ' obj(5) set means cooling.
+        If obj(5).BoolValue Then
+            ShowRow(0, "HYDRONIC COOLING", "", "")
+            ValueList.Items(0).SubItems(1).ForeColor = Color.Blue
+        Else
+            ShowRow(0, "HYDRONIC HEATING", "", "")
+            ValueList.Items(0).SubItems(1).ForeColor = Color.Red
+        End If
+
+        ' A running stage shows ON; a stopped one shows ALARM while its master alarm is set.
+        ShowRow(1, StageText(obj(17).BoolValue, PERMANENT_ALARM_E.EV0_S1Master), StageText(obj(18).BoolValue, PERMANENT_ALARM_E.EV16_S2_Master), "")
+        ValueList.Items(1).SubItems(1).ForeColor = IIf(ValueList.Items(1).SubItems(1).Text = "ALARM", Color.Red, Color.Black)
+        ValueList.Items(1).SubItems(2).ForeColor = IIf(ValueList.Items(1).SubItems(2).Text = "ALARM", Color.Red, Color.Black)
+
+        ShowRow(2, Pressure(obj(51).SingleValue, metric, True), Pressure(obj(53).SingleValue, metric, True), pUnit)
+        ShowRow(3, Pressure(obj(52).SingleValue, metric, False), Pressure(obj(54).SingleValue, metric, False), pUnit)
+
+        ' Superheat is a difference, so it is scaled by 5/9 with no 32 offset.
+        If metric Then
+            ShowRow(4, FormatNumber(obj(37).setpoint * 5 / 9, 1), FormatNumber(obj(38).setpoint * 5 / 9, 1), tUnit)
+        Else
+            ShowRow(4, FormatNumber(obj(37).setpoint, 1), FormatNumber(obj(38).setpoint, 1), tUnit)
+        End If
+
+        ' The condensing value is the setpoint of the evaporating object.
+        ShowRow(5, Temp(obj(68).SingleValue, metric), Temp(obj(69).SingleValue, metric), tUnit)
+        ShowRow(6, Temp(obj(68).setpoint, metric), Temp(obj(69).setpoint, metric), tUnit)
+
+        ShowRow(7, IIf(CheckTSFault(TS_FAULTS_E.TS1_FAULT), "NC", Temp(obj(37).SingleValue, metric)),
+                IIf(CheckTSFault(TS_FAULTS_E.TS2_FAULT), "NC", Temp(obj(38).SingleValue, metric)), tUnit)
+
+        ShowRow(8, FormatNumber(obj(56).SingleValue, 1), FormatNumber(obj(57).SingleValue, 1), "A")
+        ShowRow(9, FormatNumber(obj(72).SingleValue, 1), FormatNumber(obj(73).SingleValue, 1), "%")
+        ShowRow(10, FormatNumber(obj(74).SingleValue, 1), FormatNumber(obj(75).SingleValue, 1), "%")
+
+        ' "NC" when the sensor is faulted or not enabled (bits 4 and 5 of parameter 9).
+        Dim iIn As String = Temp(obj(41).SingleValue, metric)
+        Dim iOut As String = Temp(obj(42).SingleValue, metric)
+        If CheckTSFault(TS_FAULTS_E.I_IN_FAULT) Or (CheckBitParameter(9, 4) = False) Then iIn = "NC"
+        If CheckTSFault(TS_FAULTS_E.I_OUT_FAULT) Or (CheckBitParameter(9, 5) = False) Then iOut = "NC"
+        ShowRow(11, iIn, iOut, tUnit)
+        ' The delta is taken from the shown values, as frmViewHP_ATWC does.
+        If iIn = "NC" Or iOut = "NC" Then
+            ShowRow(12, "---", "", tUnit)
+        Else
+            ShowRow(12, FormatNumber(CDbl(iOut) - CDbl(iIn), 1), "", tUnit)
+        End If
+
+        ShowRow(13, Temp(obj(39).SingleValue, metric), "", tUnit)
+        ShowRow(14, FormatNumber(obj(63).SingleValue, 0), "", "%")
+    End Sub
+
+    Private Function StageText(ByVal running As Boolean, ByVal master As PERMANENT_ALARM_E) As String
+        If running Then Return "ON"
+        If CheckPermAlarmEvent(master) Then Return "ALARM"
+        Return "OFF"
+    End Function
+
+End Class

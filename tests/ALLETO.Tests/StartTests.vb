@@ -1,0 +1,23 @@
+<Collection("Program")>
+Public Class StartTests
+    Private ReadOnly program As ProgramFixture
+
+    Public Sub New(ByVal fixture As ProgramFixture)
+        program = fixture
+    End Sub
+
+    <Fact>
+    Public Sub StartOpensMainWindowWithMenus()
+        Assert.Contains("GEN2 PC APP", program.Ui(Function() program.Main.Text))
+        Assert.True(program.Ui(Function() program.Main.IsMdiContainer))
+        Assert.True(program.Ui(Function() program.Main.GraphsToolStripMenuItem.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub ConnectGoesOnlineAndReadsTheBoard()
+        program.Connect()
+        ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.ConnectionStatus.Text).Contains("GEN2 Connected COM 5"))
+        ProgramFixture.WaitFor(Function() CheckBit(obj(88).status, READY_FOR_PC_APP) AndAlso obj(84).IntValue = 2)
+        Assert.Equal(401US, eepromparameters(126))
+    End Sub
+End Class
