@@ -95,28 +95,17 @@ Partial Public Class frmAlarms
             ' A set bit of the alarm masks (parameter 8) enables the alarm; a cleared one shows the
             ' yellow disable LED over it. The water limits need their sensors (parameter 9 bits 5
             ' and 7), the leak alarm its detector (parameter 195 bit 6).
-            LedDisablePM1.Visible = Not CheckBitParameter(8, 0)
-            LedDisablePM1Perm.Visible = LedDisablePM1.Visible
-            LedDisablePM2.Visible = Not CheckBitParameter(8, 1)
-            LedDisablePM2Perm.Visible = LedDisablePM2.Visible
-            LedDisableODFLO.Visible = Not CheckBitParameter(8, 2)
-            LedDisableODFLOPerm.Visible = LedDisableODFLO.Visible
-            LedDisableODFlow.Visible = LedDisableODFLO.Visible
-            LedDisableIDFLO.Visible = Not CheckBitParameter(8, 3)
-            LedDisableIDFLOPerm.Visible = LedDisableIDFLO.Visible
-            LedDisableIDFlow.Visible = LedDisableIDFLO.Visible
-            LedDisableCM1.Visible = Not CheckBitParameter(8, 4)
-            LedDisableCM1Perm.Visible = LedDisableCM1.Visible
-            LedDisableCM2.Visible = Not CheckBitParameter(8, 5)
-            LedDisableCM2Perm.Visible = LedDisableCM2.Visible
-            LedDisableC1Status.Visible = Not CheckBitParameter(8, 6)
-            LedDisableC1StatusPerm.Visible = LedDisableC1Status.Visible
-            LedDisableC2Status.Visible = Not CheckBitParameter(8, 7)
-            LedDisableC2StatusPerm.Visible = LedDisableC2Status.Visible
-            LowIOutDisableLED.Visible = Not CheckBitParameter(9, 5)
-            LowOOutDisableLED.Visible = Not CheckBitParameter(9, 7)
-            HighOOutDisableLED.Visible = LowOOutDisableLED.Visible
-            LedLeakDisable.Visible = Not CheckBitParameter(195, 6)
+            ShowDisabled(8, 0, LedDisablePM1, LedDisablePM1Perm)
+            ShowDisabled(8, 1, LedDisablePM2, LedDisablePM2Perm)
+            ShowDisabled(8, 2, LedDisableODFLO, LedDisableODFLOPerm, LedDisableODFlow)
+            ShowDisabled(8, 3, LedDisableIDFLO, LedDisableIDFLOPerm, LedDisableIDFlow)
+            ShowDisabled(8, 4, LedDisableCM1, LedDisableCM1Perm)
+            ShowDisabled(8, 5, LedDisableCM2, LedDisableCM2Perm)
+            ShowDisabled(8, 6, LedDisableC1Status, LedDisableC1StatusPerm)
+            ShowDisabled(8, 7, LedDisableC2Status, LedDisableC2StatusPerm)
+            ShowDisabled(9, 5, LowIOutDisableLED)
+            ShowDisabled(9, 7, LowOOutDisableLED, HighOOutDisableLED)
+            ShowDisabled(195, 6, LedLeakDisable)
 
             ' Bit 9 of parameter 6 set means metric.
             If CheckBitParameter(6, 9) Then
@@ -126,6 +115,13 @@ Partial Public Class frmAlarms
             End If
             UnitsLabel2.Text = UnitsLabel1.Text
         End If
+    End Sub
+
+    ' Shows the yellow LEDs while that bit of parameter i is clear.
+    Private Sub ShowDisabled(ByVal i As Integer, ByVal bit As Integer, ByVal ParamArray leds() As PictureBox)
+        For Each led As PictureBox In leds
+            led.Visible = Not CheckBitParameter(i, bit)
+        Next
     End Sub
 
     ' A pressure parameter (psig) as shown: in metric the absolute pressure in kPa, as the other

@@ -25,6 +25,7 @@ Partial Class frmObjects
         Me.components = New System.ComponentModel.Container()
         Me.ObjectsTimer = New System.Windows.Forms.Timer(Me.components)
         Me.ObjectList = New System.Windows.Forms.DataGridView()
+        Me.ReadNamesButton = New System.Windows.Forms.Button()
         Me.ColIndex = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ColName = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ColValue = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -51,6 +52,15 @@ Partial Class frmObjects
         Me.ObjectList.ReadOnly = True
         Me.ObjectList.RowHeadersVisible = False
         Me.ObjectList.TabIndex = 0
+        '
+        'ReadNamesButton
+        '
+        Me.ReadNamesButton.Dock = System.Windows.Forms.DockStyle.Top
+        Me.ReadNamesButton.Name = "ReadNamesButton"
+        Me.ReadNamesButton.Size = New System.Drawing.Size(572, 26)
+        Me.ReadNamesButton.TabIndex = 1
+        Me.ReadNamesButton.Text = "Read Names and Units"
+        Me.ReadNamesButton.UseVisualStyleBackColor = True
         '
         'ColIndex
         '
@@ -94,6 +104,7 @@ Partial Class frmObjects
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(572, 560)
         Me.Controls.Add(Me.ObjectList)
+        Me.Controls.Add(Me.ReadNamesButton)
         Me.Name = "frmObjects"
         Me.Text = "Objects"
         CType(Me.ObjectList, System.ComponentModel.ISupportInitialize).EndInit()
@@ -103,6 +114,7 @@ Partial Class frmObjects
 
     Friend WithEvents ObjectsTimer As Timer
     Friend WithEvents ObjectList As DataGridView
+    Friend WithEvents ReadNamesButton As Button
     Friend WithEvents ColIndex As DataGridViewTextBoxColumn
     Friend WithEvents ColName As DataGridViewTextBoxColumn
     Friend WithEvents ColValue As DataGridViewTextBoxColumn

@@ -8,16 +8,22 @@ Public Class frmObjects
         Me.MdiParent = frmJALNODEXMain
         InitUnitNames()
         UpdateTable()
-        ' Names and units are not part of the poll: they are read once when the window opens.
-        For i As Integer = 0 To ObjectList.Rows.Count - 1
-            PushComd("RN", "RN " + Trim(Str(i)))
-            PushComd("RU", "RU " + Trim(Str(i)))
-        Next
         ObjectsTimer.Enabled = True
     End Sub
 
     Private Sub ObjectsTimer_Tick(sender As Object, e As EventArgs) Handles ObjectsTimer.Tick
         If Me.Visible Then UpdateTable()
+    End Sub
+
+    ''' <summary>
+    ''' Names and units are not part of the poll. Reading them for every object queues two
+    ''' commands per object ahead of the poll, so it is done only on request.
+    ''' </summary>
+    Private Sub ReadNamesButton_Click(sender As Object, e As EventArgs) Handles ReadNamesButton.Click
+        For i As Integer = 0 To ObjectList.Rows.Count - 1
+            PushComd("RN", "RN " + Trim(Str(i)))
+            PushComd("RU", "RU " + Trim(Str(i)))
+        Next
     End Sub
 
     Private Sub UpdateTable()

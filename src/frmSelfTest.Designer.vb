@@ -33,7 +33,7 @@ Partial Class frmSelfTest
         Me.TestList.FullRowSelect = True
         Me.TestList.Location = New System.Drawing.Point(8, 8)
         Me.TestList.Name = "TestList"
-        Me.TestList.Size = New System.Drawing.Size(260, 222)
+        Me.TestList.Size = New System.Drawing.Size(260, 196)
         Me.TestList.TabIndex = 0
         Me.TestList.UseCompatibleStateImageBehavior = False
         Me.TestList.View = System.Windows.Forms.View.Details
@@ -53,7 +53,7 @@ Partial Class frmSelfTest
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(276, 238)
+        Me.ClientSize = New System.Drawing.Size(276, 212)
         Me.Controls.Add(Me.TestList)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "frmSelfTest"

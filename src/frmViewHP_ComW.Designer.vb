@@ -35,7 +35,7 @@ Partial Class frmViewHP_ComW
         Me.ValueList.FullRowSelect = True
         Me.ValueList.Location = New System.Drawing.Point(8, 8)
         Me.ValueList.Name = "ValueList"
-        Me.ValueList.Size = New System.Drawing.Size(384, 302)
+        Me.ValueList.Size = New System.Drawing.Size(384, 244)
         Me.ValueList.TabIndex = 0
         Me.ValueList.UseCompatibleStateImageBehavior = False
         Me.ValueList.View = System.Windows.Forms.View.Details
@@ -66,7 +66,7 @@ Partial Class frmViewHP_ComW
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 318)
+        Me.ClientSize = New System.Drawing.Size(400, 260)
         Me.Controls.Add(Me.ValueList)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "frmViewHP_ComW"

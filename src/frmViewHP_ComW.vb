@@ -69,10 +69,10 @@ Public Class frmViewHP_ComW
 
         ' obj(5) set means cooling.
         If obj(5).BoolValue Then
-            ShowRow(0, "HYDRONIC COOLING", "", "")
+            ShowRow(0, "COOLING", "", "")
             ValueList.Items(0).SubItems(1).ForeColor = Color.Blue
         Else
-            ShowRow(0, "HYDRONIC HEATING", "", "")
+            ShowRow(0, "HEATING", "", "")
             ValueList.Items(0).SubItems(1).ForeColor = Color.Red
         End If
 

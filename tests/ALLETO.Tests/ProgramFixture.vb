@@ -71,6 +71,12 @@ Public Class ProgramFixture
         WaitFor(Function() Ui(Function() Main.OnLineLabel.Text.Contains("ONLINE")) AndAlso sizeofparameters > 0, 30)
     End Sub
 
+    ''' <summary>Clicks Disconnect if the program is online, and waits until the port is closed.</summary>
+    Public Sub Disconnect()
+        If Ui(Function() Main.ConnectButton.Text) = "Disconnect" Then Ui(Sub() Main.ConnectButton.PerformClick())
+        WaitFor(Function() Not Main.SerialPort1.IsOpen)
+    End Sub
+
     ''' <summary>Answers the message box that the program shows, with the given button.</summary>
     Public Sub Answer(ByVal result As DialogResult)
         WaitFor(Function() Ui(Function()
