@@ -54,6 +54,7 @@ Module Gen2_Objects
         DO_2 = 33
         DO_3 = 34
         DHW_2 = 35
+        PHS1 = 36
         TS1 = 37
         TS2 = 38
         HTS = 39
@@ -67,6 +68,7 @@ Module Gen2_Objects
         DHW1_EN = 47
         DHW2_EN = 48
         DI_2 = 49
+        PHS2 = 50
         LPS1 = 51
         HPS1 = 52
         LPS2 = 53
@@ -78,6 +80,7 @@ Module Gen2_Objects
         AI3 = 59
         AI4 = 60
         AI5 = 61
+        SH = 62
         PWM1 = 63
         PWM2 = 64
         PWM3 = 65
