@@ -3,11 +3,6 @@
 ' devices present in the current folder: each COM<n> there (the board stand-in links its
 ' pseudo-terminal so) is one device. A COM<n>.pnp file beside it gives the device's DeviceID on its
 ' first line and Name on its second; without it the port shows as a plain communications port.
-Imports System.Collections
-Imports System.Collections.Generic
-Imports System.IO
-Imports System.Text.RegularExpressions
-
 Namespace System.Management
 
     Public Class ManagementObjectSearcher
