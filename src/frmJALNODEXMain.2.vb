@@ -24,6 +24,8 @@ Partial Public Class frmJALNODEXMain
         Timer1.Enabled = False
         frmDatalog.DatalogTimer1.Enabled = False
         frmDefrostHistory.DefrostTimer1.Enabled = False
+        DataLogInProgress = False
+        DefrostLogInProgress = False
 
         ' The port is looked up again on every reset, so a board plugged in since the last reset
         ' is picked up.

@@ -2110,6 +2110,9 @@ Partial Public Class frmJALNODEXMain
                     SendReadParameters()
                 End If
         End Select
+        ' The guard only swallows the change made just above; on a reconnect with the same rate no
+        ' change fires, and it would otherwise swallow the user's next choice.
+        DatalogRateInit = False
     End Sub
 
 End Class

@@ -341,13 +341,14 @@ Public Class frmSeries_Residential
     End Function
 
     ''' <summary>
-    ''' Key filter of the number boxes: Enter validates the box (which sends it); only digits,
-    ''' the decimal point, minus and backspace get through.
+    ''' Key filter of the number boxes: Enter moves on to the next control, which validates the
+    ''' box and so sends it (Validate alone does not run it under Mono); only digits, the decimal
+    ''' point, minus and backspace get through.
     ''' </summary>
     Friend Shared Sub NumberKey(f As ContainerControl, e As KeyPressEventArgs)
         If e.KeyChar = vbCr Then
             e.Handled = True
-            f.Validate()
+            f.SelectNextControl(f.ActiveControl, True, True, True, True)
         ElseIf Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or e.KeyChar = vbBack) Then
             e.Handled = True
         End If

@@ -46,12 +46,18 @@ Public Class ProgramFixture
         Board.WaitForExit(10000)
     End Sub
 
+    ''' <summary>Runs on the UI thread; a UI thread that doesn't answer in a minute fails the test.</summary>
     Public Sub Ui(ByVal action As Action)
-        Main.Invoke(action)
+        Ui(Function()
+               action()
+               Return True
+           End Function)
     End Sub
 
     Public Function Ui(Of T)(ByVal getter As Func(Of T)) As T
-        Return CType(Main.Invoke(getter), T)
+        Dim pending = Main.BeginInvoke(getter)
+        If Not pending.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("the UI thread does not answer")
+        Return CType(Main.EndInvoke(pending), T)
     End Function
 
     Public Shared Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20)

@@ -14,6 +14,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ChildWindowClosesAndOpensAgain()
+        program.Ui(Sub() program.Main.Water_LinesToolStripMenuItem.PerformClick())
+        Dim first = program.Ui(Function() ALLETO.My.MyProject.Forms.frmWater_Lines)
+        program.Ui(Sub() first.Close())
+        program.Ui(Sub() program.Main.Water_LinesToolStripMenuItem.PerformClick())
+        Thread.Sleep(1000)
+        Assert.True(program.Ui(Function() first.IsDisposed AndAlso ALLETO.My.MyProject.Forms.frmWater_Lines.Visible))
+        program.Ui(Sub() ALLETO.My.MyProject.Forms.frmWater_Lines.Close())
+    End Sub
+
+    <Fact>
     Public Sub ConnectGoesOnlineAndReadsTheBoard()
         program.Connect()
         ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.ConnectionStatus.Text).Contains("GEN2 Connected COM 5"))

@@ -1,0 +1,227 @@
+' The board data and tool windows (issue 7), connected to the board stand-in: each opens from its
+' menu; the log reads hand the port back to polling; the edits reach the board and come back.
+<Collection("Program")>
+Public Class ToolTests
+    Private ReadOnly program As ProgramFixture
+
+    Public Sub New(ByVal fixture As ProgramFixture)
+        program = fixture
+        program.Connect()
+    End Sub
+
+    ''' <summary>Clicks a control as the user does (it must be enabled); on the UI thread.</summary>
+    Private Shared Sub Click(ByVal c As Control)
+        Assert.True(c.Enabled, c.Name & " is not enabled")
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Function LastCommand() As String
+        Return program.Ui(Function() program.Main.LastCommand.Text)
+    End Function
+
+    ''' <summary>The main window still polls: Timer1 runs and the board's clock keeps coming in.</summary>
+    Private Sub AssertPolling()
+        Assert.True(program.Ui(Function() program.Main.Timer1.Enabled))
+        Dim before = program.Ui(Function() program.Main.BoardDateAndTime.Text)
+        ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.BoardDateAndTime.Text) <> before)
+    End Sub
+
+    ''' <summary>Waits for the parameter read-back that follows a write (RP raises ParameterChanged).</summary>
+    Private Shared Sub WaitForReadBack(ByVal before As UShort)
+        ProgramFixture.WaitFor(Function() ParameterChanged <> before AndAlso head = tail AndAlso Not HoldPoll)
+    End Sub
+
+    <Fact>
+    Public Sub DatalogReadListsTheBoardRecordsAndPollingGoesOn()
+        program.Ui(Sub() program.Main.DatalogPageToolStripMenuItem.PerformClick())
+        program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
+        ProgramFixture.WaitFor(Function() DataLogInProgress)
+        ProgramFixture.WaitFor(Function() Not DataLogInProgress)
+        ' The stand-in keeps one record a minute for the last 30 minutes or more.
+        Dim items = program.Ui(Function() ALLETO.My.MyProject.Forms.frmDatalog.DatalogListBox1.Items.Cast(Of String)().ToArray())
+        Assert.InRange(items.Length, 30, 500)
+        Assert.Equal(items.Length.ToString(), program.Ui(Function() ALLETO.My.MyProject.Forms.frmDatalog.NumberOfLogsLoaded.Text))
+        Assert.Matches("^\d\d/\d\d/\d{4} \d\d:\d\d:\d\d(,-?\d+\.\d){14}$", items(0))
+        AssertPolling()
+        program.Ui(Sub() ALLETO.My.MyProject.Forms.frmDatalog.Hide())
+    End Sub
+
+    <Fact>
+    Public Sub DefrostHistoryReadsTheBoardRecordsAndPollingGoesOn()
+        program.Ui(Sub() program.Main.DefrostHistoryToolStripMenuItem.PerformClick())
+        ' Opening the window reads the history.
+        ProgramFixture.WaitFor(Function() Not DefrostLogInProgress AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmDefrostHistory.DefrostListBox1.Items.Count) >= 3)
+        Dim items = program.Ui(Function() ALLETO.My.MyProject.Forms.frmDefrostHistory.DefrostListBox1.Items.Cast(Of String)().ToArray())
+        Assert.Equal(items.Length.ToString(), program.Ui(Function() ALLETO.My.MyProject.Forms.frmDefrostHistory.NumberOfRecords.Text))
+        Assert.Matches("^\d\d/\d\d/\d{4} \d\d:\d\d:\d\d,\d+,[\d.]+,\d+$", items(0))
+        AssertPolling()
+        Assert.True(program.Ui(Function() ALLETO.My.MyProject.Forms.frmDefrostHistory.RefreshButton.Enabled))
+        program.Ui(Sub() ALLETO.My.MyProject.Forms.frmDefrostHistory.Hide())
+    End Sub
+
+    ''' <summary>
+    ''' A transfer the board stops answering (stand-in frozen): Stop sends K at once, and a transfer
+    ''' without an end record is given up; both give the port back to polling. The frozen board is
+    ''' then replaced, as its queued answers would reach the program late.
+    ''' </summary>
+    <Fact>
+    Public Sub LogTransferThatStopsMidwayGivesThePortBack()
+        program.Ui(Sub() program.Main.DatalogPageToolStripMenuItem.PerformClick())
+        Signal("STOP")
+        Try
+            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
+            ' The data log timer runs the transfer: Stop is enabled on its first tick.
+            ProgramFixture.WaitFor(Function() DataLogInProgress AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmDatalog.StopButton.Enabled))
+            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDatalog.StopButton))
+            Assert.False(DataLogInProgress)
+            Assert.True(program.Ui(Function() program.Main.Timer1.Enabled))
+            ProgramFixture.WaitFor(Function() LastCommand().EndsWith(": K"))
+
+            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
+            ProgramFixture.WaitFor(Function() DataLogInProgress, 30)
+            ProgramFixture.WaitFor(Function() Not DataLogInProgress, 30)
+            Assert.True(program.Ui(Function() program.Main.Timer1.Enabled AndAlso ALLETO.My.MyProject.Forms.frmDatalog.ReadButton.Enabled))
+            ' The next poll goes out.
+            ProgramFixture.WaitFor(Function() Not LastCommand().EndsWith(": RL"), 30)
+        Finally
+            ' A transfer still running when the port closes would stay flagged (see the report).
+            ProgramFixture.WaitFor(Function() Not DataLogInProgress, 30)
+            program.Disconnect()
+            Signal("KILL")
+            program.Board.WaitForExit()
+            program.StartBoard()
+            program.Connect()
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmDatalog.Hide())
+        End Try
+        AssertPolling()
+    End Sub
+
+    Private Sub Signal(ByVal name As String)
+        Process.Start("kill", "-" & name & " " & program.Board.Id).WaitForExit()
+    End Sub
+
+    <Fact>
+    Public Sub ModbusReadShowsTheSlaveRegister()
+        program.Ui(Sub() program.Main.GenericMODBUSToolStripMenuItem.PerformClick())
+        program.Ui(Sub()
+                       Dim f = ALLETO.My.MyProject.Forms.frmModbusGeneric
+                       ' The outdoor flowmeter, slave 13: its address, parity and baud rate.
+                       f.SlaveAddress.Text = "13"
+                       f.RegisterAddress.Text = "320"
+                       f.RegisterCount.Text = "3"
+                       Click(f.ReadButton)
+                   End Sub)
+        ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.StatusLabel.Text) = "Read done")
+        Assert.Equal(New String() {"00320:  00013  (0x000D)", "00321:  00000  (0x0000)", "00322:  19200  (0x4B00)"}, program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.RegistersListBox.Items.Cast(Of String)().ToArray()))
+        program.Ui(Sub() ALLETO.My.MyProject.Forms.frmModbusGeneric.Hide())
+    End Sub
+
+    <Fact>
+    Public Sub TimerEditSetsTheBoardTimer()
+        Const T As Integer = STIMERS_E.ODFLOW_COUNT_TIMER
+        program.Ui(Sub() program.Main.SystemTimersToolStripMenuItem.PerformClick())
+        Try
+            program.Ui(Sub()
+                           Dim grid = ALLETO.My.MyProject.Forms.frmSystemTimers.TimerList
+                           grid.CurrentCell = grid.Rows(T).Cells(2)
+                           grid.BeginEdit(True)
+                           grid.EditingControl.Text = "50000"
+                           grid.EndEdit()
+                       End Sub)
+            ' The board counts on from the new value.
+            ProgramFixture.WaitFor(Function() SysTimers(T) >= 50000 AndAlso SysTimers(T) < 50060)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() CLng(ALLETO.My.MyProject.Forms.frmSystemTimers.TimerList.Rows(T).Cells(2).Value)) >= 50000)
+        Finally
+            program.Ui(Sub() PushComd("WT", "WT " & T & " 0"))
+            ProgramFixture.WaitFor(Function() SysTimers(T) < 50000)
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmSystemTimers.Hide())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub JumperBoxWritesItsBit()
+        program.Ui(Sub() program.Main.JumpersToolStripMenuItem.PerformClick())
+        ' Parameter 6 bit 3 has no use on the stand-in; one box per bit.
+        Dim box = Function() ALLETO.My.MyProject.Forms.frmJumpers.Jumpers1Group.Controls.OfType(Of CheckBox)().Single(Function(b) CInt(b.Tag) = 6 * 16 + 3)
+        Assert.Equal(16, program.Ui(Function() ALLETO.My.MyProject.Forms.frmJumpers.Jumpers1Group.Controls.OfType(Of CheckBox)().Count()))
+        Dim original = eepromparameters(6)
+        Assert.False(CheckBitParameter(6, 3))
+        Try
+            Dim before = ParameterChanged
+            program.Ui(Sub() Click(box()))
+            WaitForReadBack(before)
+            Assert.Equal(CUShort(original Or 8), eepromparameters(6))
+            ProgramFixture.WaitFor(Function() program.Ui(Function() box().Checked AndAlso ALLETO.My.MyProject.Forms.frmJumpers.Jumpers1Group.Text.EndsWith("= " & (original Or 8))))
+        Finally
+            Dim before = ParameterChanged
+            program.Ui(Sub() If box().Checked Then Click(box()))
+            WaitForReadBack(before)
+            Assert.Equal(original, eepromparameters(6))
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmJumpers.Hide())
+        End Try
+    End Sub
+
+    ''' <summary>The stage 2 delay and the auxiliary delays: each Set writes its parameters.</summary>
+    <Fact>
+    Public Sub StageDelayEditsWriteTheirParameters()
+        program.Ui(Sub() program.Main.SetStage2DelayToolStripMenuItem.PerformClick())
+        program.Ui(Sub() program.Main.SetAuxiliaryDelaysToolStripMenuItem.PerformClick())
+        Dim original = {eepromparameters(23), eepromparameters(24), eepromparameters(25)}
+        Try
+            Dim before = ParameterChanged
+            program.Ui(Sub()
+                           ALLETO.My.MyProject.Forms.frmSetStage2.S2TimedOn.Value = 7
+                           Click(ALLETO.My.MyProject.Forms.frmSetStage2.SetButton)
+                           ALLETO.My.MyProject.Forms.frmSetAirAUX.AuxStage1Delay.Value = 11
+                           ALLETO.My.MyProject.Forms.frmSetAirAUX.AuxStage2Delay.Value = 13
+                           Click(ALLETO.My.MyProject.Forms.frmSetAirAUX.SetButton)
+                       End Sub)
+            WaitForReadBack(before)
+            Assert.Equal(New UShort() {7, 11, 13}, {eepromparameters(23), eepromparameters(24), eepromparameters(25)})
+        Finally
+            Dim before = ParameterChanged
+            program.Ui(Sub()
+                           For i = 0 To 2
+                               ChangeParameterValue(23 + i, original(i))
+                           Next
+                           SendReadParameters()
+                           ALLETO.My.MyProject.Forms.frmSetStage2.Hide()
+                           ALLETO.My.MyProject.Forms.frmSetAirAUX.Hide()
+                       End Sub)
+            WaitForReadBack(before)
+            Assert.Equal(original, {eepromparameters(23), eepromparameters(24), eepromparameters(25)})
+        End Try
+    End Sub
+
+    ''' <summary>A stored word is its Int16 value: parameter 26 of the stand-in holds 65529.</summary>
+    <Fact>
+    Public Sub CalUIntToSingleReadsTheWordAsSigned()
+        Assert.Equal(65529US, eepromparameters(26))
+        program.Ui(Sub()
+                       Dim f = ALLETO.My.MyProject.Forms.frmCalibration
+                       Assert.Equal(-7.0F, f.CalUIntToSingle(eepromparameters(26)))
+                       Assert.Equal(-32768.0F, f.CalUIntToSingle(32768))
+                       Assert.Equal(32767.0F, f.CalUIntToSingle(32767))
+                       Assert.Equal(-1.0F, f.CalUIntToSingle(65535))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EevTestDrivesThePositionThatComesBack()
+        program.Ui(Sub() program.Main.EEVTestToolStripMenuItem.PerformClick())
+        Try
+            program.Ui(Sub()
+                           ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1Target.Text = "37"
+                           Click(ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1GoButton)
+                       End Sub)
+            ProgramFixture.WaitFor(Function() IsOutOfService(OBJECT_INDEX_E.EEV1_POS) AndAlso obj(OBJECT_INDEX_E.EEV1_POS).SingleValue = 37)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1Position.Text) = FormatNumber(37, 1))
+        Finally
+            program.Ui(Sub()
+                           SendBoolean("OS", "EEV1_POS", False)
+                           ALLETO.My.MyProject.Forms.frmEEV_Test.Hide()
+                       End Sub)
+            ProgramFixture.WaitFor(Function() Not IsOutOfService(OBJECT_INDEX_E.EEV1_POS))
+        End Try
+    End Sub
+End Class
