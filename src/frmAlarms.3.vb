@@ -117,10 +117,12 @@ Partial Public Class frmAlarms
         End If
     End Sub
 
-    ' Shows the yellow LEDs while that bit of parameter i is clear.
+    ' Shows the yellow LEDs while that bit of parameter i is clear, in front of the LED they cover
+    ' (a control shown later may otherwise be drawn behind it).
     Private Sub ShowDisabled(ByVal i As Integer, ByVal bit As Integer, ByVal ParamArray leds() As PictureBox)
         For Each led As PictureBox In leds
             led.Visible = Not CheckBitParameter(i, bit)
+            If led.Visible Then led.BringToFront()
         Next
     End Sub
 

@@ -2075,6 +2075,8 @@ Partial Public Class frmJALNODEXMain
         End Select
 
         'Autosave the desired graphing rate in manual (30s, 1min, 2min, 5min ,10min, 30min or 1hr graphs)
+        ' Showing the board's rate must not write it back (a reply may come before the user's write).
+        DatalogRateInit = True
         Select Case eepromparameters(201)
             ' Parameter 201 is the datalog interval in seconds. The intervals 5, 10, 15, 30, 60,
             ' 120, 300, 600, 900, 1800 and 3600 map to list indexes 0 to 10.
@@ -2110,8 +2112,8 @@ Partial Public Class frmJALNODEXMain
                     SendReadParameters()
                 End If
         End Select
-        ' The guard only swallows the change made just above; on a reconnect with the same rate no
-        ' change fires, and it would otherwise swallow the user's next choice.
+        ' The guard swallows only a change made just above (none fires when the index is unchanged),
+        ' so the user's next choice is written.
         DatalogRateInit = False
     End Sub
 

@@ -17,6 +17,7 @@ Public Class StartTests
     Public Sub ChildWindowClosesAndOpensAgain()
         program.Ui(Sub() program.Main.Water_LinesToolStripMenuItem.PerformClick())
         Dim first = program.Ui(Function() ALLETO.My.MyProject.Forms.frmWater_Lines)
+        Thread.Sleep(1000)
         program.Ui(Sub() first.Close())
         program.Ui(Sub() program.Main.Water_LinesToolStripMenuItem.PerformClick())
         Thread.Sleep(1000)

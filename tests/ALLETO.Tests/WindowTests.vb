@@ -1,0 +1,318 @@
+' The existing windows joined in issue 5: Alarms, Configuration, EEV PID Parameters, the ComW
+' Control Panel and the layout files, each driven as a user would against the board stand-in.
+<Collection("Program")>
+Public Class WindowTests
+    Private ReadOnly program As ProgramFixture
+
+    Public Sub New(ByVal fixture As ProgramFixture)
+        program = fixture
+        program.Connect()
+    End Sub
+
+    ' Stage 1 count timers that Reset Stage 1 writes; timer 32 (stage 2) it leaves alone.
+    Private Shared ReadOnly Stage1Timers As Integer() = {30, 31, 34, 35, 36, 40, 41}
+
+    Private Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
+        Return CType(form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ''' <summary>Picks an item and commits it as the user's click in the list does.</summary>
+    Private Shared Sub Commit(ByVal box As ComboBox, ByVal index As Integer)
+        box.SelectedIndex = index
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub MouseUp(ByVal c As Control)
+        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>Runs an action on the UI thread without waiting, for one that shows a modal box.</summary>
+    Private Sub Later(ByVal action As Action)
+        program.Main.BeginInvoke(action)
+    End Sub
+
+    ''' <summary>Waits until the command queue is empty and no write or read is pending.</summary>
+    Private Sub Idle()
+        ProgramFixture.WaitFor(Function() program.Ui(Function() head = tail AndAlso Not HoldPoll), 60)
+    End Sub
+
+    ''' <summary>
+    ''' The board's parameters, read afresh: the local copy of i is first spoiled, so a value
+    ''' that still shows afterwards came back from the board.
+    ''' </summary>
+    Private Function BoardParameters(Optional ByVal spoil As Integer = -1) As UShort()
+        Idle()
+        Dim moved = program.Ui(Function()
+                                   If spoil >= 0 Then eepromparameters(spoil) = eepromparameters(spoil) Xor &H5A5AUS
+                                   SendReadParameters()
+                                   Return ParameterChanged
+                               End Function)
+        ProgramFixture.WaitFor(Function() ParameterChanged <> moved, 30)
+        Return program.Ui(Function() CType(eepromparameters.Clone(), UShort()))
+    End Function
+
+    ''' <summary>Waits until the windows have been refreshed once more (after the next timer read).</summary>
+    Private Sub Refreshed()
+        Dim timers = CType(SysTimers.Clone(), UInteger())
+        ProgramFixture.WaitFor(Function() Not SysTimers.SequenceEqual(timers))
+        program.Ui(Sub()
+                   End Sub)
+    End Sub
+
+    ''' <summary>Writes back every parameter that differs from before, and checks the board holds them.</summary>
+    Private Sub RestoreParameters(ByVal before As UShort())
+        Dim now = BoardParameters()
+        program.Ui(Sub()
+                       For i = 0 To sizeofparameters - 1
+                           If now(i) <> before(i) Then ChangeParameterValue(i, before(i))
+                       Next
+                   End Sub)
+        Assert.Equal(before.Take(sizeofparameters), BoardParameters().Take(sizeofparameters))
+    End Sub
+
+    Private Function Alarms() As frmAlarms
+        Return ALLETO.My.MyProject.Forms.frmAlarms
+    End Function
+
+    Private Sub OpenAlarms()
+        program.Ui(Sub() program.Main.AlarmsMenu.PerformClick())
+        ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().Visible AndAlso program.Main.MdiChildren.Contains(Alarms())))
+    End Sub
+
+    <Fact>
+    Public Sub AlarmFromTheBoardLightsItsLedAndEntersTheList()
+        OpenAlarms()
+        ' The board reports a stage 1 low pressure (heat) event in S1_EVENTS (object 78, bit 1).
+        program.Ui(Sub() PushComd("OP", "OP 78 2"))
+        Try
+            ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LedLPS1_Alarm.Image Is program.Main.BlueOn16.Image))
+            ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().AlarmsList.Items.Cast(Of String)().Any(Function(s) s.StartsWith("S1 Low Pressure HEAT Alarm"))))
+        Finally
+            program.Ui(Sub() PushComd("OP", "OP 78 0"))
+        End Try
+        ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LedLPS1_Alarm.Image Is program.Main.BlueOff16.Image))
+    End Sub
+
+    <Fact>
+    Public Sub ResetStage1ResetsTheCountTimersAndWritesParameter7Bit4()
+        OpenAlarms()
+        Dim before = BoardParameters()
+        program.Ui(Sub()
+                       For Each t In Stage1Timers.Concat({32})
+                           PushComd("WT", "WT " & t & " 5000")
+                       Next
+                   End Sub)
+        ProgramFixture.WaitFor(Function() Stage1Timers.Concat({32}).All(Function(t) SysTimers(t) >= 5000))
+        Try
+            Later(Sub() Alarms().ResetStage1Button.PerformClick())
+            program.Answer(DialogResult.OK)    ' the warning shown for this model
+            ProgramFixture.WaitFor(Function() Stage1Timers.All(Function(t) SysTimers(t) < 600))
+            Assert.True(SysTimers(32) >= 5000)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LP1_Count_Timer.Text = TimeToStrMins(SysTimers(30)) AndAlso Alarms().LP2_Count_Timer.Text.Length >= 5))
+            Assert.True(CheckBit(BoardParameters(7)(7), 4))
+        Finally
+            program.Ui(Sub()
+                           For Each t In Stage1Timers.Concat({32})
+                               PushComd("WT", "WT " & t & " 0")
+                           Next
+                       End Sub)
+            RestoreParameters(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AlarmsRebuildsParameterPartsOnlyWhenParametersMoved()
+        OpenAlarms()
+        Idle()
+        ' Maxima and disable LEDs as the board's parameters give them (8 = 255, 9 = 251, 195 = 64).
+        ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text = CStr(eepromparameters(59))))
+        program.Ui(Sub()
+                       Assert.Equal(CStr(eepromparameters(68)), Alarms().HPSMaxCount_2_1.Text)
+                       Assert.False(Alarms().LedDisablePM1.Visible)
+                       Assert.False(Alarms().LowOOutDisableLED.Visible)
+                       Assert.False(Alarms().LedLeakDisable.Visible)
+                       Alarms().LPSMaxCount.Text = "stale"
+                       Alarms().SC_Timer1.Text = "x"
+                   End Sub)
+        ' A poll refreshes the timers but leaves the parameter parts; a parameter read rebuilds them.
+        ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().SC_Timer1.Text <> "x"))
+        Assert.Equal("stale", program.Ui(Function() Alarms().LPSMaxCount.Text))
+        program.Ui(Sub() SendReadParameters())
+        ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text = CStr(eepromparameters(59))))
+    End Sub
+
+    Private Function Configuration() As frmConfiguration
+        Return ALLETO.My.MyProject.Forms.frmConfiguration
+    End Function
+
+    Private Sub OpenConfiguration()
+        program.Ui(Sub() program.Main.ConfigurationToolStripMenuItem.PerformClick())
+        ProgramFixture.WaitFor(Function() program.Ui(Function() Configuration().Visible AndAlso program.Main.MdiChildren.Contains(Configuration())))
+    End Sub
+
+    <Fact>
+    Public Sub ConfigurationShowsTheBoardAndWritesADropDownChange()
+        OpenConfiguration()
+        Idle()
+        ' The stand-in is a single-stage Wcom 120 on R410A, controlled by signals, firmware 4.01.
+        program.Ui(Sub()
+                       Dim f = Configuration()
+                       Assert.Equal("W-WH Commercial", f.ModelSeriesDropBox.SelectedItem)
+                       Assert.Equal("120", Find(Of ComboBox)(f, "ModelSizeDropBox").SelectedItem)
+                       Assert.Equal("R410a", Find(Of ComboBox)(f, "RefrigerantTypeDropBox").SelectedItem)
+                       Assert.Equal("Signals", Find(Of ComboBox)(f, "ControlSourceAirDropBox").SelectedItem)
+                       Assert.Equal("Firmware V4.01", Find(Of Label)(f, "FirmwareVersion").Text)
+                       Assert.Equal(350D, Find(Of NumericUpDown)(f, "DischargeControl").Value)
+                       Assert.Equal("1001", Find(Of TextBox)(f, "InstanceNo").Text)
+                   End Sub)
+
+        ' Y2 cooling disabled is bit 14 of parameter 6.
+        Dim y2 = program.Ui(Function() Find(Of ComboBox)(Configuration(), "Y2CoolDisabledDropBox"))
+        Dim before = BoardParameters()
+        Try
+            program.Ui(Sub() Commit(y2, 1))
+            Dim board = BoardParameters(6)
+            Assert.True(CheckBit(board(6), 14))
+            Assert.Equal(before(6) Or (1 << 14), board(6))
+            ' The drop-down shows what came back, even after a stale local choice.
+            program.Ui(Sub() y2.SelectedIndex = 0)
+            BoardParameters()
+            ProgramFixture.WaitFor(Function() program.Ui(Function() y2.SelectedIndex = 1))
+            program.Ui(Sub() Commit(y2, 0))
+            Assert.Equal(before(6), BoardParameters(6)(6))
+        Finally
+            RestoreParameters(before)
+        End Try
+    End Sub
+
+    ' The model change closes the Alarms and Control Panel windows if they are open.
+    <Fact>
+    Public Sub FutureUseModelsGetTheirOwnBranches()
+        OpenConfiguration()
+        Dim before = BoardParameters()
+        Dim names = program.Ui(Function() {obj(OBJECT_INDEX_E.AI0).devName, obj(OBJECT_INDEX_E.AI2).devName})
+        Try
+            ' APC is written as a PC: the pool/PC limits (12 = 80) and MODBUS control (10 = 2).
+            Later(Sub() Commit(Configuration().ModelSeriesDropBox, Configuration().ModelSeriesDropBox.Items.IndexOf("APC - Future Use")))
+            Dim board = BoardParameters()
+            Assert.Equal(12US, board(0))
+            Assert.Equal(80US, board(12))
+            Assert.Equal(2US, board(10))
+            Assert.Equal(1US, board(195))
+            ' ATWC writes the four extra EEV groups 138 to 149 as ATW2 does.
+            program.Ui(Sub() ChangeParameterValue(139, 7))
+            Later(Sub() Commit(Configuration().ModelSeriesDropBox, Configuration().ModelSeriesDropBox.Items.IndexOf("ATWC - Future Use")))
+            board = BoardParameters()
+            Assert.Equal(5US, board(0))
+            Assert.Equal(140US, board(12))
+            Assert.Equal(40US, board(139))
+            Assert.Equal(12US, board(195))
+        Finally
+            RestoreParameters(before)
+            program.Ui(Sub()
+                           PushComd("WN", "WN " & CInt(OBJECT_INDEX_E.AI0) & " " & names(0))
+                           PushComd("WN", "WN " & CInt(OBJECT_INDEX_E.AI2) & " " & names(1))
+                       End Sub)
+            Idle()
+        End Try
+    End Sub
+
+    Private Function EEV() As frmEEVParameters
+        Return ALLETO.My.MyProject.Forms.frmEEVParameters
+    End Function
+
+    <Fact>
+    Public Sub EEVParametersEditIsWrittenAfterTheDelay()
+        program.Ui(Sub() program.Main.EEV_PID_ParamtetersToolStripMenuItem.PerformClick())
+        ProgramFixture.WaitFor(Function() program.Ui(Function() EEV().Visible AndAlso program.Main.MdiChildren.Contains(EEV())))
+        Dim before = BoardParameters()
+        Refreshed()
+        ' Its fields show the board's EEV 1 terms (132 = P, 133 = I, 134 = D).
+        program.Ui(Sub()
+                       Assert.Equal(CDec(before(133)), EEV().EEV1_I.Value)
+                       Assert.Equal(CDec(before(134)), EEV().EEV1_D.Value)
+                   End Sub)
+        Try
+            Dim edited = program.Ui(Function()
+                                        EEV().EEV1_I.Value = before(133) + 1
+                                        MouseUp(EEV().EEV1_I)
+                                        Return DateTime.Now
+                                    End Function)
+            ' Nothing is written at once; after 3 s the write goes out and the window waits for the read.
+            Assert.Equal(before(133), program.Ui(Function() eepromparameters(133)))
+            ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(133) = before(133) + 1))
+            Assert.True(DateTime.Now - edited > TimeSpan.FromSeconds(2.5))
+            ProgramFixture.WaitFor(Function() program.Ui(Function() EEV().Enabled))
+            ' Every field is written back on the tick: only the edited one may change on the board.
+            Dim board = BoardParameters(133)
+            Dim changed = Enumerable.Range(0, sizeofparameters).Where(Function(i) board(i) <> before(i)).ToArray()
+            Assert.Equal({133}, changed)
+        Finally
+            RestoreParameters(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ControlPanelForComWOpensAndRefreshes()
+        ' The main window takes the model from the parameters at its next refresh.
+        ProgramFixture.WaitFor(Function() program.Ui(Function() Unit_Model = EnumModels.Wcom))
+        program.Ui(Sub() program.Main.ControlPanelToolStripMenuItem.PerformClick())
+        Dim panel = program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_ComW)
+        ProgramFixture.WaitFor(Function() program.Ui(Function() panel.Visible AndAlso program.Main.MdiChildren.Contains(panel)))
+        program.Ui(Sub() panel.S1amps.Text = "x")
+        ProgramFixture.WaitFor(Function() program.Ui(Function() panel.S1amps.Text <> "x"))
+    End Sub
+
+    ''' <summary>Fills in the file dialog the program shows and presses its Save or Open button.</summary>
+    Private Sub AnswerFileDialog(ByVal path As String)
+        ProgramFixture.WaitFor(Function() program.Ui(Function()
+                                                         Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.GetType().Name <> "MessageBoxForm")
+                                                         If dialog Is Nothing Then Return False
+                                                         Dim all = AllControls(dialog).ToList()
+                                                         Dim name = all.OfType(Of ComboBox)().First(Function(c) c.Text = "*.set")
+                                                         name.Text = path
+                                                         all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+                                                         Return True
+                                                     End Function))
+    End Sub
+
+    Private Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each d In AllControls(c)
+                Yield d
+            Next
+        Next
+    End Function
+
+    ' Open closes every child window first.
+    <Fact>
+    Public Sub SavedLayoutReopensWindowsAtTheirPlaces()
+        Dim file = IO.Path.Combine(program.Folder, "layout-" & Guid.NewGuid().ToString("N") & ".set")
+        OpenAlarms()
+        program.Ui(Sub()
+                       program.Main.CommercialWOperationToolStripMenuItem.PerformClick()
+                       Alarms().Location = New Drawing.Point(40, 30)
+                       ALLETO.My.MyProject.Forms.frmViewHP_ComW.Location = New Drawing.Point(120, 90)
+                   End Sub)
+        Try
+            Later(Sub() program.Main.SaveToolStripMenuItem.PerformClick())
+            AnswerFileDialog(file)
+            ProgramFixture.WaitFor(Function() IO.File.Exists(file))
+            program.Ui(Sub()
+                           Alarms().Location = New Drawing.Point(300, 200)
+                           ALLETO.My.MyProject.Forms.frmViewHP_ComW.Close()
+                       End Sub)
+            Later(Sub() program.Main.OpenToolStripMenuItem.PerformClick())
+            AnswerFileDialog(file)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.MdiChildren.Any(Function(f) f.Name = "frmViewHP_ComW")))
+            program.Ui(Sub()
+                           Assert.Equal(New Drawing.Point(40, 30), Alarms().Location)
+                           Assert.Equal(New Drawing.Point(120, 90), ALLETO.My.MyProject.Forms.frmViewHP_ComW.Location)
+                           ALLETO.My.MyProject.Forms.frmViewHP_ComW.Close()
+                       End Sub)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+End Class
