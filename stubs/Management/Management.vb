@@ -59,7 +59,7 @@ Namespace System.Management
         Private ReadOnly values As New Dictionary(Of String, PropertyData)(StringComparer.OrdinalIgnoreCase)
 
         Friend Sub Add(ByVal name As String, ByVal value As Object)
-            values(name) = New PropertyData(name, value)
+            values(name) = New PropertyData(value)
         End Sub
 
         Default Public ReadOnly Property Item(ByVal propertyName As String) As PropertyData
@@ -70,11 +70,9 @@ Namespace System.Management
     End Class
 
     Public Class PropertyData
-        Public ReadOnly Property Name As String
         Public ReadOnly Property Value As Object
 
-        Friend Sub New(ByVal propertyName As String, ByVal propertyValue As Object)
-            Name = propertyName
+        Friend Sub New(ByVal propertyValue As Object)
             Value = propertyValue
         End Sub
     End Class
