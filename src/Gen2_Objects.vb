@@ -31,8 +31,6 @@ Module Gen2_Objects
         ID_FLOW_SW = 10
         PM_1 = 11
         PM_2 = 12
-        CM_1 = 13
-        CM_2 = 14
         DI_0 = 15
         DI_1 = 16
         STAGE1_ON = 17
@@ -85,34 +83,15 @@ Module Gen2_Objects
         PWM2 = 64
         PWM3 = 65
         PWM4 = 66
-        EVAP_TEMP1 = 68
-        EVAP_TEMP2 = 69
         EEV1_POS = 70
         EEV2_POS = 71
         ESX1_POS = 72
         ESX2_POS = 73
         ESX3_POS = 74
         ESX4_POS = 75
-        LIMITS = 77
-        ALARM_EVENTS1 = 78
-        PERM_ALARMS1 = 79
-        ALARM_EVENTS2 = 80
-        PERM_ALARMS2 = 81
-        FAN_FLOW_ALARM = 82
-        TS_FAULTS = 83
-        OP_MODE = 84
-        SH_SETPOINT = 85
-        MB_FAULTS = 86
-        DEFROST_STATE = 88
-        BOARD_FAULTS = 89
-        DEFROST_FAN_PRES = 90
-        MB_STATUS = 92
         ROOM_TEMP = 93
         ROOM_RH = 94
-        LEAK_LFL = 95
-        CABINET_TEMP = 96
         BAC_DATE = 100
-        SH_DERIV_ERROR = 101
     End Enum
 
     ' Indices of SysTimers (seconds left).
@@ -178,6 +157,8 @@ Module Gen2_Objects
 
     Public obj(255) As GEN2_OBJECT_T
     Public SysTimers(63) As UInteger
+    ' How many timers the last RT reply held.
+    Public SysTimerCount As Integer
     Public ModbusData(255) As UShort
 
     ' Receive buffer, filled by SerialPort1_DataReceived and read by the parsers.
@@ -258,7 +239,8 @@ Module Gen2_Objects
     ' RT reply: one u32 per timer.
     Public Sub ParseAllTimers()
         Dim n As Integer = (sizeofpacket - 4) \ 4
-        For i As Integer = 0 To Math.Min(n, SysTimers.Length) - 1
+        SysTimerCount = Math.Min(n, SysTimers.Length)
+        For i As Integer = 0 To SysTimerCount - 1
             SysTimers(i) = GetUint32(2 + 4 * i)
         Next
     End Sub

@@ -5,32 +5,18 @@ Module Module2
 
     ' Parameter indices used by name.
     Public Enum PARAMETERS_INDEX_E
-        MODEL_SERIES = 0
-        MODEL_SIZE = 1
-        MODEL_FUNCTION = 2
-        REFRIGERANT_TYPE = 3
-        OPTIONS = 6
-        CHANGE_STATUS = 7
-        TS_FAULT_MASK = 9
         ADD_AI_0_MULT = 108
         ADD_AI_0_OFFSET = 109
-        ADD_AI_0_UNIT = 110
         ADD_AI_1_MULT = 111
         ADD_AI_1_OFFSET = 112
-        ADD_AI_1_UNIT = 113
         ADD_AI_2_MULT = 114
         ADD_AI_2_OFFSET = 115
-        ADD_AI_2_UNIT = 116
         ADD_AI_3_MULT = 117
         ADD_AI_3_OFFSET = 118
-        ADD_AI_3_UNIT = 119
         ADD_AI_4_MULT = 120
         ADD_AI_4_OFFSET = 121
-        ADD_AI_4_UNIT = 122
         ADD_AI_5_MULT = 123
         ADD_AI_5_OFFSET = 124
-        ADD_AI_5_UNIT = 125
-        FIRMWARE_VERSION = 126
     End Enum
 
     ' Parameter holding each option bit, and the bit.
@@ -58,15 +44,7 @@ Module Module2
 
     ' BACnet property identifiers (standard numbers).
     Public Enum BACNET_PROPERTY_ID
-        PROP_DESCRIPTION = 28
-        PROP_EVENT_STATE = 36
-        PROP_OBJECT_IDENTIFIER = 75
-        PROP_OBJECT_NAME = 77
-        PROP_OBJECT_TYPE = 79
-        PROP_OUT_OF_SERVICE = 81
         PROP_PRESENT_VALUE = 85
-        PROP_STATUS_FLAGS = 111
-        PROP_UNITS = 117
     End Enum
 
     ' Bits of parameter 84: input n uses a 10K thermistor.

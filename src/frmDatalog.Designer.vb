@@ -26,7 +26,6 @@ Partial Class frmDatalog
         Me.DatalogTimer1 = New System.Windows.Forms.Timer(Me.components)
         Me.ReadButton = New System.Windows.Forms.Button()
         Me.StopButton = New System.Windows.Forms.Button()
-        Me.SaveButton = New System.Windows.Forms.Button()
         Me.EraseButton = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.NumberOfLogsLoaded = New System.Windows.Forms.Label()
@@ -56,15 +55,6 @@ Partial Class frmDatalog
         Me.StopButton.TabIndex = 1
         Me.StopButton.Text = "Stop"
         Me.StopButton.UseVisualStyleBackColor = True
-        '
-        'SaveButton
-        '
-        Me.SaveButton.Location = New System.Drawing.Point(200, 8)
-        Me.SaveButton.Name = "SaveButton"
-        Me.SaveButton.Size = New System.Drawing.Size(90, 26)
-        Me.SaveButton.TabIndex = 2
-        Me.SaveButton.Text = "Save As CSV"
-        Me.SaveButton.UseVisualStyleBackColor = True
         '
         'EraseButton
         '
@@ -132,7 +122,6 @@ Partial Class frmDatalog
         Me.Controls.Add(Me.NumberOfLogsLoaded)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.EraseButton)
-        Me.Controls.Add(Me.SaveButton)
         Me.Controls.Add(Me.StopButton)
         Me.Controls.Add(Me.ReadButton)
         Me.Name = "frmDatalog"
@@ -145,7 +134,6 @@ Partial Class frmDatalog
     Friend WithEvents DatalogTimer1 As Timer
     Friend WithEvents ReadButton As Button
     Friend WithEvents StopButton As Button
-    Friend WithEvents SaveButton As Button
     Friend WithEvents EraseButton As Button
     Friend WithEvents Label1 As Label
     Friend WithEvents NumberOfLogsLoaded As Label

@@ -95,16 +95,6 @@ Public Class frmDatalog
         End If
     End Sub
 
-    Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
-        Using dlg As New SaveFileDialog()
-            dlg.Filter = "CSV files (*.csv)|*.csv|All files (*.*)|*.*"
-            dlg.FileName = "Datalog.csv"
-            If dlg.ShowDialog() = DialogResult.OK Then
-                System.IO.File.WriteAllLines(dlg.FileName, DatalogListBox1.Items.Cast(Of String)())
-            End If
-        End Using
-    End Sub
-
     '------------------------------------------------------------------------------------------------------------------
     '                                  Log transfer helpers (also used by frmDefrostHistory)
     '------------------------------------------------------------------------------------------------------------------

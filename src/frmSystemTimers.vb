@@ -3,20 +3,18 @@
 ''' seconds sets that timer on the board (WT) and reads it back (RTX).
 ''' </summary>
 Public Class frmSystemTimers
-    ' RT returns 48 timers.
-    Const TIMER_COUNT As Integer = 48
 
     Private Sub frmSystemTimers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         TimerList.Rows.Clear()
-        For t As Integer = 0 To Math.Min(TIMER_COUNT, SysTimers.Length) - 1
-            ' Timers without a STIMERS_E member get an empty name.
-            TimerList.Rows.Add(t, [Enum].GetName(GetType(STIMERS_E), t), "", "")
-        Next
         UpdateForm()
     End Sub
 
     Public Sub UpdateForm()
+        ' A row for each timer the board sends; timers without a STIMERS_E member get an empty name.
+        For t As Integer = TimerList.Rows.Count To SysTimerCount - 1
+            TimerList.Rows.Add(t, [Enum].GetName(GetType(STIMERS_E), t), "", "")
+        Next
         For t As Integer = 0 To TimerList.Rows.Count - 1
             ' The cell being typed in is left alone.
             If TimerList.IsCurrentCellInEditMode AndAlso TimerList.CurrentCell.RowIndex = t Then Continue For

@@ -3,13 +3,9 @@
 Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum SeriesChartType
-        Point
         Line
         Spline
         StepLine
-        FastLine
-        Column
-        Area
     End Enum
 
     Public Enum AxisType
@@ -19,22 +15,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum Docking
         Top
-        Right
-        Bottom
-        Left
     End Enum
 
     Public Enum ChartDashStyle
-        NotSet
         Dash
-        DashDot
-        DashDotDot
-        Dot
-        Solid
     End Enum
 
     Public Enum IntervalAutoMode
-        FixedCount
         VariableCount
     End Enum
 
@@ -52,7 +39,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Inherits ChartElement
         Public ReadOnly Property AxisX As New Axis
         Public ReadOnly Property AxisY As New Axis
-        Public ReadOnly Property AxisX2 As New Axis
         Public ReadOnly Property AxisY2 As New Axis
         Public ReadOnly Property CursorX As New Cursor
         Public ReadOnly Property CursorY As New Cursor
@@ -142,11 +128,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Points = New DataPointCollection(Me)
         End Sub
 
-        Public Sub New(name As String)
-            Me.New()
-            Me.Name = name
-        End Sub
-
         Public Property Enabled As Boolean
             Get
                 Return _Enabled
@@ -165,11 +146,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class DataPoint
-        Public Property XValue As Double
         Public Property YValues As Double()
 
-        Public Sub New(x As Double, y As Double)
-            XValue = x
+        Public Sub New(y As Double)
             YValues = {y}
         End Sub
     End Class
@@ -184,12 +163,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         Public Function AddY(y As Double) As Integer
-            Add(New DataPoint(Count + 1, y))
-            Return Count - 1
-        End Function
-
-        Public Function AddXY(x As Double, y As Double) As Integer
-            Add(New DataPoint(x, y))
+            Add(New DataPoint(y))
             Return Count - 1
         End Function
 
