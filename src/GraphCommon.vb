@@ -1,9 +1,25 @@
 ''' <summary>
-''' Shared by the graph windows: the values in the units the program shows (bit 9 of parameter 6
-''' selects metric, converted as frmSeries_ComW and frmWater_Lines do) and the per-series point
-''' logic of frmGraphLeakDetector.
+''' Shared by the graph windows: their Load, the values in the units the program shows (bit 9 of
+''' parameter 6 selects metric, converted as frmSeries_ComW and frmWater_Lines do) and the
+''' per-series point logic of frmGraphLeakDetector.
 ''' </summary>
 Module GraphCommon
+
+    ' The Load of every graph window: a child of the main window with its start stamp and values;
+    ' Clear empties the chart, a click brings the window to the front, a double-click sends it
+    ' back. Mono may run Load twice, so the handlers are added once (the Clear button's Tag).
+    Sub GraphSetUp(f As Object, chart As DataVisualization.Charting.Chart, started As Label, clear As Button)
+        f.MdiParent = frmJALNODEXMain
+        started.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
+        f.UpdateForm()
+        If clear.Tag IsNot Nothing Then Exit Sub
+        clear.Tag = chart
+        AddHandler clear.Click, Sub() GraphClear(chart)
+        For Each c As Control In New Control() {f, chart}
+            AddHandler c.Click, Sub() f.BringToFront()
+            AddHandler c.DoubleClick, Sub() f.SendToBack()
+        Next
+    End Sub
 
     ' Shows the text in the value label and the units in its label. While the box is ticked the
     ' series is enabled and gets the shown value as a point; unticked, it is hidden and gets none.
@@ -20,9 +36,10 @@ Module GraphCommon
         Next
     End Sub
 
-    ' A temperature kept in °F. For example, 50 °F shows as 10.0 °C.
-    Function GraphTemp(f As Single) As String
-        If CheckBitParameter(6, 9) Then Return FormatNumber((f - 32) * 5 / 9, 1)
+    ' A temperature kept in °F, in °C when metric (as parameter 6 says, unless metric is given). For
+    ' example, 50 °F shows as 10.0 °C.
+    Function GraphTemp(f As Single, Optional metric As Boolean? = Nothing) As String
+        If If(metric, CheckBitParameter(6, 9)) Then Return FormatNumber((f - 32) * 5 / 9, 1)
         Return FormatNumber(f, 1)
     End Function
 
@@ -54,7 +71,7 @@ Module GraphCommon
 
     Function GraphPressureUnits() As String
         If CheckBitParameter(6, 9) Then Return "kPa"
-        Return "psig"
+        Return "PSIG"
     End Function
 
     ' A flow kept in GPM; 0.0630902 L/s is one US gallon per minute.

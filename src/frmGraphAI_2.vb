@@ -4,25 +4,12 @@
 Public Class frmGraphAI_2
 
     Private Sub frmGraphAI_2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = frmJALNODEXMain
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
+        PushComd("RU", "RU " + Trim(Str(OBJECT_INDEX_E.AI2)))
+        GraphSetUp(Me, Chart1, StartedTimeDateStamp, ClearButton)
     End Sub
 
     Sub UpdateForm()
         RefreshRate.Text = "Refresh: " & frmJALNODEXMain.GraphRefreshRate.Text
         GraphValue(Chart1.Series("AI2"), AI2ChkBox, AI2, GraphAI(58), UnitsLabel1, GraphAIUnits(58))
-    End Sub
-
-    Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
-        GraphClear(Chart1)
-    End Sub
-
-    Private Sub Me_Click(sender As Object, e As EventArgs) Handles Me.Click, Chart1.Click
-        Me.BringToFront()
-    End Sub
-
-    Private Sub Me_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, Chart1.DoubleClick
-        Me.SendToBack()
     End Sub
 End Class

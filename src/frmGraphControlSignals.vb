@@ -5,9 +5,7 @@
 Public Class frmGraphControlSignals
 
     Private Sub frmGraphControlSignals_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = frmJALNODEXMain
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
+        GraphSetUp(Me, Chart1, StartedTimeDateStamp, ClearButton)
     End Sub
 
     Sub UpdateForm()
@@ -19,17 +17,5 @@ Public Class frmGraphControlSignals
         GraphValue(Chart1.Series("O"), SystemOChkBox, SystemO, GraphBit(5), UnitsLabel5, "")
         GraphValue(Chart1.Series("Y1A"), SystemY1AChkBox, SystemY1A, GraphBit(7), UnitsLabel6, "")
         GraphValue(Chart1.Series("Y2A"), SystemY2AChkBox, SystemY2A, GraphBit(8), UnitsLabel7, "")
-    End Sub
-
-    Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
-        GraphClear(Chart1)
-    End Sub
-
-    Private Sub Me_Click(sender As Object, e As EventArgs) Handles Me.Click, Chart1.Click
-        Me.BringToFront()
-    End Sub
-
-    Private Sub Me_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, Chart1.DoubleClick
-        Me.SendToBack()
     End Sub
 End Class

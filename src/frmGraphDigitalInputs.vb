@@ -5,9 +5,7 @@
 Public Class frmGraphDigitalInputs
 
     Private Sub frmGraphDigitalInputs_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = frmJALNODEXMain
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
+        GraphSetUp(Me, Chart1, StartedTimeDateStamp, ClearButton)
     End Sub
 
     Sub UpdateForm()
@@ -21,17 +19,5 @@ Public Class frmGraphDigitalInputs
         GraphValue(Chart1.Series("DI0"), DI0ChkBox, DI0, GraphBit(15), UnitsLabel7, "")
         GraphValue(Chart1.Series("DI1"), DI1ChkBox, DI1, GraphBit(16), UnitsLabel8, "")
         GraphValue(Chart1.Series("DI2"), DI2ChkBox, DI2, GraphBit(49), UnitsLabel9, "")
-    End Sub
-
-    Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
-        GraphClear(Chart1)
-    End Sub
-
-    Private Sub Me_Click(sender As Object, e As EventArgs) Handles Me.Click, Chart1.Click
-        Me.BringToFront()
-    End Sub
-
-    Private Sub Me_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, Chart1.DoubleClick
-        Me.SendToBack()
     End Sub
 End Class

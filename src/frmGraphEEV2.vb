@@ -5,9 +5,7 @@
 Public Class frmGraphEEV2
 
     Private Sub frmGraphEEV2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = frmJALNODEXMain
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
+        GraphSetUp(Me, Chart1, StartedTimeDateStamp, ClearButton)
     End Sub
 
     Sub UpdateForm()
@@ -15,17 +13,5 @@ Public Class frmGraphEEV2
         GraphValue(Chart1.Series("EEV2 Position"), EEV2PositionChkBox, EEV2Position, FormatNumber(obj(71).SingleValue, 1), UnitsLabel1, "%")
         GraphValue(Chart1.Series("Superheat"), Superheat2ChkBox, Superheat2, GraphTempDiff(obj(38).setpoint), UnitsLabel2, GraphTempUnits())
         GraphValue(Chart1.Series("SH Setpoint"), SH_SetpointChkBox, SH_Setpoint, GraphTempDiff(obj(85).SingleValue), UnitsLabel3, GraphTempUnits())
-    End Sub
-
-    Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
-        GraphClear(Chart1)
-    End Sub
-
-    Private Sub Me_Click(sender As Object, e As EventArgs) Handles Me.Click, Chart1.Click
-        Me.BringToFront()
-    End Sub
-
-    Private Sub Me_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, Chart1.DoubleClick
-        Me.SendToBack()
     End Sub
 End Class

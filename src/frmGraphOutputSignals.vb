@@ -4,9 +4,7 @@
 Public Class frmGraphOutputSignals
 
     Private Sub frmGraphOutputSignals_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = frmJALNODEXMain
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
+        GraphSetUp(Me, Chart1, StartedTimeDateStamp, ClearButton)
     End Sub
 
     Sub UpdateForm()
@@ -17,17 +15,5 @@ Public Class frmGraphOutputSignals
         GraphValue(Chart1.Series("RV2"), RV2ChkBox, RV2, GraphBit(20), UnitsLabel4, "")
         GraphValue(Chart1.Series("SOL1"), SOL1ChkBox, SOL1, GraphBit(21), UnitsLabel5, "")
         GraphValue(Chart1.Series("SOL2"), SOL2ChkBox, SOL2, GraphBit(22), UnitsLabel6, "")
-    End Sub
-
-    Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
-        GraphClear(Chart1)
-    End Sub
-
-    Private Sub Me_Click(sender As Object, e As EventArgs) Handles Me.Click, Chart1.Click
-        Me.BringToFront()
-    End Sub
-
-    Private Sub Me_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, Chart1.DoubleClick
-        Me.SendToBack()
     End Sub
 End Class

@@ -6,9 +6,7 @@
 Public Class frmGraphRefrigerationStage2
 
     Private Sub frmGraphRefrigerationStage2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = frmJALNODEXMain
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
+        GraphSetUp(Me, Chart1, StartedTimeDateStamp, ClearButton)
     End Sub
 
     Sub UpdateForm()
@@ -18,17 +16,5 @@ Public Class frmGraphRefrigerationStage2
         GraphValue(Chart1.Series("Evaporating"), EvapTemp2ChkBox, EvapTemp2, GraphTemp(obj(69).SingleValue), UnitsLabel3, GraphTempUnits())
         GraphValue(Chart1.Series("Condensing"), CondTemp2ChkBox, CondTemp2, GraphTemp(obj(69).setpoint), UnitsLabel4, GraphTempUnits())
         GraphValue(Chart1.Series("HPS2 - LPS2"), chkRefDiff1, RefDiff1, GraphPressureDiff(obj(54).SingleValue - obj(53).SingleValue), UnitsLabel5, If(CheckBitParameter(6, 9), "kPa", "psi"))
-    End Sub
-
-    Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
-        GraphClear(Chart1)
-    End Sub
-
-    Private Sub Me_Click(sender As Object, e As EventArgs) Handles Me.Click, Chart1.Click
-        Me.BringToFront()
-    End Sub
-
-    Private Sub Me_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, Chart1.DoubleClick
-        Me.SendToBack()
     End Sub
 End Class

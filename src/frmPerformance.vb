@@ -5,9 +5,7 @@
 Public Class frmPerformance
 
     Private Sub frmPerformance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = frmJALNODEXMain
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
+        GraphSetUp(Me, Chart1, StartedTimeDateStamp, ClearButton)
     End Sub
 
     ' The main window calls this on every update, but points are added only when the graphs
@@ -31,16 +29,4 @@ Public Class frmPerformance
         If CheckBitParameter(6, 9) Then Return "kW"
         Return "BTU/h"
     End Function
-
-    Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
-        GraphClear(Chart1)
-    End Sub
-
-    Private Sub Me_Click(sender As Object, e As EventArgs) Handles Me.Click, Chart1.Click
-        Me.BringToFront()
-    End Sub
-
-    Private Sub Me_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, Chart1.DoubleClick
-        Me.SendToBack()
-    End Sub
 End Class

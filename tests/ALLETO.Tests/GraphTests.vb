@@ -133,7 +133,18 @@ Public Class GraphTests
                            ' Load draws the first point: LFL (object 95) is 0 on the stand-in.
                            Assert.Equal(0.0, Last(f.LeakDetectorChart.Series("LFL %")))
                        End Sub)
+            ' The tank graph plots the hot tank AI5; an AI graph asks for its unit (RU) itself, as
+            ' Analog Inputs does (the stand-in's AI5 is in °F).
+            program.Ui(Sub()
+                           obj(61).unit = 0
+                           program.Main.HTSCTSGraphToolStripMenuItem.PerformClick()
+                           program.Main.AI5GraphToolStripMenuItem.PerformClick()
+                       End Sub)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmGraphAI_5.UnitsLabel1.Text = "°F" AndAlso
+                                       ALLETO.My.MyProject.Forms.frmGraphHTS_CTS.HTS.Text = GraphTemp(obj(61).SingleValue)))
         Finally
+            HideWindow(Function() ALLETO.My.MyProject.Forms.frmGraphAI_5)
+            HideWindow(Function() ALLETO.My.MyProject.Forms.frmGraphHTS_CTS)
             HideWindow(Function() ALLETO.My.MyProject.Forms.frmGraphLeakDetector)
         End Try
     End Sub
