@@ -260,15 +260,20 @@ Module Gen2_Objects
         Next
     End Sub
 
+    ' Index of an object by its OBJECT_INDEX_E name, e.g. ObjectIndex("TS1") = 37.
+    Public Function ObjectIndex(ByVal name As String) As Integer
+        Return [Enum].Parse(GetType(OBJECT_INDEX_E), name)
+    End Function
+
     ' Queues "<cmd> <index> 1/0" for the named object, e.g. SendBoolean("OS", "TS1", True).
     Public Sub SendBoolean(ByVal cmd As String, ByVal name As String, ByVal value As Boolean)
-        Dim i As Integer = [Enum].Parse(GetType(OBJECT_INDEX_E), name)
+        Dim i As Integer = ObjectIndex(name)
         PushComd(cmd, cmd & " " & i.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & If(value, "1", "0"))
     End Sub
 
     ' Queues "<cmd> <index> <value>" for the named object; value is a number or its text.
     Public Sub SendFloat(ByVal cmd As String, ByVal name As String, ByVal value As Object)
-        Dim i As Integer = [Enum].Parse(GetType(OBJECT_INDEX_E), name)
+        Dim i As Integer = ObjectIndex(name)
         Dim v As Single = CSng(Val(value))
         PushComd(cmd, cmd & " " & i.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & v.ToString(System.Globalization.CultureInfo.InvariantCulture))
     End Sub

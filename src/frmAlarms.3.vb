@@ -49,10 +49,10 @@ Partial Public Class frmAlarms
         ' Parameters 55/56 (low) and 64/65 (high) are the heating and cooling trips, or on a WC
         ' unit the stage 1 and stage 2 trips. Otherwise both stages show the trip of the mode.
         If eepromparameters(0) = EnumModels.WC_Series Then
-            LPS1Cutout.Text = PressureText(eepromparameters(55))
-            LPS2Cutout.Text = PressureText(eepromparameters(56))
-            HPS1Cutout.Text = PressureText(eepromparameters(64))
-            HPS2Cutout.Text = PressureText(eepromparameters(65))
+            LPS1Cutout.Text = GraphPressure(eepromparameters(55))
+            LPS2Cutout.Text = GraphPressure(eepromparameters(56))
+            HPS1Cutout.Text = GraphPressure(eepromparameters(64))
+            HPS2Cutout.Text = GraphPressure(eepromparameters(65))
         Else
             If obj(84).IntValue = 3 Then
                 lowTrip = 56
@@ -61,9 +61,9 @@ Partial Public Class frmAlarms
                 lowTrip = 55
                 highTrip = 64
             End If
-            LPS1Cutout.Text = PressureText(eepromparameters(lowTrip))
+            LPS1Cutout.Text = GraphPressure(eepromparameters(lowTrip))
             LPS2Cutout.Text = LPS1Cutout.Text
-            HPS1Cutout.Text = PressureText(eepromparameters(highTrip))
+            HPS1Cutout.Text = GraphPressure(eepromparameters(highTrip))
             HPS2Cutout.Text = HPS1Cutout.Text
         End If
 
@@ -107,12 +107,7 @@ Partial Public Class frmAlarms
             ShowDisabled(9, 7, LowOOutDisableLED, HighOOutDisableLED)
             ShowDisabled(195, 6, LedLeakDisable)
 
-            ' Bit 9 of parameter 6 set means metric.
-            If CheckBitParameter(6, 9) Then
-                UnitsLabel1.Text = "kPa"
-            Else
-                UnitsLabel1.Text = "psig"
-            End If
+            UnitsLabel1.Text = GraphPressureUnits()
             UnitsLabel2.Text = UnitsLabel1.Text
         End If
     End Sub
@@ -125,14 +120,5 @@ Partial Public Class frmAlarms
             If led.Visible Then led.BringToFront()
         Next
     End Sub
-
-    ' A pressure parameter (psig) as shown: in metric the absolute pressure in kPa, as the other
-    ' forms convert it.
-    Private Function PressureText(ByVal psig As Integer) As String
-        If CheckBitParameter(6, 9) Then
-            Return Format((psig + 14.7) * 6.89475729, "####")
-        End If
-        Return CStr(psig)
-    End Function
 
 End Class

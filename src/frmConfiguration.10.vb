@@ -147,11 +147,11 @@ Partial Public Class frmConfiguration
         End If
 
         ' Pressure cutouts (55/56 low, 64/65 high trips), shown in kPa absolute when metric.
-        LPSCutoutHeat.Text = PressureText(eepromparameters(55))
-        LPSCutoutCool.Text = PressureText(eepromparameters(56))
-        HPSCutoutHeat.Text = PressureText(eepromparameters(64))
-        HPSCutoutCool.Text = PressureText(eepromparameters(65))
-        If CheckBitParameter(6, 9) Then UnitsLabel1.Text = "kPa" Else UnitsLabel1.Text = "PSIG"
+        LPSCutoutHeat.Text = GraphPressure(eepromparameters(55))
+        LPSCutoutCool.Text = GraphPressure(eepromparameters(56))
+        HPSCutoutHeat.Text = GraphPressure(eepromparameters(64))
+        HPSCutoutCool.Text = GraphPressure(eepromparameters(65))
+        UnitsLabel1.Text = GraphPressureUnits()
         UnitsLabel2.Text = UnitsLabel1.Text
 
         ' BACnet: MAC 127, baud rate 128 (list position), instance 129 (low word) and 130 (high
@@ -205,14 +205,5 @@ Partial Public Class frmConfiguration
     Private Sub ShowEnable(ByVal led As PictureBox, ByVal i As Integer, ByVal bit As Integer)
         If CheckBitParameter(i, bit) Then led.Image = GrnOn16.Image Else led.Image = GrnOff16.Image
     End Sub
-
-    ' A pressure parameter (psig) as shown: in metric the absolute pressure in kPa, as the other
-    ' forms convert it.
-    Private Function PressureText(ByVal psig As Integer) As String
-        If CheckBitParameter(6, 9) Then
-            Return Format((psig + 14.7) * 6.89475729, "####")
-        End If
-        Return CStr(psig)
-    End Function
 
 End Class

@@ -26,7 +26,7 @@ Public Class frmDigitalInputs
     Private Sub Auto_Click(sender As Object, e As EventArgs) Handles A_PM1.Click, A_PM2.Click, A_IDFLO.Click, A_ODFLO.Click,
         A_DI0.Click, A_DI1.Click, A_DI2.Click, A_AR.Click, A_G.Click, A_Y1.Click, A_Y2.Click, A_O.Click, A_W2.Click, A_Y1A.Click, A_Y2A.Click
         SendBoolean("OS", sender.Tag, Not sender.Checked)
-        frmSeries_Residential.ShowAuto(sender, sender.Checked)
+        ShowAuto(sender, sender.Checked)
         States(Array.IndexOf(Autos, sender)).Enabled = Not sender.Checked
     End Sub
 
@@ -41,9 +41,9 @@ Public Class frmDigitalInputs
         Dim s() As CheckBox = States
         For n As Integer = 0 To a.Length - 1
             Dim i As Integer = Indexes(n)
-            frmSeries_Residential.ShowAuto(a(n), Not IsOutOfService(i))
+            ShowAuto(a(n), Not IsOutOfService(i))
             s(n).Checked = obj(i).BoolValue
-            s(n).Image = If(s(n).Checked, frmSeries_Residential.GrnOn16, frmSeries_Residential.GrnOff16)
+            s(n).Image = If(s(n).Checked, GrnOn16, GrnOff16)
             s(n).Enabled = a(n).Enabled And Not a(n).Checked
         Next
     End Sub

@@ -28,7 +28,7 @@ Public Class frmDigitalOutputs
         A_PHS2.Click, A_SYSTEM_L.Click, A_ICR.Click, A_SH.Click, A_DO0.Click, A_DO1.Click, A_DO2.Click, A_DO3.Click, A_L1.Click, A_L2.Click,
         A_L3.Click, A_L4.Click, A_L5.Click, A_L6.Click
         SendBoolean("OS", sender.Tag, Not sender.Checked)
-        frmSeries_Residential.ShowAuto(sender, sender.Checked)
+        ShowAuto(sender, sender.Checked)
         States(Array.IndexOf(Autos, sender)).Enabled = Not sender.Checked
     End Sub
 
@@ -48,9 +48,9 @@ Public Class frmDigitalOutputs
         If CheckBitParameter(6, 5) Then A_Stage2.Enabled = False
         For n As Integer = 0 To a.Length - 1
             Dim i As Integer = Indexes(n)
-            frmSeries_Residential.ShowAuto(a(n), Not IsOutOfService(i))
+            ShowAuto(a(n), Not IsOutOfService(i))
             s(n).Checked = obj(i).BoolValue
-            s(n).Image = If(s(n).Checked, frmSeries_Residential.GrnOn16, frmSeries_Residential.GrnOff16)
+            s(n).Image = If(s(n).Checked, GrnOn16, GrnOff16)
             s(n).Enabled = a(n).Enabled And Not a(n).Checked
         Next
     End Sub

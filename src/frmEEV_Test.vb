@@ -19,28 +19,14 @@ Public Class frmEEV_Test
         UpdateForm()
     End Sub
 
-    ''' <summary>
-    ''' Same range as the manual position boxes of the control panel: -1 to 100 %.
-    ''' </summary>
-    Private Function InRange(ByVal pos As String) As Boolean
-        If Val(pos) > 100 Then
-            MsgBox("Over Range(100 % max) ")
-            Return False
-        ElseIf Val(pos) < -1 Then
-            MsgBox("Value out of Range(-1 min)")
-            Return False
-        End If
-        Return True
-    End Function
-
     Private Sub EEV1GoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EEV1GoButton.Click
-        If Not InRange(EEV1Target.Text) Then Exit Sub
+        If Not ValueInRange(EEV1Target, -1, 100) Then Exit Sub
         SendBoolean("OS", "EEV1_POS", True)
         SendFloat("OT", "EEV1_POS", Trim(EEV1Target.Text))
     End Sub
 
     Private Sub EEV2GoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EEV2GoButton.Click
-        If Not InRange(EEV2Target.Text) Then Exit Sub
+        If Not ValueInRange(EEV2Target, -1, 100) Then Exit Sub
         SendBoolean("OS", "EEV2_POS", True)
         SendFloat("OT", "EEV2_POS", Trim(EEV2Target.Text))
     End Sub

@@ -129,7 +129,7 @@ Partial Class frmIndoorFan
         Me.SpeedTableGroup.Name = "SpeedTableGroup"
         Me.SpeedTableGroup.Size = New System.Drawing.Size(288, 234)
         Me.SpeedTableGroup.TabIndex = 8
-        Me.SpeedTableGroup.Text = "Fan Speed Table (%)"
+        Me.SpeedTableGroup.Text = "Fan Speed Table"
         Me.Label4.Location = New System.Drawing.Point(8, 22)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(150, 20)

@@ -1,7 +1,8 @@
 Public Class frmIndoorFan
     ''' <summary>
     ''' The indoor fan: its speed output (PWM2, %), the AR input and the fan speed table
-    ''' (parameters 73-80, % of full speed; each box's Tag is its parameter).
+    ''' (parameters 73-80, speeds up to the 2500 Configuration writes; each box's Tag is its
+    ''' parameter).
     ''' </summary>
     Dim OldParameterChanged As Integer = -1
 
@@ -20,7 +21,7 @@ Public Class frmIndoorFan
 
     Private Sub Auto_Click(sender As Object, e As EventArgs) Handles A_FAN.Click, A_SYSTEM_AR.Click
         SendBoolean("OS", sender.Tag, Not sender.Checked)
-        frmSeries_Residential.ShowAuto(sender, sender.Checked)
+        ShowAuto(sender, sender.Checked)
         AR.Enabled = A_SYSTEM_AR.Enabled And Not A_SYSTEM_AR.Checked
     End Sub
 
@@ -29,33 +30,33 @@ Public Class frmIndoorFan
     End Sub
 
     Private Sub FanSpeed_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles FanSpeed.Validating
-        If A_FAN.Checked OrElse Not frmSeries_Residential.ValueInRange(FanSpeed, 0, 100) Then Exit Sub
+        If Not ValueTyped(A_FAN, FanSpeed, 0, 100) Then Exit Sub
         SendFloat("OP", "PWM2", Val(FanSpeed.Text))
     End Sub
 
     Private Sub Table_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles FHS_MAX.Validating, FHS_G.Validating,
         FHS_Y1_HEAT.Validating, FHS_Y2_HEAT.Validating, FHS_W2.Validating, FHS_Y1_COOL.Validating, FHS_Y2_COOL.Validating, FHS_AR_ADJUST.Validating
-        frmSeries_Residential.SendParameterBox(sender, 0, 100)
+        SendParameterBox(sender, 0, 2500)
     End Sub
 
     Private Sub Number_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FanSpeed.KeyPress, FHS_MAX.KeyPress, FHS_G.KeyPress,
         FHS_Y1_HEAT.KeyPress, FHS_Y2_HEAT.KeyPress, FHS_W2.KeyPress, FHS_Y1_COOL.KeyPress, FHS_Y2_COOL.KeyPress, FHS_AR_ADJUST.KeyPress
-        frmSeries_Residential.NumberKey(Me, e)
+        NumberKey(Me, e)
     End Sub
 
     Sub UpdateForm()
-        frmSeries_Residential.ShowAuto(A_FAN, Not IsOutOfService(64))
-        frmSeries_Residential.ShowAuto(A_SYSTEM_AR, Not IsOutOfService(4))
-        If A_FAN.Checked Then FanSpeed.Text = FormatNumber(obj(64).SingleValue, 1)
+        ShowAuto(A_FAN, Not IsOutOfService(64))
+        ShowAuto(A_SYSTEM_AR, Not IsOutOfService(4))
+        If Not FanSpeed.Modified Then FanSpeed.Text = FormatNumber(obj(64).SingleValue, 1)
         FanState.Text = If(obj(64).SingleValue > 0, "ON", "OFF")
         AR.Checked = obj(4).BoolValue
-        AR.Image = If(AR.Checked, frmSeries_Residential.GrnOn16, frmSeries_Residential.GrnOff16)
+        AR.Image = If(AR.Checked, GrnOn16, GrnOff16)
         AR.Enabled = A_SYSTEM_AR.Enabled And Not A_SYSTEM_AR.Checked
 
         If OldParameterChanged = ParameterChanged Then Exit Sub
         OldParameterChanged = ParameterChanged
         For Each box As TextBox In TableBoxes
-            frmSeries_Residential.ShowParameterBox(box)
+            ShowParameterBox(box)
         Next
     End Sub
 End Class

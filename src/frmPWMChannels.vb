@@ -23,29 +23,29 @@ Public Class frmPWMChannels
 
     Private Sub Auto_Click(sender As Object, e As EventArgs) Handles A_PWM_1.Click, A_PWM_2.Click, A_PWM_3.Click, A_PWM_4.Click, A_PWM_IN.Click
         SendBoolean("OS", sender.Tag, Not sender.Checked)
-        frmSeries_Residential.ShowAuto(sender, sender.Checked)
+        ShowAuto(sender, sender.Checked)
     End Sub
 
     Private Sub Value_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles PWM_1.Validating, PWM_2.Validating,
         PWM_3.Validating, PWM_4.Validating, PWM_IN.Validating
         Dim a As CheckBox = Autos(Array.IndexOf(Values, sender))
-        If a.Checked OrElse Not frmSeries_Residential.ValueInRange(sender, 0, 100) Then Exit Sub
+        If Not ValueTyped(a, sender, 0, 100) Then Exit Sub
         SendFloat("OP", a.Tag, Val(sender.Text))
     End Sub
 
     Private Sub Value_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PWM_1.KeyPress, PWM_2.KeyPress,
         PWM_3.KeyPress, PWM_4.KeyPress, PWM_IN.KeyPress
-        frmSeries_Residential.NumberKey(Me, e)
+        NumberKey(Me, e)
     End Sub
 
     Sub UpdateForm()
         Dim a() As CheckBox = Autos
         Dim v() As TextBox = Values
         For n As Integer = 0 To a.Length - 1
-            Dim i As Integer = frmSeries_Residential.ObjIndex(a(n).Tag)
-            frmSeries_Residential.ShowAuto(a(n), Not IsOutOfService(i))
-            ' A manual value being typed stays until the channel is back in automatic.
-            If a(n).Checked Then v(n).Text = FormatNumber(obj(i).SingleValue, 1)
+            Dim i As Integer = ObjectIndex(a(n).Tag)
+            ShowAuto(a(n), Not IsOutOfService(i))
+            ' The board's value, except in a box the user is typing in.
+            If Not v(n).Modified Then v(n).Text = FormatNumber(obj(i).SingleValue, 1)
         Next
     End Sub
 End Class

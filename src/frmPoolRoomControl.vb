@@ -16,28 +16,28 @@ Public Class frmPoolRoomControl
 
     Private Sub A_Room_Click(sender As Object, e As EventArgs) Handles A_RoomTemp.Click, A_RoomRH.Click
         SendBoolean("OS", sender.Tag, Not sender.Checked)
-        frmSeries_Residential.ShowAuto(sender, sender.Checked)
+        ShowAuto(sender, sender.Checked)
     End Sub
 
     Private Sub Room_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles RoomTemp.Validating, RoomRH.Validating
         Dim a As CheckBox = If(sender Is RoomTemp, A_RoomTemp, A_RoomRH)
-        If a.Checked OrElse Not frmSeries_Residential.ValueInRange(sender, If(sender Is RoomTemp, -100, 0), If(sender Is RoomTemp, 300, 100)) Then Exit Sub
+        If Not ValueTyped(a, sender, If(sender Is RoomTemp, -100, 0), If(sender Is RoomTemp, 300, 100)) Then Exit Sub
         SendFloat("OP", a.Tag, Val(sender.Text))
     End Sub
 
     Private Sub Setpoint_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles RoomTempSetpoint.Validating,
         RoomAuxSetpoint.Validating, RoomRHSetpoint.Validating
-        frmSeries_Residential.SendParameterBox(sender, 0, If(sender Is RoomRHSetpoint, 100, 150), 100)
+        SendParameterBox(sender, 0, If(sender Is RoomRHSetpoint, 100, 150), 100)
     End Sub
 
     Private Sub Delta_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles RoomTempDelta.Validating,
         RoomAuxDelta.Validating, RoomRHDelta.Validating
-        frmSeries_Residential.SendParameterBox(sender, 0, 255)
+        SendParameterBox(sender, 0, 255)
     End Sub
 
     Private Sub Number_KeyPress(sender As Object, e As KeyPressEventArgs) Handles RoomTemp.KeyPress, RoomRH.KeyPress,
         RoomTempSetpoint.KeyPress, RoomTempDelta.KeyPress, RoomAuxSetpoint.KeyPress, RoomAuxDelta.KeyPress, RoomRHSetpoint.KeyPress, RoomRHDelta.KeyPress
-        frmSeries_Residential.NumberKey(Me, e)
+        NumberKey(Me, e)
     End Sub
 
     Private Sub ConfigureBAPISTAT4Button_Click(sender As Object, e As EventArgs) Handles ConfigureBAPISTAT4Button.Click
@@ -98,18 +98,18 @@ Public Class frmPoolRoomControl
     End Sub
 
     Sub UpdateForm()
-        frmSeries_Residential.ShowAuto(A_RoomTemp, Not IsOutOfService(93))
-        frmSeries_Residential.ShowAuto(A_RoomRH, Not IsOutOfService(94))
-        If A_RoomTemp.Checked Then RoomTemp.Text = FormatNumber(obj(93).SingleValue, 1)
-        If A_RoomRH.Checked Then RoomRH.Text = FormatNumber(obj(94).SingleValue, 1)
+        ShowAuto(A_RoomTemp, Not IsOutOfService(93))
+        ShowAuto(A_RoomRH, Not IsOutOfService(94))
+        If Not RoomTemp.Modified Then RoomTemp.Text = FormatNumber(obj(93).SingleValue, 1)
+        If Not RoomRH.Modified Then RoomRH.Text = FormatNumber(obj(94).SingleValue, 1)
 
         If OldParameterChanged = ParameterChanged Then Exit Sub
         OldParameterChanged = ParameterChanged
         For Each box As TextBox In New TextBox() {RoomTempSetpoint, RoomAuxSetpoint, RoomRHSetpoint}
-            frmSeries_Residential.ShowParameterBox(box, 100)
+            ShowParameterBox(box, 100)
         Next
         For Each box As TextBox In New TextBox() {RoomTempDelta, RoomAuxDelta, RoomRHDelta}
-            frmSeries_Residential.ShowParameterBox(box)
+            ShowParameterBox(box)
         Next
     End Sub
 End Class

@@ -82,13 +82,13 @@ Public Class frmSeries_Residential
         If sender.Checked Then
             box.Text = 0
         Else
-            box.Text = FormatNumber(obj(ObjIndex(sender.Tag)).SingleValue, 0)
+            box.Text = FormatNumber(obj(ObjectIndex(sender.Tag)).SingleValue, 0)
         End If
     End Sub
 
     Private Sub ManualPosition_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ManualPosition1.Validating, ManualPosition2.Validating
         Dim a As CheckBox = If(sender Is ManualPosition1, A_EEV1, A_EEV2)
-        If a.Checked OrElse Not ValueInRange(sender, -1, 100) Then Exit Sub
+        If Not ValueTyped(a, sender, -1, 100) Then Exit Sub
         SendFloat("OT", a.Tag, Trim(sender.Text))
     End Sub
 
@@ -97,12 +97,11 @@ Public Class frmSeries_Residential
     ''' </summary>
     Private Sub Pressure_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles LPS1.Validating, HPS1.Validating
         Dim a As CheckBox = If(sender Is LPS1, A_LPS1, A_HPS1)
-        If a.Checked Then Exit Sub
         If CheckBitParameter(6, 9) Then
-            If ValueInRange(sender, 0, If(sender Is LPS1, 2000, 4200)) Then
+            If ValueTyped(a, sender, 0, If(sender Is LPS1, 2000, 4200)) Then
                 SendFloat("OP", a.Tag, Math.Max(0, CInt(Val(sender.Text) / 6.89 - 14.7)))
             End If
-        ElseIf ValueInRange(sender, 0, If(sender Is LPS1, 300, 600)) Then
+        ElseIf ValueTyped(a, sender, 0, If(sender Is LPS1, 300, 600)) Then
             SendFloat("OP", a.Tag, Val(sender.Text))
         End If
     End Sub
@@ -112,8 +111,7 @@ Public Class frmSeries_Residential
     ''' </summary>
     Private Sub Temp_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles VaporLineTemp1.Validating, OutdoorTemp.Validating
         Dim a As CheckBox = If(sender Is VaporLineTemp1, A_LINE_TEMP, A_OutdoorTemp)
-        If a.Checked Then Exit Sub
-        If Not ValueInRange(sender, If(sender Is VaporLineTemp1, -250, -100), If(sender Is VaporLineTemp1, 250, 300)) Then Exit Sub
+        If Not ValueTyped(a, sender, If(sender Is VaporLineTemp1, -250, -100), If(sender Is VaporLineTemp1, 250, 300)) Then Exit Sub
         If CheckBitParameter(6, 9) Then
             SendFloat("OP", a.Tag, Val(sender.Text) * 9 / 5 + 32)
         Else
@@ -123,7 +121,7 @@ Public Class frmSeries_Residential
 
     Private Sub FanSpeed_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OutdoorFanSpeed.Validating, IndoorFanSpeed.Validating
         Dim a As CheckBox = If(sender Is OutdoorFanSpeed, A_PWM_1, A_FAN)
-        If a.Checked OrElse Not ValueInRange(sender, 0, 100) Then Exit Sub
+        If Not ValueTyped(a, sender, 0, 100) Then Exit Sub
         SendFloat("OP", a.Tag, Val(sender.Text))
         ' The PWM channels form shows the same outdoor fan speed, as frmSeries_ComW keeps it.
         If sender Is OutdoorFanSpeed Then frmPWMChannels.PWM_1.Text = OutdoorFanSpeed.Text
@@ -171,26 +169,15 @@ Public Class frmSeries_Residential
         ReadyForService1 = False
     End Sub
 
-    Private Function PressureText(psig As Single) As String
-        If psig <= 0 Then Return "0"
-        If CheckBitParameter(6, 9) Then Return Format((psig + 14.7) * 6.89475729, "####")
-        Return FormatNumber(psig, 1)
-    End Function
-
-    Private Function TempText(degF As Single) As String
-        If CheckBitParameter(6, 9) Then Return FormatNumber((degF - 32) * 5 / 9, 1)
-        Return FormatNumber(degF, 1)
-    End Function
-
     Public Sub UpdateForm()
         Dim i As Integer
 
         For Each a As CheckBox In New CheckBox() {A_RV1, A_RV2, A_SOL1, A_PWM_1, A_FAN, A_LPS1, A_HPS1, A_LINE_TEMP, A_EEV1, A_EEV2, A_OutdoorTemp}
-            ShowAuto(a, Not IsOutOfService(ObjIndex(a.Tag)))
+            ShowAuto(a, Not IsOutOfService(ObjectIndex(a.Tag)))
         Next
         ' The toggles show the commanded state while their object is out of service.
         For Each t As CheckBox In New CheckBox() {T_G, T_Y1, T_Y1A, T_Y2, T_Y2A, T_W2, T_O, T_O_HYD, T_DH, T_Y3A, T_RV1, T_RV2, T_SOL1}
-            i = ObjIndex(t.Tag)
+            i = ObjectIndex(t.Tag)
             t.Checked = IsOutOfService(i) And obj(i).BoolValue
             t.Image = If(t.Checked, GrnOn24, GrnOff24)
         Next
@@ -198,26 +185,23 @@ Public Class frmSeries_Residential
             ValveToggles(i).Enabled = ValveAutos(i).Enabled And Not ValveAutos(i).Checked
         Next
 
-        ' Values are rewritten only in automatic, so a manual value being typed stays.
-        If A_LPS1.Checked Then LPS1.Text = PressureText(obj(51).SingleValue)
-        If A_HPS1.Checked Then HPS1.Text = PressureText(obj(52).SingleValue)
+        ' The board's values, except in a box the user is typing in.
+        If Not LPS1.Modified Then LPS1.Text = GraphPressure(obj(51).SingleValue)
+        If Not HPS1.Modified Then HPS1.Text = GraphPressure(obj(52).SingleValue)
         dP.Text = FormatNumber(obj(52).SingleValue - obj(51).SingleValue, 0)
-        If A_LINE_TEMP.Checked Then
-            VaporLineTemp1.Text = TempText(obj(37).SingleValue)
+        If Not VaporLineTemp1.Modified Then
+            VaporLineTemp1.Text = GraphTemp(obj(37).SingleValue)
             If CheckTSFault(TS_FAULTS_E.TS1_FAULT) Then VaporLineTemp1.Text = "NC"
         End If
-        ' The superheat is a temperature difference: no 32 offset in Celsius.
-        If CheckBitParameter(6, 9) Then
-            SH_Value.Text = FormatNumber(obj(37).setpoint * 5 / 9, 1)
-        Else
-            SH_Value.Text = FormatNumber(obj(37).setpoint, 1)
-        End If
-        If A_OutdoorTemp.Checked Then
-            OutdoorTemp.Text = TempText(obj(39).SingleValue)
+        SH_Value.Text = GraphTempDiff(obj(37).setpoint)
+        If Not OutdoorTemp.Modified Then
+            OutdoorTemp.Text = GraphTemp(obj(39).SingleValue)
             If CheckTSFault(TS_FAULTS_E.HTS_FAULT) Then OutdoorTemp.Text = "NC"
         End If
-        If A_PWM_1.Checked Then OutdoorFanSpeed.Text = FormatNumber(obj(63).SingleValue, 1)
-        If A_FAN.Checked Then IndoorFanSpeed.Text = FormatNumber(obj(64).SingleValue, 1)
+        If Not OutdoorFanSpeed.Modified Then OutdoorFanSpeed.Text = FormatNumber(obj(63).SingleValue, 1)
+        If Not IndoorFanSpeed.Modified Then IndoorFanSpeed.Text = FormatNumber(obj(64).SingleValue, 1)
+        If Not (A_EEV1.Checked Or ManualPosition1.Modified) Then ManualPosition1.Text = FormatNumber(obj(70).SingleValue, 0)
+        If Not (A_EEV2.Checked Or ManualPosition2.Modified) Then ManualPosition2.Text = FormatNumber(obj(71).SingleValue, 0)
         EEV1Position.Text = FormatNumber(obj(70).SingleValue, 1)
         EEV2Position.Text = FormatNumber(obj(71).SingleValue, 1)
 
@@ -274,19 +258,11 @@ Public Class frmSeries_Residential
         If OldParameterChanged = ParameterChanged Then Exit Sub
         OldParameterChanged = ParameterChanged
 
-        If CheckBitParameter(6, 9) Then
-            UnitsLabel1.Text = "kPa"
-            UnitsLabel2.Text = "kPa"
-            UnitsLabel3.Text = "°C"
-            UnitsLabel4.Text = "°C"
-            UnitsLabel5.Text = "°C"
-        Else
-            UnitsLabel1.Text = "psig"
-            UnitsLabel2.Text = "psig"
-            UnitsLabel3.Text = "°F"
-            UnitsLabel4.Text = "°F"
-            UnitsLabel5.Text = "°F"
-        End If
+        UnitsLabel1.Text = GraphPressureUnits()
+        UnitsLabel2.Text = GraphPressureUnits()
+        UnitsLabel3.Text = GraphTempUnits()
+        UnitsLabel4.Text = GraphTempUnits()
+        UnitsLabel5.Text = GraphTempUnits()
         ' The outdoor sensor row shows only when its sensor is enabled (bit 9,2).
         Label5.Visible = CheckBitParameter(9, 2)
         A_OutdoorTemp.Visible = Label5.Visible
@@ -294,86 +270,5 @@ Public Class frmSeries_Residential
         UnitsLabel5.Visible = Label5.Visible
         ' DH is the hydrostation's dehumidify call (model 12 only).
         T_DH.Visible = (eepromparameters(0) = 12)
-    End Sub
-
-    '------------------------------------------------------------------------------------------
-    '   Shared by the panel forms (digital inputs and outputs, PWM channels, indoor fan, ICR
-    '   sampling, setpoints, pool room control).
-    '------------------------------------------------------------------------------------------
-    Friend Shared ReadOnly BlueOn16 As Image = My.Resources.Resources.blue_16_on
-    Friend Shared ReadOnly BlueOff16 As Image = My.Resources.Resources.blue_16
-    Friend Shared ReadOnly GrnOn16 As Image = My.Resources.Resources.green_16_on
-    Friend Shared ReadOnly GrnOff16 As Image = My.Resources.Resources.green_16
-    Friend Shared ReadOnly GrnOn24 As Image = My.Resources.Resources.green_24_on
-    Friend Shared ReadOnly GrnOff24 As Image = My.Resources.Resources.green_24
-
-    ''' <summary>
-    ''' Index of an object by its OBJECT_INDEX_E name (the names SendBoolean takes).
-    ''' </summary>
-    Friend Shared Function ObjIndex(name As String) As Integer
-        Return [Enum].Parse(GetType(OBJECT_INDEX_E), name)
-    End Function
-
-    ''' <summary>
-    ''' An A_ box: ticked and blue-lit in automatic, "Man" when out of service.
-    ''' </summary>
-    Friend Shared Sub ShowAuto(a As CheckBox, auto As Boolean)
-        a.Checked = auto
-        a.Text = If(auto, "Auto", "Man")
-        a.Image = If(auto, BlueOn16, BlueOff16)
-    End Sub
-
-    ''' <summary>
-    ''' True when the box holds a number from lo to hi; otherwise says why and returns False, and
-    ''' nothing is sent.
-    ''' </summary>
-    Friend Shared Function ValueInRange(box As TextBox, lo As Double, hi As Double) As Boolean
-        If Not IsNumeric(box.Text) Then
-            MsgBox("Please enter a number")
-        ElseIf Val(box.Text) > hi Then
-            MsgBox("Value out of Range(" & hi & " max)")
-        ElseIf Val(box.Text) < lo Then
-            MsgBox("Value out of Range(" & lo & " min)")
-        Else
-            Return True
-        End If
-        Return False
-    End Function
-
-    ''' <summary>
-    ''' Key filter of the number boxes: Enter moves on to the next control, which validates the
-    ''' box and so sends it (Validate alone does not run it under Mono); only digits, the decimal
-    ''' point, minus and backspace get through.
-    ''' </summary>
-    Friend Shared Sub NumberKey(f As ContainerControl, e As KeyPressEventArgs)
-        If e.KeyChar = vbCr Then
-            e.Handled = True
-            f.SelectNextControl(f.ActiveControl, True, True, True, True)
-        ElseIf Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or e.KeyChar = vbBack) Then
-            e.Handled = True
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Writes a parameter box (Tag = parameter index) as its number times scale, when the user
-    ''' changed it and it lies from lo to hi, then reads the parameters back.
-    ''' </summary>
-    Friend Shared Sub SendParameterBox(box As TextBox, lo As Double, hi As Double, Optional scale As Double = 1)
-        If Not box.Modified Then Exit Sub
-        If ValueInRange(box, lo, hi) Then
-            ChangeParameterValue(CInt(box.Tag), Val(box.Text) * scale)
-            SendReadParameters()
-        End If
-        box.Modified = False
-    End Sub
-
-    ''' <summary>
-    ''' Shows a parameter box as the stored value divided by scale (one decimal when scaled),
-    ''' unless it is being edited.
-    ''' </summary>
-    Friend Shared Sub ShowParameterBox(box As TextBox, Optional scale As Double = 1)
-        If Not box.Focused Then
-            box.Text = FormatNumber(eepromparameters(CInt(box.Tag)) / scale, If(scale = 1, 0, 1), , , TriState.False)
-        End If
     End Sub
 End Class

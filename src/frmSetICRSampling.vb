@@ -14,7 +14,7 @@ Public Class frmSetICRSampling
 
     Private Sub A_ICR_Click(sender As Object, e As EventArgs) Handles A_ICR.Click
         SendBoolean("OS", "ICR", Not A_ICR.Checked)
-        frmSeries_Residential.ShowAuto(A_ICR, A_ICR.Checked)
+        ShowAuto(A_ICR, A_ICR.Checked)
         ICR.Enabled = Not A_ICR.Checked
     End Sub
 
@@ -23,22 +23,22 @@ Public Class frmSetICRSampling
     End Sub
 
     Private Sub Time_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ICR_OnTime.Validating, ICR_OffTime.Validating
-        frmSeries_Residential.SendParameterBox(sender, 0, 255)
+        SendParameterBox(sender, 0, 255)
     End Sub
 
     Private Sub Time_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ICR_OnTime.KeyPress, ICR_OffTime.KeyPress
-        frmSeries_Residential.NumberKey(Me, e)
+        NumberKey(Me, e)
     End Sub
 
     Sub UpdateForm()
-        frmSeries_Residential.ShowAuto(A_ICR, Not IsOutOfService(24))
+        ShowAuto(A_ICR, Not IsOutOfService(24))
         ICR.Checked = obj(24).BoolValue
-        ICR.Image = If(ICR.Checked, frmSeries_Residential.GrnOn16, frmSeries_Residential.GrnOff16)
+        ICR.Image = If(ICR.Checked, GrnOn16, GrnOff16)
         ICR.Enabled = A_ICR.Enabled And Not A_ICR.Checked
 
         If OldParameterChanged = ParameterChanged Then Exit Sub
         OldParameterChanged = ParameterChanged
-        frmSeries_Residential.ShowParameterBox(ICR_OnTime)
-        frmSeries_Residential.ShowParameterBox(ICR_OffTime)
+        ShowParameterBox(ICR_OnTime)
+        ShowParameterBox(ICR_OffTime)
     End Sub
 End Class

@@ -33,19 +33,14 @@ Public Class frmSetpointControl
         UpdateForm()
     End Sub
 
-    Private Function TankText(degF As Single) As String
-        If SetpointsUnitsButton.Checked Then Return FormatNumber(degF, 1)
-        Return FormatNumber((degF - 32) * 5 / 9, 1)
-    End Function
-
     Private Sub A_Tank_Click(sender As Object, e As EventArgs) Handles A_HotTank.Click, A_ColdTank.Click
         SendBoolean("OS", sender.Tag, Not sender.Checked)
-        frmSeries_Residential.ShowAuto(sender, sender.Checked)
+        ShowAuto(sender, sender.Checked)
     End Sub
 
     Private Sub Tank_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles HotTank.Validating, ColdTank.Validating
         Dim a As CheckBox = If(sender Is HotTank, A_HotTank, A_ColdTank)
-        If a.Checked OrElse Not frmSeries_Residential.ValueInRange(sender, -100, 300) Then Exit Sub
+        If Not ValueTyped(a, sender, -100, 300) Then Exit Sub
         If SetpointsUnitsButton.Checked Then
             SendFloat("OP", a.Tag, Val(sender.Text))
         Else
@@ -59,12 +54,12 @@ Public Class frmSetpointControl
     Private Sub Setpoint_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Y1A_SetHeat.Validating,
         Y2A_SetHeat.Validating, Y3A_SetHeat.Validating, Y1A_SetCool.Validating, Y2A_SetCool.Validating
         If SetpointsUnitsButton.Checked Then
-            frmSeries_Residential.SendParameterBox(sender, 0, 255)
-        ElseIf sender.Modified AndAlso frmSeries_Residential.ValueInRange(sender, -17.7, 123.8) Then
-            ChangeParameterValue(CInt(sender.Tag), Val(sender.Text) * 9 / 5 + 32)
+            SendParameterBox(sender, 0, 255)
+        ElseIf sender.Modified Then
+            sender.Modified = False
+            If ValueInRange(sender, -17.7, 123.8) Then ChangeParameterValue(CInt(sender.Tag), Val(sender.Text) * 9 / 5 + 32)
             SendReadParameters()
         End If
-        sender.Modified = False
     End Sub
 
     ''' <summary>
@@ -73,43 +68,43 @@ Public Class frmSetpointControl
     Private Sub Differential_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Y1A_DifHeat.Validating,
         Y2A_DifHeat.Validating, Y3A_DifHeat.Validating, Y1A_DifCool.Validating, Y2A_DifCool.Validating
         If SetpointsUnitsButton.Checked Then
-            frmSeries_Residential.SendParameterBox(sender, 0, 255)
+            SendParameterBox(sender, 0, 255)
         Else
-            frmSeries_Residential.SendParameterBox(sender, 0, 141.6, 9 / 5)
+            SendParameterBox(sender, 0, 141.6, 9 / 5)
         End If
     End Sub
 
     Private Sub Y3A_Delay_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Y3A_Delay.Validating
-        frmSeries_Residential.SendParameterBox(Y3A_Delay, 0, 255)
+        SendParameterBox(Y3A_Delay, 0, 255)
     End Sub
 
     Private Sub Number_KeyPress(sender As Object, e As KeyPressEventArgs) Handles HotTank.KeyPress, ColdTank.KeyPress,
         Y1A_SetHeat.KeyPress, Y1A_DifHeat.KeyPress, Y2A_SetHeat.KeyPress, Y2A_DifHeat.KeyPress, Y3A_SetHeat.KeyPress,
         Y3A_DifHeat.KeyPress, Y3A_Delay.KeyPress, Y1A_SetCool.KeyPress, Y1A_DifCool.KeyPress, Y2A_SetCool.KeyPress, Y2A_DifCool.KeyPress
-        frmSeries_Residential.NumberKey(Me, e)
+        NumberKey(Me, e)
     End Sub
 
     Sub UpdateForm()
-        frmSeries_Residential.ShowAuto(A_HotTank, Not IsOutOfService(61))
-        frmSeries_Residential.ShowAuto(A_ColdTank, Not IsOutOfService(60))
-        ' Tank values are rewritten only in automatic; in manual, frmWater_Lines may fill them.
-        If A_HotTank.Checked Then
-            HotTank.Text = TankText(obj(61).SingleValue)
+        ShowAuto(A_HotTank, Not IsOutOfService(61))
+        ShowAuto(A_ColdTank, Not IsOutOfService(60))
+        ' The board's values, except in a box the user is typing in.
+        If Not HotTank.Modified Then
+            HotTank.Text = GraphTemp(obj(61).SingleValue, Not SetpointsUnitsButton.Checked)
             If CheckTSFault(TS_FAULTS_E.HOT_TANK_FAULT) Then HotTank.Text = "NC"
         End If
-        If A_ColdTank.Checked Then
-            ColdTank.Text = TankText(obj(60).SingleValue)
+        If Not ColdTank.Modified Then
+            ColdTank.Text = GraphTemp(obj(60).SingleValue, Not SetpointsUnitsButton.Checked)
             If CheckTSFault(TS_FAULTS_E.COLD_TANK_FAULT) Then ColdTank.Text = "NC"
         End If
 
         If OldParameterChanged = ParameterChanged Then Exit Sub
         OldParameterChanged = ParameterChanged
         For Each box As TextBox In Setpoints
-            If Not box.Focused Then box.Text = TankText(eepromparameters(CInt(box.Tag)))
+            If Not box.Modified Then box.Text = GraphTemp(eepromparameters(CInt(box.Tag)), Not SetpointsUnitsButton.Checked)
         Next
         For Each box As TextBox In Differentials
-            frmSeries_Residential.ShowParameterBox(box, If(SetpointsUnitsButton.Checked, 1, 9 / 5))
+            ShowParameterBox(box, If(SetpointsUnitsButton.Checked, 1, 9 / 5))
         Next
-        frmSeries_Residential.ShowParameterBox(Y3A_Delay)
+        ShowParameterBox(Y3A_Delay)
     End Sub
 End Class

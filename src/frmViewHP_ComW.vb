@@ -35,25 +35,16 @@ Public Class frmViewHP_ComW
     End Sub
 
     ''' <summary>
-    ''' Gauge pressure in psig, or absolute kPa when metric, as frmViewHP_ATWC shows it. Zero and
-    ''' negative readings show "0" ("0.0" for suction in psig).
+    ''' Pressure as GraphCommon shows it; suction in psig keeps one decimal ("0.0" at zero and
+    ''' below), as frmViewHP_ATWC shows it.
     ''' </summary>
     Private Function Pressure(ByVal psig As Single, ByVal metric As Boolean, ByVal suction As Boolean) As String
-        If psig <= 0 Then
-            If suction And Not metric Then Return "0.0"
-            Return "0"
-        End If
-        If metric Then Return Format((psig + 14.7) * 6.89475729, "####")
-        If suction Then Return FormatNumber(psig, 1)
-        Return Format(psig, "####")
+        If suction And Not metric Then Return FormatNumber(Math.Max(psig, 0), 1)
+        Return GraphPressure(psig)
     End Function
 
-    ''' <summary>
-    ''' A temperature in °F, or °C when metric.
-    ''' </summary>
     Private Function Temp(ByVal f As Single, ByVal metric As Boolean) As String
-        If metric Then Return FormatNumber((f - 32) * 5 / 9, 1)
-        Return FormatNumber(f, 1)
+        Return GraphTemp(f, metric)
     End Function
 
     ''' <summary>
@@ -85,11 +76,7 @@ Public Class frmViewHP_ComW
         ShowRow(3, Pressure(obj(52).SingleValue, metric, False), Pressure(obj(54).SingleValue, metric, False), pUnit)
 
         ' Superheat is a difference, so it is scaled by 5/9 with no 32 offset.
-        If metric Then
-            ShowRow(4, FormatNumber(obj(37).setpoint * 5 / 9, 1), FormatNumber(obj(38).setpoint * 5 / 9, 1), tUnit)
-        Else
-            ShowRow(4, FormatNumber(obj(37).setpoint, 1), FormatNumber(obj(38).setpoint, 1), tUnit)
-        End If
+        ShowRow(4, GraphTempDiff(obj(37).setpoint), GraphTempDiff(obj(38).setpoint), tUnit)
 
         ' The condensing value is the setpoint of the evaporating object.
         ShowRow(5, Temp(obj(68).SingleValue, metric), Temp(obj(69).SingleValue, metric), tUnit)

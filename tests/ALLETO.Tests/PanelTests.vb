@@ -19,12 +19,12 @@ Public Class PanelTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Types into a box and presses Enter, which sends it; on the UI thread.</summary>
-    Private Shared Sub Enter(ByVal box As TextBox, ByVal text As String)
+    ''' <summary>Types into a box (or, not typed, puts the text there) and presses Enter, which sends it; on the UI thread.</summary>
+    Private Shared Sub Enter(ByVal box As TextBox, ByVal text As String, Optional ByVal typed As Boolean = True)
         box.FindForm().Activate()
         box.Focus()
         box.Text = text
-        box.Modified = True
+        box.Modified = typed
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyPressEventArgs(ChrW(13))})
     End Sub
 
@@ -178,6 +178,7 @@ Public Class PanelTests
 
     <Fact>
     Public Sub IndoorFanShowsItsTableAndOverridesTheFan()
+        Dim max = eepromparameters(73)
         program.Ui(Sub() program.Main.IndoorFanToolStripMenuItem.PerformClick())
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmIndoorFan.Visible AndAlso
                                                          ALLETO.My.MyProject.Forms.frmIndoorFan.FHS_G.Text = CStr(eepromparameters(74)) AndAlso
@@ -187,7 +188,11 @@ Public Class PanelTests
             Override(64, Function() ALLETO.My.MyProject.Forms.frmIndoorFan.A_FAN)
             program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmIndoorFan.FanSpeed, "40"))
             ProgramFixture.WaitFor(Function() obj(64).SingleValue = 40 AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmIndoorFan.FanState.Text) = "ON")
+            ' The table takes the speeds Configuration writes, up to 2500.
+            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmIndoorFan.FHS_MAX, "2500"))
+            ProgramFixture.WaitFor(Function() eepromparameters(73) = 2500)
         Finally
+            SetParameter(program, 73, max)
             LeaveOverride(64)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmIndoorFan.Hide())
         End Try
@@ -258,6 +263,16 @@ Public Class PanelTests
             Override(94, Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.A_RoomRH)
             program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "65"))
             ProgramFixture.WaitFor(Function() obj(94).SingleValue = 65)
+            ' Reopened in Man the box shows the board's value, a refused entry gives way to it and
+            ' text the user did not type is not sent.
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmPoolRoomControl.Close())
+            program.Ui(Sub() program.Main.PoolRoomControlToolStripMenuItem.PerformClick())
+            ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH.Text) = "65.0")
+            EnterRefused(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "101")
+            ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH.Text) = "65.0")
+            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "10", False))
+            NextPolls()
+            Assert.Equal(65.0F, obj(94).SingleValue)
         Finally
             LeaveOverride(94)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmPoolRoomControl.Hide())
