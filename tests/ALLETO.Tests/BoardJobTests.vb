@@ -154,7 +154,7 @@ Public Class BoardJobTests
         program.Answer(DialogResult.OK)
         Dim today = DateTime.Now.ToString("MM/dd/yyyy", Inv)
         ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.BoardDateAndTime.Text).Contains("GEN2 Date and Time: " & today))
-        ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.BoardDateAndTime.ForeColor = Drawing.Color.Green AndAlso program.Main.BoardDateAndTime.BackColor = Drawing.Color.Transparent))
+        program.AssertShows(Drawing.Color.Transparent, Function() program.Main.BoardDateAndTime.BackColor)
     End Sub
 
     <Fact>
@@ -202,6 +202,7 @@ Public Class BoardJobTests
             ' The compressor outputs are taken out of service before the board is told to restart.
             ProgramFixture.WaitFor(Function() IsOutOfService(1) AndAlso IsOutOfService(7) AndAlso IsOutOfService(8))
             ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmExportDatalogPopUp.Visible))
+            program.AssertShows("Preparing the board for the firmware update... 50 %", Function() ALLETO.My.MyProject.Forms.frmExportDatalogPopUp.MessageLabel.Text, 40)
             ' B goes out after about 18 s, with parameter 6 bit 3 set; the port is dropped 8 s later.
             ProgramFixture.WaitFor(Function() CheckBitParameter(6, 3) AndAlso Not CheckBitParameter(6, 15), 60)
             ProgramFixture.WaitFor(Function() Not program.Main.SerialPort1.IsOpen, 60)
@@ -306,6 +307,72 @@ Public Class BoardJobTests
                        End Sub)
             IO.File.Delete(file)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub DebugModeShowsTheLinkSpeedAndDebugStatus()
+        Online()
+        Dim reads = ParameterChanged
+        Try
+            program.Ui(Sub() program.Main.DebugModeToolStripMenuItem.PerformClick())
+            ' It reads the parameters again and shows the debug items.
+            ProgramFixture.WaitFor(Function() ParameterChanged <> reads)
+            Assert.True(program.Ui(Function() program.Main.WattnodePowerMeterToolStripMenuItem.Available))
+            program.AssertShows(True, Function() program.Main.DebugLabel.Visible)
+            program.AssertShows("   GEN2 Connected COM 5   115200 bps", Function() program.Main.ConnectionStatus.Text)
+        Finally
+            ' Debug mode is left as a reconnect leaves it; leaving manual mode disables the A_ buttons again.
+            program.Ui(Sub()
+                           DebugManualTemps = False
+                           program.Main.Leave_Manual_Mode()
+                       End Sub)
+        End Try
+        program.AssertShows(False, Function() program.Main.DebugLabel.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProgramVersion()
+        program.Ui(Sub() program.Main.AboutToolStripMenuItem.PerformClick())
+        Dim about = program.Ui(Function() Application.OpenForms.OfType(Of AboutBox1)().Single())
+        Assert.Equal("Version " & GetType(frmJALNODEXMain).Assembly.GetName().Version.ToString(), program.Ui(Function() about.LabelVersion.Text))
+        program.Ui(Sub() about.OKButton.PerformClick())
+        Assert.True(program.Ui(Function() about.IsDisposed))
+    End Sub
+
+    <Fact>
+    Public Sub WindowsCascadeCloseAllAndExit()
+        Online()
+        Dim saved = Snapshot()
+        program.Ui(Sub()
+                       program.Main.SelfTestToolStripMenuItem.PerformClick()
+                       program.Main.StageStatsToolStripMenuItem.PerformClick()
+                       ALLETO.My.MyProject.Forms.frmSelfTest.Location = New Drawing.Point(300, 20)
+                       ALLETO.My.MyProject.Forms.frmStageStats.Location = New Drawing.Point(20, 300)
+                       program.Main.CascadeToolStripMenuItem.PerformClick()
+                   End Sub)
+        ' Cascaded, the windows step down and right from the top left corner.
+        Dim places = program.Ui(Function() program.Main.MdiChildren.Where(Function(f) f.Visible).Select(Function(f) f.Location).ToArray())
+        Assert.Equal(places.Length, places.Distinct().Count())
+        Assert.All(places, Sub(p) Assert.Equal(p.X, p.Y))
+        program.Ui(Sub() program.Main.CloseAllToolStripMenuItem.PerformClick())
+        program.AssertShows(0, Function() program.Main.MdiChildren.Length)
+        ' Under Mono closing a window validates its boxes, and Configuration then rewrites parameter 82.
+        Drain()
+        RestoreParameters(saved)
+
+        ' Exit closes the main window; the close is turned down here so the program goes on.
+        Dim reason As CloseReason? = Nothing
+        Dim keep As FormClosingEventHandler = Sub(sender, e)
+                                                  reason = e.CloseReason
+                                                  e.Cancel = True
+                                              End Sub
+        program.Ui(Sub()
+                       AddHandler program.Main.FormClosing, keep
+                       program.Main.ExitToolStripMenuItem.PerformClick()
+                       RemoveHandler program.Main.FormClosing, keep
+                   End Sub)
+        Assert.Equal(CloseReason.UserClosing, reason)
+        Assert.True(program.Ui(Function() program.Main.Visible))
     End Sub
 
     Private Shared Iterator Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)

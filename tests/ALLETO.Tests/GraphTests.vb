@@ -31,9 +31,7 @@ Public Class GraphTests
                        .Invoke(program.Main.UnitsButton, New Object() {EventArgs.Empty}))
     End Sub
 
-    ''' <summary>Puts away a window the test opened. It is hidden, not closed: under Mono, closing an
-    ''' MDI child and then opening another soon after sends a paint to the disposed child, which ends
-    ''' the program. The menu shows the hidden window again.</summary>
+    ''' <summary>Puts away a window the test opened; the menu shows it again.</summary>
     Private Sub HideWindow(ByVal window As Func(Of Form))
         program.Ui(Sub() window().Hide())
     End Sub

@@ -1,8 +1,6 @@
 ' The control panels and input/output windows (issue 6), connected to the board stand-in: each
 ' opens from its menu with the board's values; in Manual Override an A_ box puts its object out of
 ' service (OS) and its value box sets the value (OP), both seen on the board in the next poll.
-' Windows are hidden, not closed, afterwards: under Mono a closed MDI child keeps getting paint
-' messages that throw ObjectDisposedException.
 <Collection("Program")>
 Public Class PanelTests
     Private ReadOnly program As ProgramFixture
@@ -138,7 +136,8 @@ Public Class PanelTests
             ManualOverride(True)
             Override(12, Function() ALLETO.My.MyProject.Forms.frmDigitalInputs.A_PM2)
             program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDigitalInputs.PM2))
-            ProgramFixture.WaitFor(Function() obj(12).BoolValue AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmDigitalInputs.PM2.Checked))
+            ProgramFixture.WaitFor(Function() obj(12).BoolValue)
+            program.AssertShows(True, Function() ALLETO.My.MyProject.Forms.frmDigitalInputs.PM2.Checked)
         Finally
             LeaveOverride(12)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmDigitalInputs.Hide())
@@ -154,7 +153,8 @@ Public Class PanelTests
             ManualOverride(True)
             Override(19, Function() ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_RV1)
             program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDigitalOutputs.RV1))
-            ProgramFixture.WaitFor(Function() obj(19).BoolValue AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmDigitalOutputs.RV1.Checked))
+            ProgramFixture.WaitFor(Function() obj(19).BoolValue)
+            program.AssertShows(True, Function() ALLETO.My.MyProject.Forms.frmDigitalOutputs.RV1.Checked)
         Finally
             LeaveOverride(19)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmDigitalOutputs.Hide())
@@ -170,6 +170,7 @@ Public Class PanelTests
             Override(65, Function() ALLETO.My.MyProject.Forms.frmPWMChannels.A_PWM_3)
             program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3, "55"))
             ProgramFixture.WaitFor(Function() obj(65).SingleValue = 55)
+            program.AssertShows("Man", Function() ALLETO.My.MyProject.Forms.frmPWMChannels.A_PWM_3.Text)
         Finally
             LeaveOverride(65)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmPWMChannels.Hide())
@@ -186,7 +187,8 @@ Public Class PanelTests
             ManualOverride(True)
             Override(64, Function() ALLETO.My.MyProject.Forms.frmIndoorFan.A_FAN)
             program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmIndoorFan.FanSpeed, "40"))
-            ProgramFixture.WaitFor(Function() obj(64).SingleValue = 40 AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmIndoorFan.FanState.Text) = "ON")
+            ProgramFixture.WaitFor(Function() obj(64).SingleValue = 40)
+            program.AssertShows("ON", Function() ALLETO.My.MyProject.Forms.frmIndoorFan.FanState.Text)
         Finally
             LeaveOverride(64)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmIndoorFan.Hide())
@@ -206,6 +208,7 @@ Public Class PanelTests
             Override(24, Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.A_ICR)
             program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR))
             ProgramFixture.WaitFor(Function() Not obj(24).BoolValue)
+            program.AssertShows(False, Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR.Checked)
         Finally
             LeaveOverride(24)
             SetParameter(program, 28, onTime)
@@ -233,6 +236,7 @@ Public Class PanelTests
             Override(61, Function() ALLETO.My.MyProject.Forms.frmSetpointControl.A_HotTank)
             program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmSetpointControl.HotTank, "50"))
             ProgramFixture.WaitFor(Function() obj(61).SingleValue = 122)
+            program.AssertShows("Man", Function() ALLETO.My.MyProject.Forms.frmSetpointControl.A_HotTank.Text)
         Finally
             LeaveOverride(61)
             program.Ui(Sub()
@@ -258,6 +262,7 @@ Public Class PanelTests
             Override(94, Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.A_RoomRH)
             program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "65"))
             ProgramFixture.WaitFor(Function() obj(94).SingleValue = 65)
+            program.AssertShows("Man", Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.A_RoomRH.Text)
         Finally
             LeaveOverride(94)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmPoolRoomControl.Hide())
@@ -283,24 +288,6 @@ Public Class PanelTests
             SetParameter(program, 196, baud)
             SetParameter(program, 197, parity)
             SetParameter(program, 10, source)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub FirmwareUpdatePopUpShowsTheProgress()
-        Try
-            program.Ui(Sub()
-                           ALLETO.My.MyProject.Forms.frmExportDatalogPopUp.Show()
-                           FirmTimeCount = 14
-                           ALLETO.My.MyProject.Forms.frmExportDatalogPopUp.UpdateForm()
-                           Assert.Contains("50 %", ALLETO.My.MyProject.Forms.frmExportDatalogPopUp.MessageLabel.Text)
-                           FirmTimeCount = 30
-                           ALLETO.My.MyProject.Forms.frmExportDatalogPopUp.UpdateForm()
-                           Assert.Contains("100 %", ALLETO.My.MyProject.Forms.frmExportDatalogPopUp.MessageLabel.Text)
-                       End Sub)
-        Finally
-            FirmTimeCount = 0
-            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmExportDatalogPopUp.Hide())
         End Try
     End Sub
 

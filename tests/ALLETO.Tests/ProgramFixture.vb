@@ -68,6 +68,15 @@ Public Class ProgramFixture
         Loop
     End Sub
 
+    ''' <summary>Asserts the value a window shows, once it has had time to show the expected one.</summary>
+    Public Sub AssertShows(Of T)(ByVal expected As T, ByVal shown As Func(Of T), Optional ByVal seconds As Integer = 20)
+        Dim limit = DateTime.Now.AddSeconds(seconds)
+        Do Until Equals(Ui(shown), expected) OrElse DateTime.Now > limit
+            Thread.Sleep(50)
+        Loop
+        Assert.Equal(expected, Ui(shown))
+    End Sub
+
     ''' <summary>Clicks Connect unless the program is online, and waits for the parameters.</summary>
     Public Sub Connect()
         If Ui(Function() Main.ConnectButton.Text) = "Connect" Then

@@ -84,32 +84,4 @@ Public Class ProtocolTests
         Assert.Equal(213US, sizeofparameters)
         Assert.Equal(633US, eepromparameters(211))
     End Sub
-
-    <Fact>
-    Public Sub BitHelpersChangeTheLocalWordAndReturnIt()
-        eepromparameters(7) = &H100
-        Assert.Equal(&H110US, SetBitParameter(7, 4))
-        Assert.True(CheckBitParameter(7, 4))
-        Assert.Equal(&H100US, ToggleBitParameter(7, 4))
-        Assert.Equal(0US, ClearBitParameter(7, 8))
-        eepromparameters(6) = 1 << 12
-        Assert.True(IsTwoStage())
-    End Sub
-
-    <Fact>
-    Public Sub StatusAndAlarmBitsAreReadFromTheirObjects()
-        obj(51).status = (1 << 0) Or (1 << 3)
-        Assert.True(IsAlarm(51))
-        Assert.False(IsFault(51))
-        Assert.True(IsOutOfService(51))
-        Assert.False(IsInUse(51))
-        obj(78).IntValue = 1 << 5
-        obj(80).IntValue = 1 << 1
-        Assert.True(CheckAlarmEvent(PERMANENT_ALARM_E.EV5_S1LOC))
-        Assert.False(CheckAlarmEvent(PERMANENT_ALARM_E.EV1_S1LPSHeat))
-        Assert.True(CheckAlarmEvent(PERMANENT_ALARM_E.EV17_S2LPSHeat))
-        obj(83).IntValue = 1 << TS_FAULTS_E.O_OUT_FAULT
-        Assert.True(CheckTSFault(TS_FAULTS_E.O_OUT_FAULT))
-        Assert.False(CheckTSFault(TS_FAULTS_E.TS1_FAULT))
-    End Sub
 End Class

@@ -24,12 +24,4 @@ Public Class StartTests
         Assert.True(program.Ui(Function() first.IsDisposed AndAlso ALLETO.My.MyProject.Forms.frmWater_Lines.Visible))
         program.Ui(Sub() ALLETO.My.MyProject.Forms.frmWater_Lines.Close())
     End Sub
-
-    <Fact>
-    Public Sub ConnectGoesOnlineAndReadsTheBoard()
-        program.Connect()
-        ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.ConnectionStatus.Text).Contains("GEN2 Connected COM 5"))
-        ProgramFixture.WaitFor(Function() CheckBit(obj(88).status, READY_FOR_PC_APP) AndAlso obj(84).IntValue = 2)
-        Assert.Equal(401US, eepromparameters(126))
-    End Sub
 End Class

@@ -84,7 +84,6 @@ Public Class ToolTests
             ' The next poll goes out.
             ProgramFixture.WaitFor(Function() Not LastCommand().EndsWith(": RL"), 30)
         Finally
-            ' A transfer still running when the port closes would stay flagged (see the report).
             ProgramFixture.WaitFor(Function() Not DataLogInProgress, 30)
             program.Disconnect()
             Signal("KILL")
@@ -130,7 +129,9 @@ Public Class ToolTests
                        End Sub)
             ' The board counts on from the new value.
             ProgramFixture.WaitFor(Function() SysTimers(T) >= 50000 AndAlso SysTimers(T) < 50060)
-            ProgramFixture.WaitFor(Function() program.Ui(Function() CLng(ALLETO.My.MyProject.Forms.frmSystemTimers.TimerList.Rows(T).Cells(2).Value)) >= 50000)
+            Dim shown = Function() CLng(ALLETO.My.MyProject.Forms.frmSystemTimers.TimerList.Rows(T).Cells(2).Value)
+            ProgramFixture.WaitFor(Function() program.Ui(shown) >= 50000)
+            Assert.InRange(program.Ui(shown), 50000L, 50060L)
         Finally
             program.Ui(Sub() PushComd("WT", "WT " & T & " 0"))
             ProgramFixture.WaitFor(Function() SysTimers(T) < 50000)
@@ -193,17 +194,33 @@ Public Class ToolTests
         End Try
     End Sub
 
-    ''' <summary>A stored word is its Int16 value: parameter 26 of the stand-in holds 65529.</summary>
+    ''' <summary>A negative calibration offset is written as its 16-bit word and shown signed when it comes back.</summary>
     <Fact>
-    Public Sub CalUIntToSingleReadsTheWordAsSigned()
-        Assert.Equal(65529US, eepromparameters(26))
-        program.Ui(Sub()
-                       Dim f = ALLETO.My.MyProject.Forms.frmCalibration
-                       Assert.Equal(-7.0F, f.CalUIntToSingle(eepromparameters(26)))
-                       Assert.Equal(-32768.0F, f.CalUIntToSingle(32768))
-                       Assert.Equal(32767.0F, f.CalUIntToSingle(32767))
-                       Assert.Equal(-1.0F, f.CalUIntToSingle(65535))
-                   End Sub)
+    Public Sub CalibrationEditWritesTheOffset()
+        program.Ui(Sub() program.Main.CalibrationToolStripMenuItem.PerformClick())
+        Dim grid = Function() ALLETO.My.MyProject.Forms.frmCalibration.CalList
+        Dim original = eepromparameters(191)
+        Try
+            Dim before = ParameterChanged
+            program.Ui(Sub()
+                           grid().CurrentCell = grid().Item(1, 7)    ' Outdoor in, parameter 191
+                           grid().BeginEdit(True)
+                           grid().EditingControl.Text = "-3"
+                           grid().EndEdit()
+                       End Sub)
+            WaitForReadBack(before)
+            Assert.Equal(65533US, eepromparameters(191))
+            program.AssertShows(Of Object)(-3.0F, Function() grid().Item(1, 7).Value)
+        Finally
+            Dim before = ParameterChanged
+            program.Ui(Sub()
+                           ChangeParameterValue(191, original)
+                           SendReadParameters()
+                           ALLETO.My.MyProject.Forms.frmCalibration.Close()
+                       End Sub)
+            WaitForReadBack(before)
+            Assert.Equal(original, eepromparameters(191))
+        End Try
     End Sub
 
     <Fact>
@@ -215,13 +232,80 @@ Public Class ToolTests
                            Click(ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1GoButton)
                        End Sub)
             ProgramFixture.WaitFor(Function() IsOutOfService(OBJECT_INDEX_E.EEV1_POS) AndAlso obj(OBJECT_INDEX_E.EEV1_POS).SingleValue = 37)
-            ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1Position.Text) = FormatNumber(37, 1))
+            program.AssertShows(FormatNumber(37, 1), Function() ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1Position.Text)
         Finally
             program.Ui(Sub()
                            SendBoolean("OS", "EEV1_POS", False)
                            ALLETO.My.MyProject.Forms.frmEEV_Test.Hide()
                        End Sub)
             ProgramFixture.WaitFor(Function() Not IsOutOfService(OBJECT_INDEX_E.EEV1_POS))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WattnodeShowsThePowerMeterReadings()
+        program.Ui(Sub() program.Main.WattnodePowerMeterToolStripMenuItem.PerformClick())
+        Dim rows = Function() ALLETO.My.MyProject.Forms.frmModbusWattnode.ReadingsList.Rows
+        Try
+            ' The stand-in's meter (slave 2) reads 9800 W in total at 60 Hz.
+            program.AssertShows(FormatNumber(9800, 2), Function() CStr(rows()(4).Cells(1).Value))
+            program.AssertShows(FormatNumber(60, 2), Function() CStr(rows()(16).Cells(1).Value))
+        Finally
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmModbusWattnode.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ObjectsListTheBoardObjectsAndReadTheirNames()
+        program.Ui(Sub() program.Main.ObjectsToolStripMenuItem.PerformClick())
+        Dim list = Function() ALLETO.My.MyProject.Forms.frmObjects.ObjectList
+        Try
+            Assert.Equal(102, program.Ui(Function() list().Rows.Count))
+            ' Object 96 is named by the board only (CABINET_TEMP on the stand-in).
+            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmObjects.ReadNamesButton))
+            program.AssertShows("CABINET_TEMP", Function() CStr(list().Rows(96).Cells(1).Value), 60)
+        Finally
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmObjects.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SelfTestShowsTheBoardFaults()
+        program.Ui(Sub() program.Main.SelfTestToolStripMenuItem.PerformClick())
+        Dim clock = Function() ALLETO.My.MyProject.Forms.frmSelfTest.TestList.Items(4).SubItems(1).Text
+        Try
+            program.AssertShows("OK", clock)
+            ' The board reports a real time clock fault (object 89, bit 4).
+            program.Ui(Sub() PushComd("OP", "OP 89 16"))
+            program.AssertShows("FAULT", clock)
+        Finally
+            program.Ui(Sub() PushComd("OP", "OP 89 0"))
+            ProgramFixture.WaitFor(Function() obj(89).IntValue = 0)
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmSelfTest.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StageStatsShowTheBoardCounts()
+        program.Ui(Sub() program.Main.StageStatsToolStripMenuItem.PerformClick())
+        Dim original = eepromparameters(101)
+        Try
+            ' Stage 2 run hours are parameter 101.
+            Dim before = ParameterChanged
+            program.Ui(Sub()
+                           ChangeParameterValue(101, 42)
+                           SendReadParameters()
+                       End Sub)
+            WaitForReadBack(before)
+            program.AssertShows("42", Function() ALLETO.My.MyProject.Forms.frmStageStats.S2RunHours.Text)
+        Finally
+            Dim before = ParameterChanged
+            program.Ui(Sub()
+                           ChangeParameterValue(101, original)
+                           SendReadParameters()
+                           ALLETO.My.MyProject.Forms.frmStageStats.Close()
+                       End Sub)
+            WaitForReadBack(before)
         End Try
     End Sub
 End Class

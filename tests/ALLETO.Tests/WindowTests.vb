@@ -1,5 +1,6 @@
 ' The existing windows joined in issue 5: Alarms, Configuration, EEV PID Parameters, the ComW
-' Control Panel and the layout files, each driven as a user would against the board stand-in.
+' Control Panel, Water Lines, the ATWC view, Parameters, Analog Inputs and the layout files, each
+' driven as a user would against the board stand-in.
 <Collection("Program")>
 Public Class WindowTests
     Private ReadOnly program As ProgramFixture
@@ -24,6 +25,24 @@ Public Class WindowTests
 
     Private Shared Sub MouseUp(ByVal c As Control)
         GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>A mouse click on a control (a check box toggles first); on the UI thread.</summary>
+    Private Shared Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Types into a box, presses Enter and moves on with Tab, as the user does; on the UI thread.</summary>
+    Private Shared Sub TypeIn(ByVal box As TextBox, ByVal text As String)
+        box.FindForm().Activate()
+        box.Focus()
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+        box.FindForm().SelectNextControl(box, True, True, True, True)
+    End Sub
+
+    Private Sub ManualOverride(ByVal isOn As Boolean)
+        program.Ui(Sub() If program.Main.ManualOverrideButton.Checked <> isOn Then Click(program.Main.ManualOverrideButton))
     End Sub
 
     ''' <summary>Runs an action on the UI thread without waiting, for one that shows a modal box.</summary>
@@ -90,7 +109,7 @@ Public Class WindowTests
         Finally
             program.Ui(Sub() PushComd("OP", "OP 78 0"))
         End Try
-        ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LedLPS1_Alarm.Image Is program.Main.BlueOff16.Image))
+        program.AssertShows(program.Main.BlueOff16.Image, Function() Alarms().LedLPS1_Alarm.Image)
     End Sub
 
     <Fact>
@@ -138,7 +157,7 @@ Public Class WindowTests
         ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().SC_Timer1.Text <> "x"))
         Assert.Equal("stale", program.Ui(Function() Alarms().LPSMaxCount.Text))
         program.Ui(Sub() SendReadParameters())
-        ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text = CStr(eepromparameters(59))))
+        program.AssertShows(CStr(eepromparameters(59)), Function() Alarms().LPSMaxCount.Text)
     End Sub
 
     Private Function Configuration() As frmConfiguration
@@ -253,7 +272,7 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub ControlPanelForComWOpensAndRefreshes()
+    Public Sub ControlPanelForComWRefreshesAndOverridesASensor()
         ' The main window takes the model from the parameters at its next refresh.
         ProgramFixture.WaitFor(Function() program.Ui(Function() Unit_Model = EnumModels.Wcom))
         program.Ui(Sub() program.Main.ControlPanelToolStripMenuItem.PerformClick())
@@ -261,6 +280,101 @@ Public Class WindowTests
         ProgramFixture.WaitFor(Function() program.Ui(Function() panel.Visible AndAlso program.Main.MdiChildren.Contains(panel)))
         program.Ui(Sub() panel.S1amps.Text = "x")
         ProgramFixture.WaitFor(Function() program.Ui(Function() panel.S1amps.Text <> "x"))
+        ' In Manual Override, LPS1 put in manual and typed in reaches the board.
+        Try
+            ManualOverride(True)
+            program.Ui(Sub() Click(panel.A_LPS1))
+            ProgramFixture.WaitFor(Function() IsOutOfService(51) AndAlso program.Ui(Function() Not panel.A_LPS1.Checked))
+            program.Ui(Sub() TypeIn(panel.LPS1, "200"))
+            ProgramFixture.WaitFor(Function() obj(51).SingleValue = 200)
+            program.AssertShows("Man", Function() panel.A_LPS1.Text)
+        Finally
+            ManualOverride(False)
+            ' Closed only once it shows Auto again: under Mono closing validates the box, which sends it in manual.
+            ProgramFixture.WaitFor(Function() Not IsOutOfService(51) AndAlso program.Ui(Function() panel.A_LPS1.Checked))
+            program.Ui(Sub() panel.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WaterLinesOverrideSetsALoopTemperature()
+        program.Ui(Sub() program.Main.Water_LinesToolStripMenuItem.PerformClick())
+        Dim lines = program.Ui(Function() ALLETO.My.MyProject.Forms.frmWater_Lines)
+        Try
+            ManualOverride(True)
+            program.Ui(Sub() Click(lines.A_O_IN))
+            ProgramFixture.WaitFor(Function() IsOutOfService(43) AndAlso program.Ui(Function() Not lines.A_O_IN.Checked))
+            program.Ui(Sub() TypeIn(lines.O_IN, "70"))
+            ProgramFixture.WaitFor(Function() obj(43).SingleValue = 70)
+            program.AssertShows("Man", Function() lines.A_O_IN.Text)
+        Finally
+            ManualOverride(False)
+            ProgramFixture.WaitFor(Function() Not IsOutOfService(43) AndAlso program.Ui(Function() lines.A_O_IN.Checked))
+            program.Ui(Sub() lines.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AtwcViewShowsTheBoard()
+        program.Ui(Sub() program.Main.ATWCOperationToolStripMenuItem.PerformClick())
+        Dim view = program.Ui(Function() ALLETO.My.MyProject.Forms.frmViewHP_ATWC)
+        Try
+            ' Stage 1 runs on the stand-in; stopped on the board, the view shows it off.
+            program.AssertShows("ON", Function() view.S1_OnAlarm_Label.Text)
+            program.Ui(Sub() PushComd("OP", "OP 17 0"))
+            program.AssertShows("OFF", Function() view.S1_OnAlarm_Label.Text)
+            program.AssertShows(FormatNumber(8.2, 1), Function() view.SH1_Value.Text)
+        Finally
+            program.Ui(Sub() PushComd("OP", "OP 17 1"))
+            ProgramFixture.WaitFor(Function() obj(17).BoolValue)
+            program.Ui(Sub() view.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ParametersPageEditIsWrittenAndReadBack()
+        Dim before = BoardParameters()
+        Later(Sub() program.Main.ParametersToolStripMenuItem.PerformClick())
+        program.Answer(DialogResult.Yes)    ' the warning before the page opens
+        ' Under Mono the page opens without values (its Load runs twice); they come with the next read.
+        Dim page As frmParameters = Nothing
+        ProgramFixture.WaitFor(Function() program.Ui(Function()
+                                                         page = program.Main.MdiChildren.OfType(Of frmParameters)().FirstOrDefault()
+                                                         Return page IsNot Nothing AndAlso page.ParameterList.Rows.Count = 212
+                                                     End Function))
+        Try
+            ' S2_TIMED_ON (row 23) typed as 7.
+            Later(Sub()
+                      page.ParameterList.CurrentCell = page.ParameterList.Item(1, 23)
+                      page.ParameterList.BeginEdit(True)
+                      page.ParameterList.EditingControl.Text = "7"
+                      page.ParameterList.EndEdit()
+                  End Sub)
+            program.Answer(DialogResult.OK)    ' parameters have been updated
+            Assert.Equal(7US, BoardParameters(23)(23))
+            program.AssertShows(Of Object)(7US, Function() page.ParameterList.Item(1, 23).Value)
+        Finally
+            program.Ui(Sub() page.Close())
+            RestoreParameters(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnalogInputOffsetEditReachesTheBoard()
+        Dim before = BoardParameters()
+        program.Ui(Sub() program.Main.AnalogInputsToolStripMenuItem.PerformClick())
+        Dim inputs = program.Ui(Function() ALLETO.My.MyProject.Forms.frmAnalogInputs)
+        Try
+            ' EDIT, the AI1 offset typed in, SAVE: it is stored in hundredths as parameter 112.
+            program.Ui(Sub() Click(inputs.AI_Edit))
+            program.Ui(Sub() TypeIn(inputs.AI1_Offset, "1.5"))
+            program.Ui(Sub() Click(inputs.AI_Edit))
+            Assert.Equal(150US, BoardParameters(112)(112))
+            program.AssertShows(FormatNumber(1.5, 2), Function() inputs.AI1_Offset.Text)
+        Finally
+            program.Ui(Sub() inputs.Close())
+            RestoreParameters(before)
+        End Try
     End Sub
 
     ''' <summary>Fills in the file dialog the program shows and presses its Save or Open button.</summary>
