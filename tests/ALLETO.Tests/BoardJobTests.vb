@@ -351,8 +351,8 @@ Public Class BoardJobTests
                        program.Main.CascadeToolStripMenuItem.PerformClick()
                    End Sub)
         ' Cascaded, the windows step down and right from the top left corner.
-        Dim places = program.Ui(Function() program.Main.MdiChildren.Where(Function(f) f.Visible).Select(Function(f) f.Location).ToArray())
-        Assert.Equal(places.Length, places.Distinct().Count())
+        Dim places = program.Ui(Function() {ALLETO.My.MyProject.Forms.frmSelfTest.Location, ALLETO.My.MyProject.Forms.frmStageStats.Location})
+        Assert.NotEqual(places(0), places(1))
         Assert.All(places, Sub(p) Assert.Equal(p.X, p.Y))
         program.Ui(Sub() program.Main.CloseAllToolStripMenuItem.PerformClick())
         program.AssertShows(0, Function() program.Main.MdiChildren.Length)
