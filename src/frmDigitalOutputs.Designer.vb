@@ -40,6 +40,7 @@ Partial Class frmDigitalOutputs
         Me.SYSTEM_L = New System.Windows.Forms.CheckBox()
         Me.A_ICR = New System.Windows.Forms.CheckBox()
         Me.ICR = New System.Windows.Forms.CheckBox()
+        Me.ICRSamplingButton = New System.Windows.Forms.Button()
         Me.A_SH = New System.Windows.Forms.CheckBox()
         Me.SH = New System.Windows.Forms.CheckBox()
         Me.OutputsGroup = New System.Windows.Forms.GroupBox()
@@ -86,6 +87,7 @@ Partial Class frmDigitalOutputs
         Me.StagesGroup.Controls.Add(Me.SYSTEM_L)
         Me.StagesGroup.Controls.Add(Me.A_ICR)
         Me.StagesGroup.Controls.Add(Me.ICR)
+        Me.StagesGroup.Controls.Add(Me.ICRSamplingButton)
         Me.StagesGroup.Controls.Add(Me.A_SH)
         Me.StagesGroup.Controls.Add(Me.SH)
         Me.StagesGroup.Location = New System.Drawing.Point(6, 6)
@@ -309,10 +311,15 @@ Partial Class frmDigitalOutputs
         Me.ICR.Enabled = False
         Me.ICR.Location = New System.Drawing.Point(68, 272)
         Me.ICR.Name = "ICR"
-        Me.ICR.Size = New System.Drawing.Size(160, 24)
+        Me.ICR.Size = New System.Drawing.Size(96, 24)
         Me.ICR.TabIndex = 20
         Me.ICR.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ICR.Text = "ICR"
+        Me.ICRSamplingButton.Location = New System.Drawing.Point(168, 272)
+        Me.ICRSamplingButton.Name = "ICRSamplingButton"
+        Me.ICRSamplingButton.Size = New System.Drawing.Size(60, 24)
+        Me.ICRSamplingButton.TabIndex = 20
+        Me.ICRSamplingButton.Text = "Sampling"
         Me.A_SH.Appearance = System.Windows.Forms.Appearance.Button
         Me.A_SH.Checked = True
         Me.A_SH.Image = Global.ALLETO.My.Resources.Resources.blue_16_on
@@ -619,6 +626,7 @@ Partial Class frmDigitalOutputs
     Friend WithEvents SYSTEM_L As CheckBox
     Friend WithEvents A_ICR As CheckBox
     Friend WithEvents ICR As CheckBox
+    Friend WithEvents ICRSamplingButton As Button
     Friend WithEvents A_SH As CheckBox
     Friend WithEvents SH As CheckBox
     Friend WithEvents OutputsGroup As GroupBox

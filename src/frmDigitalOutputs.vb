@@ -39,6 +39,11 @@ Public Class frmDigitalOutputs
         If Not a.Checked Then SendBoolean("OP", a.Tag, sender.Checked)
     End Sub
 
+    Private Sub ICRSamplingButton_Click(sender As Object, e As EventArgs) Handles ICRSamplingButton.Click
+        frmSetICRSampling.Show()
+        frmSetICRSampling.BringToFront()
+    End Sub
+
     Sub UpdateForm()
         Dim a() As CheckBox = Autos
         Dim s() As CheckBox = States

@@ -196,8 +196,10 @@ Public Class PanelTests
     <Fact>
     Public Sub IcrSamplingWritesItsOnTimeAndOverridesTheIcr()
         Dim onTime = eepromparameters(28)
-        program.Ui(Sub() ALLETO.My.MyProject.Forms.frmSetICRSampling.Show())
-        ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR.Checked AndAlso
+        ' Its start is the button beside the ICR output in Digital Outputs.
+        program.Ui(Sub() program.Main.OutputsMenuItem.PerformClick())
+        program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDigitalOutputs.ICRSamplingButton))
+        ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.Visible AndAlso ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR.Checked AndAlso
                                                          ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR_OnTime.Text = CStr(onTime)))
         Try
             program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR_OnTime, "30"))
@@ -209,7 +211,10 @@ Public Class PanelTests
         Finally
             LeaveOverride(24)
             SetParameter(program, 28, onTime)
-            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmSetICRSampling.Hide())
+            program.Ui(Sub()
+                           ALLETO.My.MyProject.Forms.frmSetICRSampling.Hide()
+                           ALLETO.My.MyProject.Forms.frmDigitalOutputs.Hide()
+                       End Sub)
         End Try
     End Sub
 
