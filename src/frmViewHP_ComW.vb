@@ -99,7 +99,7 @@ Public Class frmViewHP_ComW
                 IIf(CheckTSFault(TS_FAULTS_E.TS2_FAULT), "NC", Temp(obj(38).SingleValue, metric)), tUnit)
 
         ShowRow(8, FormatNumber(obj(56).SingleValue, 1), FormatNumber(obj(57).SingleValue, 1), "A")
-        ShowRow(9, FormatNumber(obj(72).SingleValue, 1), FormatNumber(obj(73).SingleValue, 1), "%")
+        ShowRow(9, FormatNumber(obj(70).SingleValue, 1), FormatNumber(obj(71).SingleValue, 1), "%")
         ShowRow(10, FormatNumber(obj(74).SingleValue, 1), FormatNumber(obj(75).SingleValue, 1), "%")
 
         ' "NC" when the sensor is faulted or not enabled (bits 4 and 5 of parameter 9).

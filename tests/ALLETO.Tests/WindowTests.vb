@@ -296,6 +296,8 @@ Public Class WindowTests
                        ALLETO.My.MyProject.Forms.frmViewHP_ComW.Location = New Drawing.Point(120, 90)
                    End Sub)
         Try
+            ' The EEV row shows EEV1 (object 70), not ESX1.
+            ProgramFixture.WaitFor(Function() program.Ui(Function() Math.Abs(Val(ALLETO.My.MyProject.Forms.frmViewHP_ComW.ValueList.Items(9).SubItems(1).Text) - obj(70).SingleValue) < 2))
             Later(Sub() program.Main.SaveToolStripMenuItem.PerformClick())
             AnswerFileDialog(file)
             ProgramFixture.WaitFor(Function() IO.File.Exists(file))
