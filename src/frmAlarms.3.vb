@@ -122,7 +122,7 @@ Partial Public Class frmAlarms
     Private Sub ShowDisabled(ByVal i As Integer, ByVal bit As Integer, ByVal ParamArray leds() As PictureBox)
         For Each led As PictureBox In leds
             led.Visible = Not CheckBitParameter(i, bit)
-            If led.Visible Then led.BringToFront()
+            led.BringToFront()
         Next
     End Sub
 

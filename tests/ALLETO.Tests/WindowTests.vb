@@ -139,7 +139,34 @@ Public Class WindowTests
         Assert.Equal("stale", program.Ui(Function() Alarms().LPSMaxCount.Text))
         program.Ui(Sub() SendReadParameters())
         ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text = CStr(eepromparameters(59))))
+
+        ' Phase monitor 1 disabled (parameter 8 bit 0) while another tab shows: back on the Alarms
+        ' tab, the yellow lamp is on the screen, not the red LED it lies on.
+        Dim before = BoardParameters()
+        Try
+            program.Ui(Sub()
+                           Alarms().AlarmsTabControl.SelectedTab = Alarms().LimitsTab
+                           Alarms().LPSMaxCount.Text = "stale"
+                           ChangeParameterValue(8, before(8) And Not 1)
+                           SendReadParameters()
+                       End Sub)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text <> "stale"))
+            program.Ui(Sub() Alarms().AlarmsTabControl.SelectedIndex = 0)
+            Refreshed()
+            Assert.True(program.Ui(Function() ScreenColor(Alarms().LedDisablePM1)).G > 200)
+        Finally
+            program.Ui(Sub() Alarms().AlarmsTabControl.SelectedIndex = 0)
+            RestoreParameters(before)
+        End Try
     End Sub
+
+    ''' <summary>The colour on the screen at the middle of a control.</summary>
+    Private Shared Function ScreenColor(ByVal c As Control) As Drawing.Color
+        Using bmp As New Drawing.Bitmap(1, 1), g = Drawing.Graphics.FromImage(bmp)
+            g.CopyFromScreen(c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2)), Drawing.Point.Empty, New Drawing.Size(1, 1))
+            Return bmp.GetPixel(0, 0)
+        End Using
+    End Function
 
     Private Function Configuration() As frmConfiguration
         Return ALLETO.My.MyProject.Forms.frmConfiguration
