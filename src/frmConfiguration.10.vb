@@ -49,8 +49,6 @@ Partial Public Class frmConfiguration
     ''' their delayed write is pending, are left as they are.
     ''' </summary>
     Public Sub UpdateForm()
-        Dim p As Integer
-
         If OldParameterChanged = ParameterChanged Then Exit Sub
         OldParameterChanged = ParameterChanged
 
@@ -167,8 +165,7 @@ Partial Public Class frmConfiguration
             Dim dateWord As String = CStr(eepromparameters(82))
             If dateWord.Length >= 4 Then
                 Ser_YY.Text = Microsoft.VisualBasic.Right(dateWord, 2)
-                p = Val(Mid(dateWord, 2, dateWord.Length - 3))
-                If p > 0 Then Ser_MM.Text = p Else Ser_MM.Text = ""
+                Ser_MM.Text = Mid(dateWord, 2, dateWord.Length - 3)
             End If
         End If
 

@@ -207,6 +207,9 @@ Public Class WindowTests
             ProgramFixture.WaitFor(Function() program.Ui(Function() y2.SelectedIndex = 1))
             program.Ui(Sub() Commit(y2, 0))
             Assert.Equal(before(6), BoardParameters(6)(6))
+            ' Closing the page leaves the serial date (parameter 82) as it was.
+            program.Ui(Sub() Configuration().Close())
+            Assert.Equal(before(82), BoardParameters(82)(82))
         Finally
             RestoreParameters(before)
         End Try
