@@ -105,13 +105,15 @@ Public Class PanelTests
             program.Answer(DialogResult.OK)
             ProgramFixture.WaitFor(Function() CheckBitParameter(6, 4) AndAlso Not CheckBitParameter(7, 2) AndAlso
                                        IsOutOfService(1) AndAlso Not obj(1).BoolValue AndAlso IsOutOfService(7) AndAlso Not obj(7).BoolValue)
+            ' The board opens the EEV fully: the wait pop-up goes and the warning shows.
+            program.Answer(DialogResult.OK)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_Residential.Service1Button.Text = "SERVICE MODE"))
             program.Ui(Sub()
                            Dim panel = ALLETO.My.MyProject.Forms.frmSeries_Residential
                            Assert.True(panel.Visible)
                            Assert.Equal("100", panel.ManualPosition1.Text)
-                           Assert.True(ALLETO.My.MyProject.Forms.frmServicePopUp.Visible)
+                           Assert.False(ALLETO.My.MyProject.Forms.frmServicePopUp.Visible)
                            Assert.Contains("service mode", ALLETO.My.MyProject.Forms.frmServicePopUp.ServiceMessage.Text)
-                           panel.UpdateForm()
                            Assert.True(panel.InServiceModeLED.Visible)
                            Assert.False(panel.Service1Button.Enabled)
                            Assert.False(ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_Stage1.Enabled)
