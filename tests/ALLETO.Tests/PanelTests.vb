@@ -103,13 +103,15 @@ Public Class PanelTests
             program.Answer(DialogResult.OK)
             ProgramFixture.WaitFor(Function() CheckBitParameter(6, 4) AndAlso Not CheckBitParameter(7, 2) AndAlso
                                        IsOutOfService(1) AndAlso Not obj(1).BoolValue AndAlso IsOutOfService(7) AndAlso Not obj(7).BoolValue)
+            ' The board opens the EEV fully: the wait pop-up goes and the warning shows.
+            program.Answer(DialogResult.OK)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_Residential.Service1Button.Text = "SERVICE MODE"))
             program.Ui(Sub()
                            Dim panel = ALLETO.My.MyProject.Forms.frmSeries_Residential
                            Assert.True(panel.Visible)
                            Assert.Equal("100", panel.ManualPosition1.Text)
-                           Assert.True(ALLETO.My.MyProject.Forms.frmServicePopUp.Visible)
+                           Assert.False(ALLETO.My.MyProject.Forms.frmServicePopUp.Visible)
                            Assert.Contains("service mode", ALLETO.My.MyProject.Forms.frmServicePopUp.ServiceMessage.Text)
-                           panel.UpdateForm()
                            Assert.True(panel.InServiceModeLED.Visible)
                            Assert.False(panel.Service1Button.Enabled)
                            Assert.False(ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_Stage1.Enabled)
@@ -203,8 +205,10 @@ Public Class PanelTests
     <Fact>
     Public Sub IcrSamplingWritesItsOnTimeAndOverridesTheIcr()
         Dim onTime = eepromparameters(28)
-        program.Ui(Sub() ALLETO.My.MyProject.Forms.frmSetICRSampling.Show())
-        ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR.Checked AndAlso
+        ' Its start is the button beside the ICR output in Digital Outputs.
+        program.Ui(Sub() program.Main.OutputsMenuItem.PerformClick())
+        program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDigitalOutputs.ICRSamplingButton))
+        ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.Visible AndAlso ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR.Checked AndAlso
                                                          ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR_OnTime.Text = CStr(onTime)))
         Try
             program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR_OnTime, "30"))
@@ -217,7 +221,10 @@ Public Class PanelTests
         Finally
             LeaveOverride(24)
             SetParameter(program, 28, onTime)
-            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmSetICRSampling.Hide())
+            program.Ui(Sub()
+                           ALLETO.My.MyProject.Forms.frmSetICRSampling.Hide()
+                           ALLETO.My.MyProject.Forms.frmDigitalOutputs.Hide()
+                       End Sub)
         End Try
     End Sub
 

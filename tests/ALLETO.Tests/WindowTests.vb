@@ -158,7 +158,34 @@ Public Class WindowTests
         Assert.Equal("stale", program.Ui(Function() Alarms().LPSMaxCount.Text))
         program.Ui(Sub() SendReadParameters())
         program.AssertShows(CStr(eepromparameters(59)), Function() Alarms().LPSMaxCount.Text)
+
+        ' Phase monitor 1 disabled (parameter 8 bit 0) while another tab shows: back on the Alarms
+        ' tab, the yellow lamp is on the screen, not the red LED it lies on.
+        Dim before = BoardParameters()
+        Try
+            program.Ui(Sub()
+                           Alarms().AlarmsTabControl.SelectedTab = Alarms().LimitsTab
+                           Alarms().LPSMaxCount.Text = "stale"
+                           ChangeParameterValue(8, before(8) And Not 1)
+                           SendReadParameters()
+                       End Sub)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text <> "stale"))
+            program.Ui(Sub() Alarms().AlarmsTabControl.SelectedIndex = 0)
+            Refreshed()
+            Assert.True(program.Ui(Function() ScreenColor(Alarms().LedDisablePM1)).G > 200)
+        Finally
+            program.Ui(Sub() Alarms().AlarmsTabControl.SelectedIndex = 0)
+            RestoreParameters(before)
+        End Try
     End Sub
+
+    ''' <summary>The colour on the screen at the middle of a control.</summary>
+    Private Shared Function ScreenColor(ByVal c As Control) As Drawing.Color
+        Using bmp As New Drawing.Bitmap(1, 1), g = Drawing.Graphics.FromImage(bmp)
+            g.CopyFromScreen(c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2)), Drawing.Point.Empty, New Drawing.Size(1, 1))
+            Return bmp.GetPixel(0, 0)
+        End Using
+    End Function
 
     Private Function Configuration() As frmConfiguration
         Return ALLETO.My.MyProject.Forms.frmConfiguration
@@ -199,6 +226,9 @@ Public Class WindowTests
             ProgramFixture.WaitFor(Function() program.Ui(Function() y2.SelectedIndex = 1))
             program.Ui(Sub() Commit(y2, 0))
             Assert.Equal(before(6), BoardParameters(6)(6))
+            ' Closing the page leaves the serial date (parameter 82) as it was.
+            program.Ui(Sub() Configuration().Close())
+            Assert.Equal(before(82), BoardParameters(82)(82))
         Finally
             RestoreParameters(before)
         End Try
@@ -410,6 +440,8 @@ Public Class WindowTests
                        ALLETO.My.MyProject.Forms.frmViewHP_ComW.Location = New Drawing.Point(120, 90)
                    End Sub)
         Try
+            ' The EEV row shows EEV1 (object 70), not ESX1.
+            ProgramFixture.WaitFor(Function() program.Ui(Function() Math.Abs(Val(ALLETO.My.MyProject.Forms.frmViewHP_ComW.ValueList.Items(9).SubItems(1).Text) - obj(70).SingleValue) < 2))
             Later(Sub() program.Main.SaveToolStripMenuItem.PerformClick())
             AnswerFileDialog(file)
             ProgramFixture.WaitFor(Function() IO.File.Exists(file))
