@@ -32,4 +32,79 @@ Public Class StartTests
         ProgramFixture.WaitFor(Function() CheckBit(obj(88).status, READY_FOR_PC_APP) AndAlso obj(84).IntValue = 2)
         Assert.Equal(401US, eepromparameters(126))
     End Sub
+
+    ' Each child window sets its MdiParent in its Load; on Mono the start keeps that from running
+    ' Load twice, leaving the window made for it unowned, or stacking it among the others while it
+    ' is still a top-level window (X11 errors).
+    <Fact>
+    Public Sub ChildWindowsLoadOnceKeepTheirWindowAndCloseWithoutX11Errors()
+        program.Connect()
+        Dim printed As New IO.StringWriter
+        Dim console = System.Console.Out
+        System.Console.SetOut(printed)
+        Try
+            program.Main.BeginInvoke(New Action(Sub() program.Main.ParametersToolStripMenuItem.PerformClick()))
+            program.Answer(DialogResult.Yes)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.MdiChildren.Any(Function(f) TypeOf f Is frmParameters)))
+            program.Ui(Sub()
+                           program.Main.EEV_PID_ParamtetersToolStripMenuItem.PerformClick()
+                           program.Main.AlarmsMenu.PerformClick()
+                           program.Main.ConfigurationToolStripMenuItem.PerformClick()
+                       End Sub)
+            program.Ui(Sub()
+                           ' Load ran once: the grid shows the board's parameters without a SYNC.
+                           Assert.Equal(CStr(eepromparameters(0)), CStr(ALLETO.My.MyProject.Forms.frmParameters.ParameterList.Item(1, 0).Value))
+                           For Each child In program.Main.MdiChildren
+                               Assert.True(child.IsHandleCreated, child.Name & " lost its window")
+                               child.Close()
+                           Next
+                       End Sub)
+            ' Xlib reports an error when the UI thread next reads the display.
+            Thread.Sleep(500)
+        Finally
+            System.Console.SetOut(console)
+        End Try
+        Assert.DoesNotContain("X11 Error", printed.ToString())
+    End Sub
+
+    ' The EEV PID window writes its values on the control's MouseUp, which Mono's arrows keep.
+    <Fact>
+    Public Sub SpinnerArrowClickReachesTheBoard()
+        program.Connect()
+        program.Ui(Sub() program.Main.EEV_PID_ParamtetersToolStripMenuItem.PerformClick())
+        Dim eev = program.Ui(Function() ALLETO.My.MyProject.Forms.frmEEVParameters)
+        ProgramFixture.WaitFor(Function() program.Ui(Function() eev.Visible AndAlso eev.EEV1_I.Value = eepromparameters(133)))
+        Dim before = program.Ui(Function() eepromparameters(133))
+        Try
+            ' A press and a release on the upper arrow, posted to the spinner as the mouse sends them.
+            program.Ui(Sub()
+                           Dim spinner = eev.EEV1_I.Controls.Cast(Of Control)().First(Function(c) Not TypeOf c Is TextBox)
+                           Dim msg = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+                           Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+                           For Each button In {(&H201, 1), (&H202, 0)}
+                               post.Invoke(Nothing, {spinner.Handle, [Enum].ToObject(msg, button.Item1), New IntPtr(button.Item2), New IntPtr(&H20002)})
+                           Next
+                       End Sub)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(133) = before + 1 AndAlso eev.Enabled), 30)
+        Finally
+            program.Ui(Sub() ChangeParameterValue(133, before))
+            ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(133) = before))
+            program.Ui(Sub() eev.Close())
+        End Try
+    End Sub
+
+    ' Mono draws nothing of a Label's line that is taller than the space inside its border.
+    <Fact>
+    Public Sub AtwcValueLabelsDrawTheirValues()
+        program.Connect()
+        program.Ui(Sub() program.Main.ATWCOperationToolStripMenuItem.PerformClick())
+        Dim lp = program.Ui(Function() ALLETO.My.MyProject.Forms.frmViewHP_ATWC.LPS1)
+        ProgramFixture.WaitFor(Function() program.Ui(Function()
+                                                         Using picture As New Drawing.Bitmap(lp.Width, lp.Height)
+                                                             lp.DrawToBitmap(picture, New Drawing.Rectangle(0, 0, lp.Width, lp.Height))
+                                                             Return Enumerable.Range(0, lp.Width * lp.Height).Select(Function(i) picture.GetPixel(i Mod lp.Width, i \ lp.Width)).Any(Function(c) c.B > 150 AndAlso c.R < 100 AndAlso c.G < 100)
+                                                         End Using
+                                                     End Function))
+        program.Ui(Sub() lp.FindForm().Close())
+    End Sub
 End Class

@@ -307,6 +307,9 @@ Public Class WindowTests
             AnswerFileDialog(file)
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.MdiChildren.Any(Function(f) f.Name = "frmViewHP_ComW")))
             program.Ui(Sub()
+                           ' Each window is asked for its handle, as its first paint does, before its place is read.
+                           Assert.NotEqual(IntPtr.Zero, Alarms().Handle)
+                           Assert.NotEqual(IntPtr.Zero, ALLETO.My.MyProject.Forms.frmViewHP_ComW.Handle)
                            Assert.Equal(New Drawing.Point(40, 30), Alarms().Location)
                            Assert.Equal(New Drawing.Point(120, 90), ALLETO.My.MyProject.Forms.frmViewHP_ComW.Location)
                            ALLETO.My.MyProject.Forms.frmViewHP_ComW.Close()
