@@ -7,13 +7,11 @@ Module GraphCommon
 
     ' The Load of every graph window: a child of the main window with its start stamp and values;
     ' Clear empties the chart, a click brings the window to the front, a double-click sends it
-    ' back. Mono may run Load twice, so the handlers are added once (the Clear button's Tag).
+    ' back.
     Sub GraphSetUp(f As Object, chart As DataVisualization.Charting.Chart, started As Label, clear As Button)
         f.MdiParent = frmJALNODEXMain
         started.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
         f.UpdateForm()
-        If clear.Tag IsNot Nothing Then Exit Sub
-        clear.Tag = chart
         AddHandler clear.Click, Sub() GraphClear(chart)
         For Each c As Control In New Control() {f, chart}
             AddHandler c.Click, Sub() f.BringToFront()

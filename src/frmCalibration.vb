@@ -15,8 +15,6 @@ Public Class frmCalibration
     Private Sub Calibration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         Dim i As Integer
-        ' Cleared first: under Mono, Load runs again when MdiParent is set.
-        CalList.Rows.Clear()
         For i = 0 To CalNames.Length - 1
             CalList.Rows.Add(CalNames(i))
             CalList.Rows(i).HeaderCell.Value = CType(CalIndex(i), String)

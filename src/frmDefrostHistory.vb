@@ -8,15 +8,11 @@ Public Class frmDefrostHistory
     Dim rxbuf As New List(Of Byte)
     ' Ticks in a row without a byte; the transfer is given up at frmDatalog.LOG_IDLE_TICKS.
     Dim IdleTicks As Integer
-    ' Set when Load has queued the first read.
-    Dim HistoryQueued As Boolean
 
     Private Sub frmDefrostHistory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         ' The history is read each time the window opens. (PerformClick does nothing before the
-        ' window is shown.) Under Mono, Load runs again when MdiParent is set: it is read once.
-        If HistoryQueued Then Exit Sub
-        HistoryQueued = True
+        ' window is shown.)
         RefreshButton_Click(Me, EventArgs.Empty)
         UpdateForm()
     End Sub

@@ -16,8 +16,6 @@ Public Class frmJumpers
 
     Private Sub frmJumpers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
-        ' Under Mono, Load runs again when MdiParent is set: the boxes are made once.
-        If BitBoxes.Count > 0 Then Exit Sub
         For bit As Integer = 0 To 15
             AddBitBox(Jumpers1Group, 6, bit, Names6(bit))
             AddBitBox(Jumpers2Group, 7, bit, Names7(bit))

@@ -12,8 +12,6 @@ Public Class frmSelfTest
     Private Sub SelfTest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         Dim i As Integer
-        ' Cleared first: under Mono, Load runs again when MdiParent is set.
-        TestList.Items.Clear()
         For i = 0 To TestNames.Length - 1
             TestList.Items.Add(TestNames(i)).SubItems.Add("")
         Next

@@ -12,8 +12,6 @@ Public Class frmViewHP_ComW
     Private Sub ViewHP_ComW_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         Dim i As Integer
-        ' Cleared first: under Mono, Load runs again when MdiParent is set.
-        ValueList.Items.Clear()
         For i = 0 To RowNames.Length - 1
             With ValueList.Items.Add(RowNames(i))
                 .UseItemStyleForSubItems = False

@@ -25,12 +25,11 @@ Public Class StartTests
         program.Ui(Sub() ALLETO.My.MyProject.Forms.frmWater_Lines.Close())
     End Sub
 
-
     ' Each child window sets its MdiParent in its Load; on Mono the start keeps that from running
     ' Load twice, leaving the window made for it unowned, or stacking it among the others while it
     ' is still a top-level window (X11 errors).
     <Fact>
-    Public Sub ChildWindowsLoadOnceKeepTheirWindowAndCloseWithoutX11Errors()
+    Public Sub ChildWindowsKeepTheirWindowAndCloseWithoutX11Errors()
         program.Connect()
         Dim printed As New IO.StringWriter
         Dim console = System.Console.Out
@@ -45,8 +44,6 @@ Public Class StartTests
                            program.Main.ConfigurationToolStripMenuItem.PerformClick()
                        End Sub)
             program.Ui(Sub()
-                           ' Load ran once: the grid shows the board's parameters without a SYNC.
-                           Assert.Equal(CStr(eepromparameters(0)), CStr(ALLETO.My.MyProject.Forms.frmParameters.ParameterList.Item(1, 0).Value))
                            For Each child In program.Main.MdiChildren
                                Assert.True(child.IsHandleCreated, child.Name & " lost its window")
                                child.Close()
@@ -84,20 +81,5 @@ Public Class StartTests
             ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(133) = before))
             program.Ui(Sub() eev.Close())
         End Try
-    End Sub
-
-    ' Mono draws nothing of a Label's line that is taller than the space inside its border.
-    <Fact>
-    Public Sub AtwcValueLabelsDrawTheirValues()
-        program.Connect()
-        program.Ui(Sub() program.Main.ATWCOperationToolStripMenuItem.PerformClick())
-        Dim lp = program.Ui(Function() ALLETO.My.MyProject.Forms.frmViewHP_ATWC.LPS1)
-        ProgramFixture.WaitFor(Function() program.Ui(Function()
-                                                         Using picture As New Drawing.Bitmap(lp.Width, lp.Height)
-                                                             lp.DrawToBitmap(picture, New Drawing.Rectangle(0, 0, lp.Width, lp.Height))
-                                                             Return Enumerable.Range(0, lp.Width * lp.Height).Select(Function(i) picture.GetPixel(i Mod lp.Width, i \ lp.Width)).Any(Function(c) c.B > 150 AndAlso c.R < 100 AndAlso c.G < 100)
-                                                         End Using
-                                                     End Function))
-        program.Ui(Sub() lp.FindForm().Close())
     End Sub
 End Class

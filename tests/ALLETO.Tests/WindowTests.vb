@@ -354,6 +354,13 @@ Public Class WindowTests
             program.Ui(Sub() PushComd("OP", "OP 17 0"))
             program.AssertShows("OFF", Function() view.S1_OnAlarm_Label.Text)
             program.AssertShows(FormatNumber(8.2, 1), Function() view.SH1_Value.Text)
+            ' LP1's value is drawn (blue text) in its bordered label.
+            Assert.True(program.Ui(Function()
+                                       Using picture As New Drawing.Bitmap(view.LPS1.Width, view.LPS1.Height)
+                                           view.LPS1.DrawToBitmap(picture, New Drawing.Rectangle(0, 0, view.LPS1.Width, view.LPS1.Height))
+                                           Return Enumerable.Range(0, view.LPS1.Width * view.LPS1.Height).Select(Function(i) picture.GetPixel(i Mod view.LPS1.Width, i \ view.LPS1.Width)).Any(Function(c) c.B > 150 AndAlso c.R < 100 AndAlso c.G < 100)
+                                       End Using
+                                   End Function))
         Finally
             program.Ui(Sub() PushComd("OP", "OP 17 1"))
             ProgramFixture.WaitFor(Function() obj(17).BoolValue)
@@ -366,13 +373,14 @@ Public Class WindowTests
         Dim before = BoardParameters()
         Later(Sub() program.Main.ParametersToolStripMenuItem.PerformClick())
         program.Answer(DialogResult.Yes)    ' the warning before the page opens
-        ' Under Mono the page opens without values (its Load runs twice); they come with the next read.
         Dim page As frmParameters = Nothing
         ProgramFixture.WaitFor(Function() program.Ui(Function()
                                                          page = program.Main.MdiChildren.OfType(Of frmParameters)().FirstOrDefault()
                                                          Return page IsNot Nothing AndAlso page.ParameterList.Rows.Count = 212
                                                      End Function))
         Try
+            ' The page opens with the board's values, without a SYNC.
+            Assert.Equal(CStr(eepromparameters(0)), program.Ui(Function() CStr(page.ParameterList.Item(1, 0).Value)))
             ' S2_TIMED_ON (row 23) typed as 7.
             Later(Sub()
                       page.ParameterList.CurrentCell = page.ParameterList.Item(1, 23)
