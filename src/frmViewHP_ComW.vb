@@ -41,10 +41,6 @@ Public Class frmViewHP_ComW
         Return GraphPressure(psig)
     End Function
 
-    Private Function Temp(ByVal f As Single, ByVal metric As Boolean) As String
-        Return GraphTemp(f, metric)
-    End Function
-
     ''' <summary>
     ''' Rewrites every value from obj on each call. Bit 9 of parameter 6 set means metric units.
     ''' </summary>
@@ -53,8 +49,8 @@ Public Class frmViewHP_ComW
         If ValueList.Items.Count < RowNames.Length Then Exit Sub
 
         Dim metric As Boolean = CheckBitParameter(6, 9)
-        Dim tUnit As String = IIf(metric, "°C", "°F")
-        Dim pUnit As String = IIf(metric, "kPa", "PSIG")
+        Dim tUnit As String = GraphTempUnits()
+        Dim pUnit As String = GraphPressureUnits()
 
         ' obj(5) set means cooling.
         If obj(5).BoolValue Then
@@ -77,19 +73,19 @@ Public Class frmViewHP_ComW
         ShowRow(4, GraphTempDiff(obj(37).setpoint), GraphTempDiff(obj(38).setpoint), tUnit)
 
         ' The condensing value is the setpoint of the evaporating object.
-        ShowRow(5, Temp(obj(68).SingleValue, metric), Temp(obj(69).SingleValue, metric), tUnit)
-        ShowRow(6, Temp(obj(68).setpoint, metric), Temp(obj(69).setpoint, metric), tUnit)
+        ShowRow(5, GraphTemp(obj(68).SingleValue), GraphTemp(obj(69).SingleValue), tUnit)
+        ShowRow(6, GraphTemp(obj(68).setpoint), GraphTemp(obj(69).setpoint), tUnit)
 
-        ShowRow(7, IIf(CheckTSFault(TS_FAULTS_E.TS1_FAULT), "NC", Temp(obj(37).SingleValue, metric)),
-                IIf(CheckTSFault(TS_FAULTS_E.TS2_FAULT), "NC", Temp(obj(38).SingleValue, metric)), tUnit)
+        ShowRow(7, IIf(CheckTSFault(TS_FAULTS_E.TS1_FAULT), "NC", GraphTemp(obj(37).SingleValue)),
+                IIf(CheckTSFault(TS_FAULTS_E.TS2_FAULT), "NC", GraphTemp(obj(38).SingleValue)), tUnit)
 
         ShowRow(8, FormatNumber(obj(56).SingleValue, 1), FormatNumber(obj(57).SingleValue, 1), "A")
         ShowRow(9, FormatNumber(obj(70).SingleValue, 1), FormatNumber(obj(71).SingleValue, 1), "%")
         ShowRow(10, FormatNumber(obj(74).SingleValue, 1), FormatNumber(obj(75).SingleValue, 1), "%")
 
         ' "NC" when the sensor is faulted or not enabled (bits 4 and 5 of parameter 9).
-        Dim iIn As String = Temp(obj(41).SingleValue, metric)
-        Dim iOut As String = Temp(obj(42).SingleValue, metric)
+        Dim iIn As String = GraphTemp(obj(41).SingleValue)
+        Dim iOut As String = GraphTemp(obj(42).SingleValue)
         If CheckTSFault(TS_FAULTS_E.I_IN_FAULT) Or (CheckBitParameter(9, 4) = False) Then iIn = "NC"
         If CheckTSFault(TS_FAULTS_E.I_OUT_FAULT) Or (CheckBitParameter(9, 5) = False) Then iOut = "NC"
         ShowRow(11, iIn, iOut, tUnit)
@@ -100,7 +96,7 @@ Public Class frmViewHP_ComW
             ShowRow(12, FormatNumber(CDbl(iOut) - CDbl(iIn), 1), "", tUnit)
         End If
 
-        ShowRow(13, Temp(obj(39).SingleValue, metric), "", tUnit)
+        ShowRow(13, GraphTemp(obj(39).SingleValue), "", tUnit)
         ShowRow(14, FormatNumber(obj(63).SingleValue, 0), "", "%")
     End Sub
 
