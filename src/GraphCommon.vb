@@ -61,6 +61,12 @@ Module GraphCommon
         Return FormatNumber(p, 1)
     End Function
 
+    ' A pressure parameter (whole psig), such as a cutout: in metric the absolute pressure in kPa.
+    Function GraphPressureParameter(psig As Integer) As String
+        If CheckBitParameter(6, 9) Then Return Format((psig + 14.7) * 6.89475729, "####")
+        Return CStr(psig)
+    End Function
+
     ' A pressure difference in psi: the kPa factor alone.
     Function GraphPressureDiff(d As Single) As String
         If CheckBitParameter(6, 9) Then Return Format(d * 6.89475729, "0")

@@ -49,10 +49,10 @@ Partial Public Class frmAlarms
         ' Parameters 55/56 (low) and 64/65 (high) are the heating and cooling trips, or on a WC
         ' unit the stage 1 and stage 2 trips. Otherwise both stages show the trip of the mode.
         If eepromparameters(0) = EnumModels.WC_Series Then
-            LPS1Cutout.Text = GraphPressure(eepromparameters(55))
-            LPS2Cutout.Text = GraphPressure(eepromparameters(56))
-            HPS1Cutout.Text = GraphPressure(eepromparameters(64))
-            HPS2Cutout.Text = GraphPressure(eepromparameters(65))
+            LPS1Cutout.Text = GraphPressureParameter(eepromparameters(55))
+            LPS2Cutout.Text = GraphPressureParameter(eepromparameters(56))
+            HPS1Cutout.Text = GraphPressureParameter(eepromparameters(64))
+            HPS2Cutout.Text = GraphPressureParameter(eepromparameters(65))
         Else
             If obj(84).IntValue = 3 Then
                 lowTrip = 56
@@ -61,9 +61,9 @@ Partial Public Class frmAlarms
                 lowTrip = 55
                 highTrip = 64
             End If
-            LPS1Cutout.Text = GraphPressure(eepromparameters(lowTrip))
+            LPS1Cutout.Text = GraphPressureParameter(eepromparameters(lowTrip))
             LPS2Cutout.Text = LPS1Cutout.Text
-            HPS1Cutout.Text = GraphPressure(eepromparameters(highTrip))
+            HPS1Cutout.Text = GraphPressureParameter(eepromparameters(highTrip))
             HPS2Cutout.Text = HPS1Cutout.Text
         End If
 

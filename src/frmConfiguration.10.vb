@@ -145,10 +145,10 @@ Partial Public Class frmConfiguration
         End If
 
         ' Pressure cutouts (55/56 low, 64/65 high trips), shown in kPa absolute when metric.
-        LPSCutoutHeat.Text = GraphPressure(eepromparameters(55))
-        LPSCutoutCool.Text = GraphPressure(eepromparameters(56))
-        HPSCutoutHeat.Text = GraphPressure(eepromparameters(64))
-        HPSCutoutCool.Text = GraphPressure(eepromparameters(65))
+        LPSCutoutHeat.Text = GraphPressureParameter(eepromparameters(55))
+        LPSCutoutCool.Text = GraphPressureParameter(eepromparameters(56))
+        HPSCutoutHeat.Text = GraphPressureParameter(eepromparameters(64))
+        HPSCutoutCool.Text = GraphPressureParameter(eepromparameters(65))
         UnitsLabel1.Text = GraphPressureUnits()
         UnitsLabel2.Text = UnitsLabel1.Text
 
