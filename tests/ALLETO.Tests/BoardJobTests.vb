@@ -11,12 +11,6 @@ Public Class BoardJobTests
         program = fixture
     End Sub
 
-    ''' <summary>Connects and waits until the board reports READY_FOR_PC_APP to the window.</summary>
-    Private Sub Online()
-        program.Connect()
-        ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.ManualOverrideButton.Enabled), 30)
-    End Sub
-
     ''' <summary>Waits until every queued command has been sent and its reply handled.</summary>
     Private Sub Drain()
         ProgramFixture.WaitFor(Function() program.Ui(Function() head = tail AndAlso Timerstate = T_STATE.TIMER_WAIT_POLLTIME), 60)
@@ -24,42 +18,8 @@ Public Class BoardJobTests
 
     ''' <summary>A mouse click on a check box button: it toggles, then raises Click.</summary>
     Private Sub Press(ByVal box As CheckBox)
-        program.Ui(Sub() GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, New Object() {EventArgs.Empty}))
+        program.Ui(Sub() program.Click(box))
     End Sub
-
-    ''' <summary>Clicks without waiting, for jobs that show a modal box.</summary>
-    Private Sub ClickLater(ByVal item As ToolStripItem)
-        program.Main.BeginInvoke(New Action(AddressOf item.PerformClick))
-    End Sub
-
-    ''' <summary>Answers the next message box not answered yet (several may follow each other).</summary>
-    Private Sub AnswerNext(ByVal result As DialogResult, Optional ByVal seconds As Integer = 20)
-        ProgramFixture.WaitFor(Function() program.Ui(Function()
-                                                         For Each form As Form In Application.OpenForms
-                                                             If form.Modal AndAlso form.GetType().Name = "MessageBoxForm" AndAlso form.DialogResult = DialogResult.None Then
-                                                                 form.DialogResult = result
-                                                                 Return True
-                                                             End If
-                                                         Next
-                                                         Return False
-                                                     End Function), seconds)
-    End Sub
-
-    ''' <summary>Writes back every parameter that differs from a snapshot and reads them again.</summary>
-    Private Sub RestoreParameters(ByVal saved As UShort())
-        program.Ui(Sub()
-                       For i = 0 To saved.Length - 1
-                           If eepromparameters(i) <> saved(i) Then ChangeParameterValue(i, saved(i))
-                       Next
-                       SendReadParameters()
-                   End Sub)
-        Drain()
-    End Sub
-
-    Private Function Snapshot() As UShort()
-        Drain()
-        Return program.Ui(Function() eepromparameters.Take(212).ToArray())
-    End Function
 
     Private Function AllOutOfService(ByVal value As Boolean) As Boolean
         Return Outputs.All(Function(i) IsOutOfService(i) = value)
@@ -67,7 +27,7 @@ Public Class BoardJobTests
 
     <Fact>
     Public Sub ConnectThenDisconnectLeavesManualModeAndClosesThePort()
-        Online()
+        program.Connect()
         Assert.Contains("GEN2 Connected COM 5", program.Ui(Function() program.Main.ConnectionStatus.Text))
         Assert.Equal(" ONLINE", program.Ui(Function() program.Main.OnLineLabel.Text))
         Assert.True(program.Main.SerialPort1.IsOpen)
@@ -84,14 +44,14 @@ Public Class BoardJobTests
         Assert.Equal(" OFFLINE", program.Ui(Function() program.Main.OnLineLabel.Text))
 
         ' The Z that leaving manual mode queues is never sent once the port closes: clear the board.
-        Online()
+        program.Connect()
         program.Ui(Sub() PushComd("Z", "Z"))
         ProgramFixture.WaitFor(Function() AllOutOfService(False))
     End Sub
 
     <Fact>
     Public Sub ManualOverrideTakesEachOutputOutOfServiceAndZClearsThem()
-        Online()
+        program.Connect()
         Press(program.Main.ManualOverrideButton)
         Assert.Equal(Drawing.Color.Yellow, program.Ui(Function() program.Main.ManualOverrideButton.BackColor))
         ProgramFixture.WaitFor(Function() AllOutOfService(True))
@@ -105,7 +65,7 @@ Public Class BoardJobTests
 
     <Fact>
     Public Sub UnitsButtonTogglesMetricOnTheBoard()
-        Online()
+        program.Connect()
         Drain()
         Dim metric = CheckBitParameter(6, 9)
         Try
@@ -124,7 +84,7 @@ Public Class BoardJobTests
 
     <Fact>
     Public Sub DatalogRateWritesParameter201()
-        Online()
+        program.Connect()
         ' The window selects the board's rate first (that change is not written back).
         ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.DatalogRate.SelectedIndex) >= 0)
         Drain()
@@ -144,13 +104,13 @@ Public Class BoardJobTests
 
     <Fact>
     Public Sub SetDateAndTimeSyncsTheBoardClock()
-        Online()
+        program.Connect()
         ' The board's clock is first put in 2001, which the status bar flags in red.
         program.Ui(Sub() PushComd("WF", "WF 10 20 30 15 6 2001"))
         ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.BoardDateAndTime.Text).Contains("06/15/2001 10:2"))
         ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.BoardDateAndTime.BackColor) = Drawing.Color.Red)
 
-        ClickLater(program.Main.SetDateAndTimeToolStripMenuItem)
+        program.Later(AddressOf program.Main.SetDateAndTimeToolStripMenuItem.PerformClick)
         program.Answer(DialogResult.OK)
         Dim today = DateTime.Now.ToString("MM/dd/yyyy", Inv)
         ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.BoardDateAndTime.Text).Contains("GEN2 Date and Time: " & today))
@@ -159,8 +119,8 @@ Public Class BoardJobTests
 
     <Fact>
     Public Sub FactoryDefaultsReloadsTheBoardAndConfiguresIt()
-        Online()
-        Dim saved = Snapshot()
+        program.Connect()
+        Dim saved = program.BoardParameters()
         program.Ui(Sub() PushComd("RN", "RN 58"))
         program.Ui(Sub() PushComd("RU", "RU 58"))
         Drain()
@@ -170,10 +130,10 @@ Public Class BoardJobTests
             Drain()
             Assert.Equal(5US, eepromparameters(201))
 
-            ClickLater(program.Main.FactoryDefaultsToolStripMenuItem)
-            AnswerNext(DialogResult.Yes)    ' reset?
-            AnswerNext(DialogResult.OK)     ' clock synced
-            AnswerNext(DialogResult.OK)     ' reset done
+            program.Later(AddressOf program.Main.FactoryDefaultsToolStripMenuItem.PerformClick)
+            program.Answer(DialogResult.Yes)    ' reset?
+            program.Answer(DialogResult.OK)     ' clock synced
+            program.Answer(DialogResult.OK)     ' reset done
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.ParametersLED.Image Is program.Main.RedOn16.Image))
             ' 3 s later the parameters are read, 3 s after that the model is configured as ATW and
             ' 5 s later read back, which turns the LED green.
@@ -187,17 +147,17 @@ Public Class BoardJobTests
                            PushComd("WN", "WN 58 " & name)
                            PushComd("WU", "WU 58 " & unit)
                        End Sub)
-            RestoreParameters(saved)
+            program.RestoreParameters(saved)
         End Try
-        Assert.Equal(saved, eepromparameters.Take(212).ToArray())
+        Assert.Equal(saved.Take(212), eepromparameters.Take(212))
     End Sub
 
     <Fact>
     Public Sub FirmwareUpdateRestartsTheBoardAndTheProgramReconnects()
-        Online()
-        Dim saved = Snapshot()
+        program.Connect()
+        Dim saved = program.BoardParameters()
         Try
-            ClickLater(program.Main.FirmwareUpdateToolStripMenuItem)
+            program.Later(AddressOf program.Main.FirmwareUpdateToolStripMenuItem.PerformClick)
             program.Answer(DialogResult.Yes)
             ' The compressor outputs are taken out of service before the board is told to restart.
             ProgramFixture.WaitFor(Function() IsOutOfService(1) AndAlso IsOutOfService(7) AndAlso IsOutOfService(8))
@@ -211,46 +171,43 @@ Public Class BoardJobTests
             ProgramFixture.WaitFor(Function() program.Ui(Function() Application.OpenForms.OfType(Of frmExportDatalogPopUp).Count = 0))
 
             ' Reconnected, the board reports its outputs back in service: it restarted.
-            Online()
+            program.Connect()
             ProgramFixture.WaitFor(Function() Not IsOutOfService(1) AndAlso Not IsOutOfService(7) AndAlso Not IsOutOfService(8))
             Assert.True(CheckBitParameter(6, 3))
         Finally
-            Online()
-            RestoreParameters(saved)
+            program.Connect()
+            program.RestoreParameters(saved)
         End Try
     End Sub
 
     <Fact>
     Public Sub PowerOnResetRestartsTheBoard()
-        Online()
-        ClickLater(program.Main.PORToolStripMenuItem)
+        program.Connect()
+        program.Later(AddressOf program.Main.PORToolStripMenuItem.PerformClick)
         Try
-            AnswerNext(DialogResult.Yes)
-            AnswerNext(DialogResult.OK)    ' in progress, wait for the next box
+            program.Answer(DialogResult.Yes)
+            program.Answer(DialogResult.OK)    ' in progress, wait for the next box
             ProgramFixture.WaitFor(Function() IsOutOfService(1) AndAlso IsOutOfService(7) AndAlso IsOutOfService(8))
             ' P goes out after 5 s, the port is dropped 4 s later and Connect is held off meanwhile.
             ProgramFixture.WaitFor(Function() Not program.Main.SerialPort1.IsOpen, 60)
             Assert.False(program.Ui(Function() program.Main.ConnectButton.Enabled))
-            AnswerNext(DialogResult.OK, 60)    ' 25 s later: has been reset, you may reconnect
+            program.Answer(DialogResult.OK, 60)    ' 25 s later: has been reset, you may reconnect
             Assert.True(program.Ui(Function() program.Main.ConnectButton.Enabled))
         Finally
             program.Ui(Sub() program.Main.ConnectButton.Enabled = True)
         End Try
 
-        Online()
+        program.Connect()
         ProgramFixture.WaitFor(Function() Not IsOutOfService(1) AndAlso Not IsOutOfService(7) AndAlso Not IsOutOfService(8))
     End Sub
 
     <Fact>
     Public Sub StageEnableDisableWritesParameter7Bits()
-        Online()
-        Dim saved = Snapshot()
+        program.Connect()
+        Dim saved = program.BoardParameters()
         Try
             ' Stage 2 is offered on a two-stage unit only.
-            program.Ui(Sub()
-                           ChangeParameterValue(6, SetBitParameter(6, 12))
-                           SendReadParameters()
-                       End Sub)
+            program.SetParameter(6, SetBitParameter(6, 12))
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.Stage2EnableDisableToolStripMenuItem.Available))
             Dim stage1 = CheckBitParameter(7, 8)
             Assert.Equal("Stage 1 Enable/Disable", program.Ui(Function() program.Main.Stage1EnableDisableToolStripMenuItem.Text))
@@ -268,21 +225,21 @@ Public Class BoardJobTests
             Assert.Equal(stage1, CheckBitParameter(7, 9))
             Assert.Equal(True, CheckBitParameter(7, 10))
         Finally
-            RestoreParameters(saved)
+            program.RestoreParameters(saved)
         End Try
     End Sub
 
     <Fact>
     Public Sub ExportToDasylabWritesTheEevPositionsEveryFiveSeconds()
-        Online()
+        program.Connect()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "dasylab-" & Guid.NewGuid().ToString("N") & ".txt")
         Try
-            ClickLater(program.Main.ExportToDasylabToolStripMenuItem)
+            program.Later(AddressOf program.Main.ExportToDasylabToolStripMenuItem.PerformClick)
             ' The save dialog: type the file name and press Save, then confirm creating the file.
             ProgramFixture.WaitFor(Function() program.Ui(Function()
                                                              Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.GetType().Name = "DialogForm")
                                                              If dialog Is Nothing Then Return False
-                                                             Dim controls = Descendants(dialog).ToList()
+                                                             Dim controls = ProgramFixture.AllControls(dialog).ToList()
                                                              controls.OfType(Of ComboBox).First(Function(c) c.Text.StartsWith("GEN2 to Dasylab")).Text = file
                                                              Dim save = controls.OfType(Of Button).First(Function(b) b.Text.Contains("Save"))
                                                              save.BeginInvoke(New Action(AddressOf save.PerformClick))
@@ -311,7 +268,7 @@ Public Class BoardJobTests
 
     <Fact>
     Public Sub DebugModeShowsTheLinkSpeedAndDebugStatus()
-        Online()
+        program.Connect()
         Dim reads = ParameterChanged
         Try
             program.Ui(Sub() program.Main.DebugModeToolStripMenuItem.PerformClick())
@@ -341,8 +298,8 @@ Public Class BoardJobTests
 
     <Fact>
     Public Sub WindowsCascadeCloseAllAndExit()
-        Online()
-        Dim saved = Snapshot()
+        program.Connect()
+        Dim saved = program.BoardParameters()
         program.Ui(Sub()
                        program.Main.SelfTestToolStripMenuItem.PerformClick()
                        program.Main.StageStatsToolStripMenuItem.PerformClick()
@@ -358,7 +315,7 @@ Public Class BoardJobTests
         program.AssertShows(0, Function() program.Main.MdiChildren.Length)
         ' Under Mono closing a window validates its boxes, and Configuration then rewrites parameter 82.
         Drain()
-        RestoreParameters(saved)
+        program.RestoreParameters(saved)
 
         ' Exit closes the main window; the close is turned down here so the program goes on.
         Dim reason As CloseReason? = Nothing
@@ -375,23 +332,14 @@ Public Class BoardJobTests
         Assert.True(program.Ui(Function() program.Main.Visible))
     End Sub
 
-    Private Shared Iterator Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each d In Descendants(c)
-                Yield d
-            Next
-        Next
-    End Function
-
     <Fact>
     Public Sub MissingReplyShowsCommsTimeoutAndPollingGoesOn()
-        Online()
-        Process.Start("kill", "-STOP " & program.Board.Id).WaitForExit()
+        program.Connect()
+        program.Signal("STOP")
         Try
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.CommsTimeoutLabel.Visible))
         Finally
-            Process.Start("kill", "-CONT " & program.Board.Id).WaitForExit()
+            program.Signal("CONT")
         End Try
         ' The board's clock shows up again, twice, in the status bar.
         Dim shown = program.Ui(Function() program.Main.BoardDateAndTime.Text)

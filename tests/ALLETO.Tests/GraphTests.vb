@@ -27,8 +27,7 @@ Public Class GraphTests
 
     ''' <summary>Clicks the main window's Units button (a CheckBox, which has no PerformClick).</summary>
     Private Sub ClickUnits()
-        program.Ui(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-                       .Invoke(program.Main.UnitsButton, New Object() {EventArgs.Empty}))
+        program.Ui(Sub() program.Click(program.Main.UnitsButton))
     End Sub
 
     ''' <summary>Puts away a window the test opened; the menu shows it again.</summary>

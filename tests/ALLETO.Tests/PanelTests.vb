@@ -8,27 +8,11 @@ Public Class PanelTests
     Public Sub New(ByVal fixture As ProgramFixture)
         program = fixture
         program.Connect()
-        ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.ManualOverrideButton.Enabled))
-    End Sub
-
-    ''' <summary>Clicks a control as the user does (it must be enabled); on the UI thread.</summary>
-    Private Shared Sub Click(ByVal c As Control)
-        Assert.True(c.Enabled, c.Name & " is not enabled")
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Types into a box (or, not typed, puts the text there) and presses Enter, which sends it; on the UI thread.</summary>
-    Private Shared Sub Enter(ByVal box As TextBox, ByVal text As String, Optional ByVal typed As Boolean = True)
-        box.FindForm().Activate()
-        box.Focus()
-        box.Text = text
-        box.Modified = typed
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyPressEventArgs(ChrW(13))})
     End Sub
 
     ''' <summary>Types an entry the box must refuse: a message box appears and nothing is sent.</summary>
     Private Sub EnterRefused(ByVal box As Func(Of TextBox), ByVal text As String)
-        Dim done = program.Main.BeginInvoke(New Action(Sub() Enter(box(), text)))
+        Dim done = program.Main.BeginInvoke(New Action(Sub() program.Enter(box(), text)))
         program.Answer(DialogResult.OK)
         program.Main.EndInvoke(done)
     End Sub
@@ -41,34 +25,15 @@ Public Class PanelTests
         Next
     End Sub
 
-    ''' <summary>Clicks an A_ box to manual and waits until the board and the box show it out of service.</summary>
-    Private Sub Override(ByVal i As Integer, ByVal a As Func(Of CheckBox))
-        program.Ui(Sub() Click(a()))
-        ProgramFixture.WaitFor(Function() IsOutOfService(i) AndAlso program.Ui(Function() Not a().Checked))
-    End Sub
-
-    Private Sub ManualOverride(ByVal isOn As Boolean)
-        program.Ui(Sub() If program.Main.ManualOverrideButton.Checked <> isOn Then Click(program.Main.ManualOverrideButton))
-    End Sub
-
-    ''' <summary>Writes a parameter as the program does and waits until it has been read back.</summary>
-    Private Shared Sub SetParameter(ByVal program As ProgramFixture, ByVal i As Integer, ByVal v As UShort)
-        program.Ui(Sub()
-                       ChangeParameterValue(i, v)
-                       SendReadParameters()
-                   End Sub)
-        ProgramFixture.WaitFor(Function() eepromparameters(i) = v)
-    End Sub
-
     ''' <summary>Leaves manual override (Z puts every object back in service) and waits for the board.</summary>
     Private Sub LeaveOverride(ByVal ParamArray objects As Integer())
-        ManualOverride(False)
+        program.ManualOverride(False)
         ProgramFixture.WaitFor(Function() objects.All(Function(i) Not IsOutOfService(i)))
     End Sub
 
     <Fact>
     Public Sub ResidentialPanelShowsTheBoardAndOverridesASensorAndACall()
-        SetParameter(program, 0, EnumModels.R_Series)
+        program.SetParameter(0, EnumModels.R_Series)
         ProgramFixture.WaitFor(Function() Unit_Model = EnumModels.R_Series)
         Try
             program.Ui(Sub() program.Main.ControlPanelToolStripMenuItem.PerformClick())
@@ -77,29 +42,29 @@ Public Class PanelTests
                 Math.Abs(Val(ALLETO.My.MyProject.Forms.frmSeries_Residential.LPS1.Text) - obj(51).SingleValue) < 5))
             Assert.False(program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_Residential.A_LPS1.Enabled))
 
-            ManualOverride(True)
-            Override(51, Function() ALLETO.My.MyProject.Forms.frmSeries_Residential.A_LPS1)
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmSeries_Residential.LPS1, "200"))
+            program.ManualOverride(True)
+            program.Override(51, Function() ALLETO.My.MyProject.Forms.frmSeries_Residential.A_LPS1)
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmSeries_Residential.LPS1, "200"))
             ProgramFixture.WaitFor(Function() obj(51).SingleValue = 200)
             ' Y1 is taken over by the override with its present value; clicking its box switches it.
             ProgramFixture.WaitFor(Function() IsOutOfService(1) AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_Residential.T_Y1.Checked = obj(1).BoolValue))
             Dim y1 = obj(1).BoolValue
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmSeries_Residential.T_Y1))
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmSeries_Residential.T_Y1))
             ProgramFixture.WaitFor(Function() obj(1).BoolValue = Not y1 AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_Residential.T_Y1.Checked) = Not y1)
         Finally
             LeaveOverride(51, 1)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmSeries_Residential.Hide())
-            SetParameter(program, 0, EnumModels.Wcom)
+            program.SetParameter(0, EnumModels.Wcom)
         End Try
     End Sub
 
     <Fact>
     Public Sub ResidentialService1ModePutsTheBoardInTestAndStopsTheCalls()
         Dim options = eepromparameters(6), status = eepromparameters(7)
-        SetParameter(program, 0, EnumModels.R_Series)
+        program.SetParameter(0, EnumModels.R_Series)
         ProgramFixture.WaitFor(Function() Unit_Model = EnumModels.R_Series)
         Try
-            program.Main.BeginInvoke(New Action(Sub() program.Main.Stage1ServiceToolStripMenuItem.PerformClick()))
+            program.Later(Sub() program.Main.Stage1ServiceToolStripMenuItem.PerformClick())
             program.Answer(DialogResult.OK)
             ProgramFixture.WaitFor(Function() CheckBitParameter(6, 4) AndAlso Not CheckBitParameter(7, 2) AndAlso
                                        IsOutOfService(1) AndAlso Not obj(1).BoolValue AndAlso IsOutOfService(7) AndAlso Not obj(7).BoolValue)
@@ -117,15 +82,15 @@ Public Class PanelTests
                            Assert.False(ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_Stage1.Enabled)
                        End Sub)
         Finally
-            SetParameter(program, 6, options)
-            SetParameter(program, 7, status)
+            program.SetParameter(6, options)
+            program.SetParameter(7, status)
             program.Ui(Sub() PushComd("Z", "Z"))
             ProgramFixture.WaitFor(Function() Not IsOutOfService(1) AndAlso Not IsOutOfService(7))
             program.Ui(Sub()
                            ALLETO.My.MyProject.Forms.frmServicePopUp.Hide()
                            ALLETO.My.MyProject.Forms.frmSeries_Residential.Hide()
                        End Sub)
-            SetParameter(program, 0, EnumModels.Wcom)
+            program.SetParameter(0, EnumModels.Wcom)
         End Try
     End Sub
 
@@ -135,9 +100,9 @@ Public Class PanelTests
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmDigitalInputs.Visible AndAlso
                                                          ALLETO.My.MyProject.Forms.frmDigitalInputs.PM1.Checked AndAlso Not ALLETO.My.MyProject.Forms.frmDigitalInputs.PM2.Checked))
         Try
-            ManualOverride(True)
-            Override(12, Function() ALLETO.My.MyProject.Forms.frmDigitalInputs.A_PM2)
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDigitalInputs.PM2))
+            program.ManualOverride(True)
+            program.Override(12, Function() ALLETO.My.MyProject.Forms.frmDigitalInputs.A_PM2)
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmDigitalInputs.PM2))
             ProgramFixture.WaitFor(Function() obj(12).BoolValue)
             program.AssertShows(True, Function() ALLETO.My.MyProject.Forms.frmDigitalInputs.PM2.Checked)
         Finally
@@ -152,9 +117,9 @@ Public Class PanelTests
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmDigitalOutputs.Visible AndAlso
                                                          ALLETO.My.MyProject.Forms.frmDigitalOutputs.Stage1.Checked AndAlso Not ALLETO.My.MyProject.Forms.frmDigitalOutputs.RV1.Checked))
         Try
-            ManualOverride(True)
-            Override(19, Function() ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_RV1)
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDigitalOutputs.RV1))
+            program.ManualOverride(True)
+            program.Override(19, Function() ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_RV1)
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmDigitalOutputs.RV1))
             ProgramFixture.WaitFor(Function() obj(19).BoolValue)
             program.AssertShows(True, Function() ALLETO.My.MyProject.Forms.frmDigitalOutputs.RV1.Checked)
         Finally
@@ -168,9 +133,9 @@ Public Class PanelTests
         program.Ui(Sub() program.Main.PWMChannelsToolStripMenuItem.PerformClick())
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmPWMChannels.Visible AndAlso ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3.Text = "0.0"))
         Try
-            ManualOverride(True)
-            Override(65, Function() ALLETO.My.MyProject.Forms.frmPWMChannels.A_PWM_3)
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3, "55"))
+            program.ManualOverride(True)
+            program.Override(65, Function() ALLETO.My.MyProject.Forms.frmPWMChannels.A_PWM_3)
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3, "55"))
             ProgramFixture.WaitFor(Function() obj(65).SingleValue = 55)
             program.AssertShows("Man", Function() ALLETO.My.MyProject.Forms.frmPWMChannels.A_PWM_3.Text)
         Finally
@@ -187,16 +152,16 @@ Public Class PanelTests
                                                          ALLETO.My.MyProject.Forms.frmIndoorFan.FHS_G.Text = CStr(eepromparameters(74)) AndAlso
                                                          ALLETO.My.MyProject.Forms.frmIndoorFan.FanState.Text = "OFF"))
         Try
-            ManualOverride(True)
-            Override(64, Function() ALLETO.My.MyProject.Forms.frmIndoorFan.A_FAN)
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmIndoorFan.FanSpeed, "40"))
+            program.ManualOverride(True)
+            program.Override(64, Function() ALLETO.My.MyProject.Forms.frmIndoorFan.A_FAN)
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmIndoorFan.FanSpeed, "40"))
             ProgramFixture.WaitFor(Function() obj(64).SingleValue = 40)
             program.AssertShows("ON", Function() ALLETO.My.MyProject.Forms.frmIndoorFan.FanState.Text)
             ' The table takes the speeds Configuration writes, up to 2500.
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmIndoorFan.FHS_MAX, "2500"))
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmIndoorFan.FHS_MAX, "2500"))
             program.AssertShows(2500US, Function() eepromparameters(73))
         Finally
-            SetParameter(program, 73, max)
+            program.SetParameter(73, max)
             LeaveOverride(64)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmIndoorFan.Hide())
         End Try
@@ -207,20 +172,20 @@ Public Class PanelTests
         Dim onTime = eepromparameters(28)
         ' Its start is the button beside the ICR output in Digital Outputs.
         program.Ui(Sub() program.Main.OutputsMenuItem.PerformClick())
-        program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDigitalOutputs.ICRSamplingButton))
+        program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmDigitalOutputs.ICRSamplingButton))
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.Visible AndAlso ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR.Checked AndAlso
                                                          ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR_OnTime.Text = CStr(onTime)))
         Try
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR_OnTime, "30"))
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR_OnTime, "30"))
             ProgramFixture.WaitFor(Function() eepromparameters(28) = 30)
-            ManualOverride(True)
-            Override(24, Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.A_ICR)
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR))
+            program.ManualOverride(True)
+            program.Override(24, Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.A_ICR)
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR))
             ProgramFixture.WaitFor(Function() Not obj(24).BoolValue)
             program.AssertShows(False, Function() ALLETO.My.MyProject.Forms.frmSetICRSampling.ICR.Checked)
         Finally
             LeaveOverride(24)
-            SetParameter(program, 28, onTime)
+            program.SetParameter(28, onTime)
             program.Ui(Sub()
                            ALLETO.My.MyProject.Forms.frmSetICRSampling.Hide()
                            ALLETO.My.MyProject.Forms.frmDigitalOutputs.Hide()
@@ -231,7 +196,7 @@ Public Class PanelTests
     <Fact>
     Public Sub SetpointsShowTheTanksAndStoreCelsiusSetpointsInFahrenheit()
         Dim source = eepromparameters(11), heat = eepromparameters(12)
-        SetParameter(program, 11, 2)
+        program.SetParameter(11, 2)
         Try
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.SetpointsToolStripMenuItem.Available))
             program.Ui(Sub() program.Main.SetpointsToolStripMenuItem.PerformClick())
@@ -240,39 +205,39 @@ Public Class PanelTests
                 ALLETO.My.MyProject.Forms.frmSetpointControl.Y1A_SetHeat.Text = FormatNumber(heat, 1)))
             ' In °C, 20 is stored as 68 °F.
             program.Ui(Sub()
-                           Click(ALLETO.My.MyProject.Forms.frmSetpointControl.SetpointsUnitsButton)
-                           Enter(ALLETO.My.MyProject.Forms.frmSetpointControl.Y1A_SetHeat, "20")
+                           program.Click(ALLETO.My.MyProject.Forms.frmSetpointControl.SetpointsUnitsButton)
+                           program.Enter(ALLETO.My.MyProject.Forms.frmSetpointControl.Y1A_SetHeat, "20")
                        End Sub)
             ProgramFixture.WaitFor(Function() eepromparameters(12) = 68)
-            ManualOverride(True)
-            Override(61, Function() ALLETO.My.MyProject.Forms.frmSetpointControl.A_HotTank)
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmSetpointControl.HotTank, "50"))
+            program.ManualOverride(True)
+            program.Override(61, Function() ALLETO.My.MyProject.Forms.frmSetpointControl.A_HotTank)
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmSetpointControl.HotTank, "50"))
             ProgramFixture.WaitFor(Function() obj(61).SingleValue = 122)
             program.AssertShows("Man", Function() ALLETO.My.MyProject.Forms.frmSetpointControl.A_HotTank.Text)
         Finally
             LeaveOverride(61)
             program.Ui(Sub()
-                           If Not ALLETO.My.MyProject.Forms.frmSetpointControl.SetpointsUnitsButton.Checked Then Click(ALLETO.My.MyProject.Forms.frmSetpointControl.SetpointsUnitsButton)
+                           If Not ALLETO.My.MyProject.Forms.frmSetpointControl.SetpointsUnitsButton.Checked Then program.Click(ALLETO.My.MyProject.Forms.frmSetpointControl.SetpointsUnitsButton)
                            ALLETO.My.MyProject.Forms.frmSetpointControl.Hide()
                        End Sub)
-            SetParameter(program, 12, heat)
-            SetParameter(program, 11, source)
+            program.SetParameter(12, heat)
+            program.SetParameter(11, source)
         End Try
     End Sub
 
     <Fact>
     Public Sub PoolRoomShowsTheRoomAndOverridesTheHumidity()
         Dim source = eepromparameters(10)
-        SetParameter(program, 10, 2)
+        program.SetParameter(10, 2)
         Try
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.PoolRoomControlToolStripMenuItem.Available))
             program.Ui(Sub() program.Main.PoolRoomControlToolStripMenuItem.PerformClick())
             ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.Visible AndAlso
                 Math.Abs(Val(ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomTemp.Text) - obj(93).SingleValue) < 1 AndAlso
                 ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRHSetpoint.Text = FormatNumber(eepromparameters(209) / 100, 1)))
-            ManualOverride(True)
-            Override(94, Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.A_RoomRH)
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "65"))
+            program.ManualOverride(True)
+            program.Override(94, Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.A_RoomRH)
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "65"))
             ProgramFixture.WaitFor(Function() obj(94).SingleValue = 65)
             ' Reopened in Man the box shows the board's value, a refused entry gives way to it and
             ' text the user did not type is not sent.
@@ -281,34 +246,34 @@ Public Class PanelTests
             ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH.Text) = "65.0")
             EnterRefused(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "101")
             ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH.Text) = "65.0")
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "10", False))
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmPoolRoomControl.RoomRH, "10", False))
             NextPolls()
             Assert.Equal(65.0F, obj(94).SingleValue)
         Finally
             LeaveOverride(94)
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmPoolRoomControl.Hide())
-            SetParameter(program, 10, source)
+            program.SetParameter(10, source)
         End Try
     End Sub
 
     <Fact>
     Public Sub PoolRoomWizardFindsTheRoomSensorAndEnablesIt()
         Dim source = eepromparameters(10), enables = eepromparameters(195), baud = eepromparameters(196), parity = eepromparameters(197)
-        SetParameter(program, 10, 2)
-        SetParameter(program, 195, CUShort(enables And Not 1))
+        program.SetParameter(10, 2)
+        program.SetParameter(195, CUShort(enables And Not 1))
         Try
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.PoolRoomControlToolStripMenuItem.Available))
             program.Ui(Sub() program.Main.PoolRoomControlToolStripMenuItem.PerformClick())
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmPoolRoomControl.ConfigureBAPISTAT4Button))
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmPoolRoomControl.ConfigureBAPISTAT4Button))
             ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.ConfigureBAPISTAT4Button.Enabled), 60)
             Assert.Equal("Device OK", program.Ui(Function() ALLETO.My.MyProject.Forms.frmPoolRoomControl.BAPISTAT4ConfigText.Text))
             ProgramFixture.WaitFor(Function() CheckBitParameter(195, 0) AndAlso eepromparameters(196) = 1920)
         Finally
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmPoolRoomControl.Hide())
-            SetParameter(program, 195, enables)
-            SetParameter(program, 196, baud)
-            SetParameter(program, 197, parity)
-            SetParameter(program, 10, source)
+            program.SetParameter(195, enables)
+            program.SetParameter(196, baud)
+            program.SetParameter(197, parity)
+            program.SetParameter(10, source)
         End Try
     End Sub
 
@@ -322,8 +287,8 @@ Public Class PanelTests
         program.Ui(Sub() program.Main.PWMChannelsToolStripMenuItem.PerformClick())
         program.Ui(Sub() ALLETO.My.MyProject.Forms.frmSetICRSampling.Show())
         Try
-            ManualOverride(True)
-            Override(65, Function() ALLETO.My.MyProject.Forms.frmPWMChannels.A_PWM_3)
+            program.ManualOverride(True)
+            program.Override(65, Function() ALLETO.My.MyProject.Forms.frmPWMChannels.A_PWM_3)
             EnterRefused(Function() ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3, "101")
             EnterRefused(Function() ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3, "-1")
             EnterRefused(Function() ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3, "5-5")
@@ -333,11 +298,11 @@ Public Class PanelTests
             Assert.Equal(0.0F, obj(65).SingleValue)
             Assert.Equal(onTime, eepromparameters(28))
             ' The edge values themselves are taken.
-            program.Ui(Sub() Enter(ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3, "100"))
+            program.Ui(Sub() program.Enter(ALLETO.My.MyProject.Forms.frmPWMChannels.PWM_3, "100"))
             ProgramFixture.WaitFor(Function() obj(65).SingleValue = 100)
         Finally
             LeaveOverride(65)
-            SetParameter(program, 28, onTime)
+            program.SetParameter(28, onTime)
             program.Ui(Sub()
                            ALLETO.My.MyProject.Forms.frmPWMChannels.Hide()
                            ALLETO.My.MyProject.Forms.frmSetICRSampling.Hide()

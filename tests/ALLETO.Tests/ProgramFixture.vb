@@ -42,8 +42,12 @@ Public Class ProgramFixture
     End Sub
 
     Public Sub StopBoard()
-        Process.Start("kill", "-TERM " & Board.Id).WaitForExit()
+        Signal("TERM")
         Board.WaitForExit(10000)
+    End Sub
+
+    Public Sub Signal(ByVal name As String)
+        Process.Start("kill", "-" & name & " " & Board.Id).WaitForExit()
     End Sub
 
     ''' <summary>Runs on the UI thread; a UI thread that doesn't answer in a minute fails the test.</summary>
@@ -77,13 +81,14 @@ Public Class ProgramFixture
         Assert.Equal(expected, Ui(shown))
     End Sub
 
-    ''' <summary>Clicks Connect unless the program is online, and waits for the parameters.</summary>
+    ''' <summary>Clicks Connect unless the program is online, and waits for the parameters and until the board reports READY_FOR_PC_APP to the window.</summary>
     Public Sub Connect()
         If Ui(Function() Main.ConnectButton.Text) = "Connect" Then
             WaitFor(Function() IO.File.Exists(IO.Path.Combine(Folder, "COM5.pnp")))
             Ui(Sub() Main.ConnectButton.PerformClick())
         End If
         WaitFor(Function() Ui(Function() Main.OnLineLabel.Text.Contains("ONLINE")) AndAlso sizeofparameters > 0, 30)
+        WaitFor(Function() Ui(Function() Main.ManualOverrideButton.Enabled), 30)
     End Sub
 
     ''' <summary>Clicks Disconnect if the program is online, and waits until the port is closed.</summary>
@@ -92,18 +97,103 @@ Public Class ProgramFixture
         WaitFor(Function() Not Main.SerialPort1.IsOpen)
     End Sub
 
-    ''' <summary>Answers the message box that the program shows, with the given button.</summary>
-    Public Sub Answer(ByVal result As DialogResult)
+    ''' <summary>Answers the next message box the program shows, not answered yet (several may follow each other), with the given button.</summary>
+    Public Sub Answer(ByVal result As DialogResult, Optional ByVal seconds As Integer = 20)
         WaitFor(Function() Ui(Function()
                                   For Each form As Form In Application.OpenForms
-                                      If form.Modal AndAlso form.GetType().Name = "MessageBoxForm" Then
+                                      If form.Modal AndAlso form.GetType().Name = "MessageBoxForm" AndAlso form.DialogResult = DialogResult.None Then
                                           form.DialogResult = result
                                           Return True
                                       End If
                                   Next
                                   Return False
-                              End Function))
+                              End Function), seconds)
     End Sub
+
+    ''' <summary>Runs an action on the UI thread without waiting, for one that shows a modal box.</summary>
+    Public Sub Later(ByVal action As Action)
+        Main.BeginInvoke(action)
+    End Sub
+
+    ''' <summary>Clicks a control as the user does (it must be enabled; a check box toggles first); on the UI thread.</summary>
+    Public Sub Click(ByVal c As Control)
+        Assert.True(c.Enabled, c.Name & " is not enabled")
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Types into a box (or, not typed, puts the text there) and presses Enter, which sends it; on the UI thread.</summary>
+    Public Sub Enter(ByVal box As TextBox, ByVal text As String, Optional ByVal typed As Boolean = True)
+        box.FindForm().Activate()
+        box.Focus()
+        box.Text = text
+        box.Modified = typed
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    Public Sub ManualOverride(ByVal isOn As Boolean)
+        Ui(Sub() If Main.ManualOverrideButton.Checked <> isOn Then Click(Main.ManualOverrideButton))
+    End Sub
+
+    ''' <summary>Clicks an A_ box to manual and waits until the board and the box show it out of service.</summary>
+    Public Sub Override(ByVal i As Integer, ByVal a As Func(Of CheckBox))
+        Ui(Sub() Click(a()))
+        WaitFor(Function() IsOutOfService(i) AndAlso Ui(Function() Not a().Checked))
+    End Sub
+
+    ''' <summary>Runs an action on the UI thread and waits for the parameter read-back that follows it (RP raises ParameterChanged).</summary>
+    Public Sub WaitForReadBack(ByVal action As Action)
+        Dim before = ParameterChanged
+        Ui(action)
+        WaitFor(Function() ParameterChanged <> before AndAlso head = tail AndAlso Not HoldPoll)
+    End Sub
+
+    ''' <summary>Writes a parameter as the program does and waits until it has been read back.</summary>
+    Public Sub SetParameter(ByVal i As Integer, ByVal v As UShort)
+        WaitForReadBack(Sub()
+                            ChangeParameterValue(i, v)
+                            SendReadParameters()
+                        End Sub)
+    End Sub
+
+    ''' <summary>Waits until the command queue is empty and no write or read is pending.</summary>
+    Public Sub Idle()
+        WaitFor(Function() Ui(Function() head = tail AndAlso Not HoldPoll), 60)
+    End Sub
+
+    ''' <summary>
+    ''' The board's parameters, read afresh: the local copy of i is first spoiled, so a value
+    ''' that still shows afterwards came back from the board.
+    ''' </summary>
+    Public Function BoardParameters(Optional ByVal spoil As Integer = -1) As UShort()
+        Idle()
+        Dim moved = Ui(Function()
+                           If spoil >= 0 Then eepromparameters(spoil) = eepromparameters(spoil) Xor &H5A5AUS
+                           SendReadParameters()
+                           Return ParameterChanged
+                       End Function)
+        WaitFor(Function() ParameterChanged <> moved, 30)
+        Return Ui(Function() CType(eepromparameters.Clone(), UShort()))
+    End Function
+
+    ''' <summary>Writes back every parameter that differs from before, and checks the board holds them.</summary>
+    Public Sub RestoreParameters(ByVal before As UShort())
+        Dim now = BoardParameters()
+        Ui(Sub()
+               For i = 0 To sizeofparameters - 1
+                   If now(i) <> before(i) Then ChangeParameterValue(i, before(i))
+               Next
+           End Sub)
+        Assert.Equal(before.Take(sizeofparameters), BoardParameters().Take(sizeofparameters))
+    End Sub
+
+    Public Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each d In AllControls(c)
+                Yield d
+            Next
+        Next
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         StopBoard()

@@ -35,7 +35,7 @@ Public Class StartTests
         Dim console = System.Console.Out
         System.Console.SetOut(printed)
         Try
-            program.Main.BeginInvoke(New Action(Sub() program.Main.ParametersToolStripMenuItem.PerformClick()))
+            program.Later(Sub() program.Main.ParametersToolStripMenuItem.PerformClick())
             program.Answer(DialogResult.Yes)
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.MdiChildren.Any(Function(f) TypeOf f Is frmParameters)))
             program.Ui(Sub()
@@ -77,8 +77,7 @@ Public Class StartTests
                        End Sub)
             ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(133) = before + 1 AndAlso eev.Enabled), 30)
         Finally
-            program.Ui(Sub() ChangeParameterValue(133, before))
-            ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(133) = before))
+            program.SetParameter(133, before)
             program.Ui(Sub() eev.Close())
         End Try
     End Sub

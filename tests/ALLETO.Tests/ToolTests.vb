@@ -9,12 +9,6 @@ Public Class ToolTests
         program.Connect()
     End Sub
 
-    ''' <summary>Clicks a control as the user does (it must be enabled); on the UI thread.</summary>
-    Private Shared Sub Click(ByVal c As Control)
-        Assert.True(c.Enabled, c.Name & " is not enabled")
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     Private Function LastCommand() As String
         Return program.Ui(Function() program.Main.LastCommand.Text)
     End Function
@@ -26,15 +20,10 @@ Public Class ToolTests
         ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.BoardDateAndTime.Text) <> before)
     End Sub
 
-    ''' <summary>Waits for the parameter read-back that follows a write (RP raises ParameterChanged).</summary>
-    Private Shared Sub WaitForReadBack(ByVal before As UShort)
-        ProgramFixture.WaitFor(Function() ParameterChanged <> before AndAlso head = tail AndAlso Not HoldPoll)
-    End Sub
-
     <Fact>
     Public Sub DatalogReadListsTheBoardRecordsAndPollingGoesOn()
         program.Ui(Sub() program.Main.DatalogPageToolStripMenuItem.PerformClick())
-        program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
+        program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
         ProgramFixture.WaitFor(Function() DataLogInProgress)
         ProgramFixture.WaitFor(Function() Not DataLogInProgress)
         ' The stand-in keeps one record a minute for the last 30 minutes or more.
@@ -67,17 +56,17 @@ Public Class ToolTests
     <Fact>
     Public Sub LogTransferThatStopsMidwayGivesThePortBack()
         program.Ui(Sub() program.Main.DatalogPageToolStripMenuItem.PerformClick())
-        Signal("STOP")
+        program.Signal("STOP")
         Try
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
             ' The data log timer runs the transfer: Stop is enabled on its first tick.
             ProgramFixture.WaitFor(Function() DataLogInProgress AndAlso program.Ui(Function() ALLETO.My.MyProject.Forms.frmDatalog.StopButton.Enabled))
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDatalog.StopButton))
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmDatalog.StopButton))
             Assert.False(DataLogInProgress)
             Assert.True(program.Ui(Function() program.Main.Timer1.Enabled))
             ProgramFixture.WaitFor(Function() LastCommand().EndsWith(": K"))
 
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmDatalog.ReadButton))
             ProgramFixture.WaitFor(Function() DataLogInProgress, 30)
             ProgramFixture.WaitFor(Function() Not DataLogInProgress, 30)
             Assert.True(program.Ui(Function() program.Main.Timer1.Enabled AndAlso ALLETO.My.MyProject.Forms.frmDatalog.ReadButton.Enabled))
@@ -86,17 +75,13 @@ Public Class ToolTests
         Finally
             ProgramFixture.WaitFor(Function() Not DataLogInProgress, 30)
             program.Disconnect()
-            Signal("KILL")
+            program.Signal("KILL")
             program.Board.WaitForExit()
             program.StartBoard()
             program.Connect()
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmDatalog.Hide())
         End Try
         AssertPolling()
-    End Sub
-
-    Private Sub Signal(ByVal name As String)
-        Process.Start("kill", "-" & name & " " & program.Board.Id).WaitForExit()
     End Sub
 
     <Fact>
@@ -108,14 +93,14 @@ Public Class ToolTests
                        f.SlaveAddress.Text = "13"
                        f.RegisterAddress.Text = "320"
                        f.RegisterCount.Text = "3"
-                       Click(f.ReadButton)
+                       program.Click(f.ReadButton)
                    End Sub)
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.StatusLabel.Text) = "Read done")
         Assert.Equal(New String() {"00320:  00013  (0x000D)", "00321:  00000  (0x0000)", "00322:  19200  (0x4B00)"}, program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.RegistersListBox.Items.Cast(Of String)().ToArray()))
         ' A slave that doesn't answer (99) leaves nothing to read, not the registers read before.
         program.Ui(Sub()
                        ALLETO.My.MyProject.Forms.frmModbusGeneric.SlaveAddress.Text = "99"
-                       Click(ALLETO.My.MyProject.Forms.frmModbusGeneric.ReadButton)
+                       program.Click(ALLETO.My.MyProject.Forms.frmModbusGeneric.ReadButton)
                    End Sub)
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.StatusLabel.Text) = "Read done")
         Assert.Equal(New String() {"00320:  00000  (0x0000)", "00321:  00000  (0x0000)", "00322:  00000  (0x0000)"}, program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.RegistersListBox.Items.Cast(Of String)().ToArray()))
@@ -155,15 +140,11 @@ Public Class ToolTests
         Dim original = eepromparameters(6)
         Assert.False(CheckBitParameter(6, 3))
         Try
-            Dim before = ParameterChanged
-            program.Ui(Sub() Click(box()))
-            WaitForReadBack(before)
+            program.WaitForReadBack(Sub() program.Click(box()))
             Assert.Equal(CUShort(original Or 8), eepromparameters(6))
             ProgramFixture.WaitFor(Function() program.Ui(Function() box().Checked AndAlso ALLETO.My.MyProject.Forms.frmJumpers.Jumpers1Group.Text.EndsWith("= " & (original Or 8))))
         Finally
-            Dim before = ParameterChanged
-            program.Ui(Sub() If box().Checked Then Click(box()))
-            WaitForReadBack(before)
+            program.WaitForReadBack(Sub() If box().Checked Then program.Click(box()))
             Assert.Equal(original, eepromparameters(6))
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmJumpers.Hide())
         End Try
@@ -176,27 +157,23 @@ Public Class ToolTests
         program.Ui(Sub() program.Main.SetAuxiliaryDelaysToolStripMenuItem.PerformClick())
         Dim original = {eepromparameters(23), eepromparameters(24), eepromparameters(25)}
         Try
-            Dim before = ParameterChanged
-            program.Ui(Sub()
-                           ALLETO.My.MyProject.Forms.frmSetStage2.S2TimedOn.Value = 7
-                           Click(ALLETO.My.MyProject.Forms.frmSetStage2.SetButton)
-                           ALLETO.My.MyProject.Forms.frmSetAirAUX.AuxStage1Delay.Value = 11
-                           ALLETO.My.MyProject.Forms.frmSetAirAUX.AuxStage2Delay.Value = 13
-                           Click(ALLETO.My.MyProject.Forms.frmSetAirAUX.SetButton)
-                       End Sub)
-            WaitForReadBack(before)
+            program.WaitForReadBack(Sub()
+                                        ALLETO.My.MyProject.Forms.frmSetStage2.S2TimedOn.Value = 7
+                                        program.Click(ALLETO.My.MyProject.Forms.frmSetStage2.SetButton)
+                                        ALLETO.My.MyProject.Forms.frmSetAirAUX.AuxStage1Delay.Value = 11
+                                        ALLETO.My.MyProject.Forms.frmSetAirAUX.AuxStage2Delay.Value = 13
+                                        program.Click(ALLETO.My.MyProject.Forms.frmSetAirAUX.SetButton)
+                                    End Sub)
             Assert.Equal(New UShort() {7, 11, 13}, {eepromparameters(23), eepromparameters(24), eepromparameters(25)})
         Finally
-            Dim before = ParameterChanged
-            program.Ui(Sub()
-                           For i = 0 To 2
-                               ChangeParameterValue(23 + i, original(i))
-                           Next
-                           SendReadParameters()
-                           ALLETO.My.MyProject.Forms.frmSetStage2.Hide()
-                           ALLETO.My.MyProject.Forms.frmSetAirAUX.Hide()
-                       End Sub)
-            WaitForReadBack(before)
+            program.WaitForReadBack(Sub()
+                                        For i = 0 To 2
+                                            ChangeParameterValue(23 + i, original(i))
+                                        Next
+                                        SendReadParameters()
+                                        ALLETO.My.MyProject.Forms.frmSetStage2.Hide()
+                                        ALLETO.My.MyProject.Forms.frmSetAirAUX.Hide()
+                                    End Sub)
             Assert.Equal(original, {eepromparameters(23), eepromparameters(24), eepromparameters(25)})
         End Try
     End Sub
@@ -208,24 +185,17 @@ Public Class ToolTests
         Dim grid = Function() ALLETO.My.MyProject.Forms.frmCalibration.CalList
         Dim original = eepromparameters(191)
         Try
-            Dim before = ParameterChanged
-            program.Ui(Sub()
-                           grid().CurrentCell = grid().Item(1, 7)    ' Outdoor in, parameter 191
-                           grid().BeginEdit(True)
-                           grid().EditingControl.Text = "-3"
-                           grid().EndEdit()
-                       End Sub)
-            WaitForReadBack(before)
+            program.WaitForReadBack(Sub()
+                                        grid().CurrentCell = grid().Item(1, 7)    ' Outdoor in, parameter 191
+                                        grid().BeginEdit(True)
+                                        grid().EditingControl.Text = "-3"
+                                        grid().EndEdit()
+                                    End Sub)
             Assert.Equal(65533US, eepromparameters(191))
             program.AssertShows(Of Object)(-3.0F, Function() grid().Item(1, 7).Value)
         Finally
-            Dim before = ParameterChanged
-            program.Ui(Sub()
-                           ChangeParameterValue(191, original)
-                           SendReadParameters()
-                           ALLETO.My.MyProject.Forms.frmCalibration.Close()
-                       End Sub)
-            WaitForReadBack(before)
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmCalibration.Close())
+            program.SetParameter(191, original)
             Assert.Equal(original, eepromparameters(191))
         End Try
     End Sub
@@ -236,7 +206,7 @@ Public Class ToolTests
         Try
             program.Ui(Sub()
                            ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1Target.Text = "37"
-                           Click(ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1GoButton)
+                           program.Click(ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1GoButton)
                        End Sub)
             ProgramFixture.WaitFor(Function() IsOutOfService(OBJECT_INDEX_E.EEV1_POS) AndAlso obj(OBJECT_INDEX_E.EEV1_POS).SingleValue = 37)
             program.AssertShows(FormatNumber(37, 1), Function() ALLETO.My.MyProject.Forms.frmEEV_Test.EEV1Position.Text)
@@ -269,7 +239,7 @@ Public Class ToolTests
         Try
             Assert.Equal(102, program.Ui(Function() list().Rows.Count))
             ' Object 96 is named by the board only (CABINET_TEMP on the stand-in).
-            program.Ui(Sub() Click(ALLETO.My.MyProject.Forms.frmObjects.ReadNamesButton))
+            program.Ui(Sub() program.Click(ALLETO.My.MyProject.Forms.frmObjects.ReadNamesButton))
             program.AssertShows("CABINET_TEMP", Function() CStr(list().Rows(96).Cells(1).Value), 60)
         Finally
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmObjects.Close())
@@ -298,21 +268,11 @@ Public Class ToolTests
         Dim original = eepromparameters(101)
         Try
             ' Stage 2 run hours are parameter 101.
-            Dim before = ParameterChanged
-            program.Ui(Sub()
-                           ChangeParameterValue(101, 42)
-                           SendReadParameters()
-                       End Sub)
-            WaitForReadBack(before)
+            program.SetParameter(101, 42)
             program.AssertShows("42", Function() ALLETO.My.MyProject.Forms.frmStageStats.S2RunHours.Text)
         Finally
-            Dim before = ParameterChanged
-            program.Ui(Sub()
-                           ChangeParameterValue(101, original)
-                           SendReadParameters()
-                           ALLETO.My.MyProject.Forms.frmStageStats.Close()
-                       End Sub)
-            WaitForReadBack(before)
+            program.SetParameter(101, original)
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmStageStats.Close())
         End Try
     End Sub
 End Class

@@ -27,48 +27,11 @@ Public Class WindowTests
         GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
-    ''' <summary>A mouse click on a control (a check box toggles first); on the UI thread.</summary>
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Types into a box, presses Enter and moves on with Tab, as the user does; on the UI thread.</summary>
-    Private Shared Sub TypeIn(ByVal box As TextBox, ByVal text As String)
-        box.FindForm().Activate()
-        box.Focus()
-        box.Text = text
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+    Private Sub TypeIn(ByVal box As TextBox, ByVal text As String)
+        program.Enter(box, text)
         box.FindForm().SelectNextControl(box, True, True, True, True)
     End Sub
-
-    Private Sub ManualOverride(ByVal isOn As Boolean)
-        program.Ui(Sub() If program.Main.ManualOverrideButton.Checked <> isOn Then Click(program.Main.ManualOverrideButton))
-    End Sub
-
-    ''' <summary>Runs an action on the UI thread without waiting, for one that shows a modal box.</summary>
-    Private Sub Later(ByVal action As Action)
-        program.Main.BeginInvoke(action)
-    End Sub
-
-    ''' <summary>Waits until the command queue is empty and no write or read is pending.</summary>
-    Private Sub Idle()
-        ProgramFixture.WaitFor(Function() program.Ui(Function() head = tail AndAlso Not HoldPoll), 60)
-    End Sub
-
-    ''' <summary>
-    ''' The board's parameters, read afresh: the local copy of i is first spoiled, so a value
-    ''' that still shows afterwards came back from the board.
-    ''' </summary>
-    Private Function BoardParameters(Optional ByVal spoil As Integer = -1) As UShort()
-        Idle()
-        Dim moved = program.Ui(Function()
-                                   If spoil >= 0 Then eepromparameters(spoil) = eepromparameters(spoil) Xor &H5A5AUS
-                                   SendReadParameters()
-                                   Return ParameterChanged
-                               End Function)
-        ProgramFixture.WaitFor(Function() ParameterChanged <> moved, 30)
-        Return program.Ui(Function() CType(eepromparameters.Clone(), UShort()))
-    End Function
 
     ''' <summary>Waits until the windows have been refreshed once more (after the next timer read).</summary>
     Private Sub Refreshed()
@@ -76,17 +39,6 @@ Public Class WindowTests
         ProgramFixture.WaitFor(Function() Not SysTimers.SequenceEqual(timers))
         program.Ui(Sub()
                    End Sub)
-    End Sub
-
-    ''' <summary>Writes back every parameter that differs from before, and checks the board holds them.</summary>
-    Private Sub RestoreParameters(ByVal before As UShort())
-        Dim now = BoardParameters()
-        program.Ui(Sub()
-                       For i = 0 To sizeofparameters - 1
-                           If now(i) <> before(i) Then ChangeParameterValue(i, before(i))
-                       Next
-                   End Sub)
-        Assert.Equal(before.Take(sizeofparameters), BoardParameters().Take(sizeofparameters))
     End Sub
 
     Private Function Alarms() As frmAlarms
@@ -115,7 +67,7 @@ Public Class WindowTests
     <Fact>
     Public Sub ResetStage1ResetsTheCountTimersAndWritesParameter7Bit4()
         OpenAlarms()
-        Dim before = BoardParameters()
+        Dim before = program.BoardParameters()
         program.Ui(Sub()
                        For Each t In Stage1Timers.Concat({32})
                            PushComd("WT", "WT " & t & " 5000")
@@ -123,26 +75,26 @@ Public Class WindowTests
                    End Sub)
         ProgramFixture.WaitFor(Function() Stage1Timers.Concat({32}).All(Function(t) SysTimers(t) >= 5000))
         Try
-            Later(Sub() Alarms().ResetStage1Button.PerformClick())
+            program.Later(Sub() Alarms().ResetStage1Button.PerformClick())
             program.Answer(DialogResult.OK)    ' the warning shown for this model
             ProgramFixture.WaitFor(Function() Stage1Timers.All(Function(t) SysTimers(t) < 600))
             Assert.True(SysTimers(32) >= 5000)
             ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LP1_Count_Timer.Text = TimeToStrMins(SysTimers(30)) AndAlso Alarms().LP2_Count_Timer.Text.Length >= 5))
-            Assert.True(CheckBit(BoardParameters(7)(7), 4))
+            Assert.True(CheckBit(program.BoardParameters(7)(7), 4))
         Finally
             program.Ui(Sub()
                            For Each t In Stage1Timers.Concat({32})
                                PushComd("WT", "WT " & t & " 0")
                            Next
                        End Sub)
-            RestoreParameters(before)
+            program.RestoreParameters(before)
         End Try
     End Sub
 
     <Fact>
     Public Sub AlarmsRebuildsParameterPartsOnlyWhenParametersMoved()
         OpenAlarms()
-        Idle()
+        program.Idle()
         ' Maxima and disable LEDs as the board's parameters give them (8 = 255, 9 = 251, 195 = 64).
         ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text = CStr(eepromparameters(59))))
         program.Ui(Sub()
@@ -161,7 +113,7 @@ Public Class WindowTests
 
         ' Phase monitor 1 disabled (parameter 8 bit 0) while another tab shows: back on the Alarms
         ' tab, the yellow lamp is on the screen, not the red LED it lies on.
-        Dim before = BoardParameters()
+        Dim before = program.BoardParameters()
         Try
             program.Ui(Sub()
                            Alarms().AlarmsTabControl.SelectedTab = Alarms().LimitsTab
@@ -175,7 +127,7 @@ Public Class WindowTests
             Assert.True(program.Ui(Function() ScreenColor(Alarms().LedDisablePM1)).G > 200)
         Finally
             program.Ui(Sub() Alarms().AlarmsTabControl.SelectedIndex = 0)
-            RestoreParameters(before)
+            program.RestoreParameters(before)
         End Try
     End Sub
 
@@ -199,7 +151,7 @@ Public Class WindowTests
     <Fact>
     Public Sub ConfigurationShowsTheBoardAndWritesADropDownChange()
         OpenConfiguration()
-        Idle()
+        program.Idle()
         ' The stand-in is a single-stage Wcom 120 on R410A, controlled by signals, firmware 4.01.
         program.Ui(Sub()
                        Dim f = Configuration()
@@ -214,23 +166,23 @@ Public Class WindowTests
 
         ' Y2 cooling disabled is bit 14 of parameter 6.
         Dim y2 = program.Ui(Function() Find(Of ComboBox)(Configuration(), "Y2CoolDisabledDropBox"))
-        Dim before = BoardParameters()
+        Dim before = program.BoardParameters()
         Try
             program.Ui(Sub() Commit(y2, 1))
-            Dim board = BoardParameters(6)
+            Dim board = program.BoardParameters(6)
             Assert.True(CheckBit(board(6), 14))
             Assert.Equal(before(6) Or (1 << 14), board(6))
             ' The drop-down shows what came back, even after a stale local choice.
             program.Ui(Sub() y2.SelectedIndex = 0)
-            BoardParameters()
+            program.BoardParameters()
             ProgramFixture.WaitFor(Function() program.Ui(Function() y2.SelectedIndex = 1))
             program.Ui(Sub() Commit(y2, 0))
-            Assert.Equal(before(6), BoardParameters(6)(6))
+            Assert.Equal(before(6), program.BoardParameters(6)(6))
             ' Closing the page leaves the serial date (parameter 82) as it was.
             program.Ui(Sub() Configuration().Close())
-            Assert.Equal(before(82), BoardParameters(82)(82))
+            Assert.Equal(before(82), program.BoardParameters(82)(82))
         Finally
-            RestoreParameters(before)
+            program.RestoreParameters(before)
         End Try
     End Sub
 
@@ -238,31 +190,31 @@ Public Class WindowTests
     <Fact>
     Public Sub FutureUseModelsGetTheirOwnBranches()
         OpenConfiguration()
-        Dim before = BoardParameters()
+        Dim before = program.BoardParameters()
         Dim names = program.Ui(Function() {obj(OBJECT_INDEX_E.AI0).devName, obj(OBJECT_INDEX_E.AI2).devName})
         Try
             ' APC is written as a PC: the pool/PC limits (12 = 80) and MODBUS control (10 = 2).
-            Later(Sub() Commit(Configuration().ModelSeriesDropBox, Configuration().ModelSeriesDropBox.Items.IndexOf("APC - Future Use")))
-            Dim board = BoardParameters()
+            program.Later(Sub() Commit(Configuration().ModelSeriesDropBox, Configuration().ModelSeriesDropBox.Items.IndexOf("APC - Future Use")))
+            Dim board = program.BoardParameters()
             Assert.Equal(12US, board(0))
             Assert.Equal(80US, board(12))
             Assert.Equal(2US, board(10))
             Assert.Equal(1US, board(195))
             ' ATWC writes the four extra EEV groups 138 to 149 as ATW2 does.
             program.Ui(Sub() ChangeParameterValue(139, 7))
-            Later(Sub() Commit(Configuration().ModelSeriesDropBox, Configuration().ModelSeriesDropBox.Items.IndexOf("ATWC - Future Use")))
-            board = BoardParameters()
+            program.Later(Sub() Commit(Configuration().ModelSeriesDropBox, Configuration().ModelSeriesDropBox.Items.IndexOf("ATWC - Future Use")))
+            board = program.BoardParameters()
             Assert.Equal(5US, board(0))
             Assert.Equal(140US, board(12))
             Assert.Equal(40US, board(139))
             Assert.Equal(12US, board(195))
         Finally
-            RestoreParameters(before)
+            program.RestoreParameters(before)
             program.Ui(Sub()
                            PushComd("WN", "WN " & CInt(OBJECT_INDEX_E.AI0) & " " & names(0))
                            PushComd("WN", "WN " & CInt(OBJECT_INDEX_E.AI2) & " " & names(1))
                        End Sub)
-            Idle()
+            program.Idle()
         End Try
     End Sub
 
@@ -274,7 +226,7 @@ Public Class WindowTests
     Public Sub EEVParametersEditIsWrittenAfterTheDelay()
         program.Ui(Sub() program.Main.EEV_PID_ParamtetersToolStripMenuItem.PerformClick())
         ProgramFixture.WaitFor(Function() program.Ui(Function() EEV().Visible AndAlso program.Main.MdiChildren.Contains(EEV())))
-        Dim before = BoardParameters()
+        Dim before = program.BoardParameters()
         Refreshed()
         ' Its fields show the board's EEV 1 terms (132 = P, 133 = I, 134 = D).
         program.Ui(Sub()
@@ -293,11 +245,11 @@ Public Class WindowTests
             Assert.True(DateTime.Now - edited > TimeSpan.FromSeconds(2.5))
             ProgramFixture.WaitFor(Function() program.Ui(Function() EEV().Enabled))
             ' Every field is written back on the tick: only the edited one may change on the board.
-            Dim board = BoardParameters(133)
+            Dim board = program.BoardParameters(133)
             Dim changed = Enumerable.Range(0, sizeofparameters).Where(Function(i) board(i) <> before(i)).ToArray()
             Assert.Equal({133}, changed)
         Finally
-            RestoreParameters(before)
+            program.RestoreParameters(before)
         End Try
     End Sub
 
@@ -311,18 +263,25 @@ Public Class WindowTests
         program.Ui(Sub() panel.S1amps.Text = "x")
         ProgramFixture.WaitFor(Function() program.Ui(Function() panel.S1amps.Text <> "x"))
         ' In Manual Override, LPS1 put in manual and typed in reaches the board.
+        OverrideAndTypeIn(panel, 51, panel.A_LPS1, panel.LPS1, 200)
+    End Sub
+
+    ''' <summary>
+    ''' In Manual Override, puts object i in manual with its A_ box and types a value into its box,
+    ''' which must reach the board while the A_ box shows Man; then leaves the override and closes the window.
+    ''' </summary>
+    Private Sub OverrideAndTypeIn(ByVal window As Form, ByVal i As Integer, ByVal auto As CheckBox, ByVal box As TextBox, ByVal value As Integer)
         Try
-            ManualOverride(True)
-            program.Ui(Sub() Click(panel.A_LPS1))
-            ProgramFixture.WaitFor(Function() IsOutOfService(51) AndAlso program.Ui(Function() Not panel.A_LPS1.Checked))
-            program.Ui(Sub() TypeIn(panel.LPS1, "200"))
-            ProgramFixture.WaitFor(Function() obj(51).SingleValue = 200)
-            program.AssertShows("Man", Function() panel.A_LPS1.Text)
+            program.ManualOverride(True)
+            program.Override(i, Function() auto)
+            program.Ui(Sub() TypeIn(box, CStr(value)))
+            ProgramFixture.WaitFor(Function() obj(i).SingleValue = value)
+            program.AssertShows("Man", Function() auto.Text)
         Finally
-            ManualOverride(False)
+            program.ManualOverride(False)
             ' Closed only once it shows Auto again: under Mono closing validates the box, which sends it in manual.
-            ProgramFixture.WaitFor(Function() Not IsOutOfService(51) AndAlso program.Ui(Function() panel.A_LPS1.Checked))
-            program.Ui(Sub() panel.Close())
+            ProgramFixture.WaitFor(Function() Not IsOutOfService(i) AndAlso program.Ui(Function() auto.Checked))
+            program.Ui(Sub() window.Close())
         End Try
     End Sub
 
@@ -330,18 +289,7 @@ Public Class WindowTests
     Public Sub WaterLinesOverrideSetsALoopTemperature()
         program.Ui(Sub() program.Main.Water_LinesToolStripMenuItem.PerformClick())
         Dim lines = program.Ui(Function() ALLETO.My.MyProject.Forms.frmWater_Lines)
-        Try
-            ManualOverride(True)
-            program.Ui(Sub() Click(lines.A_O_IN))
-            ProgramFixture.WaitFor(Function() IsOutOfService(43) AndAlso program.Ui(Function() Not lines.A_O_IN.Checked))
-            program.Ui(Sub() TypeIn(lines.O_IN, "70"))
-            ProgramFixture.WaitFor(Function() obj(43).SingleValue = 70)
-            program.AssertShows("Man", Function() lines.A_O_IN.Text)
-        Finally
-            ManualOverride(False)
-            ProgramFixture.WaitFor(Function() Not IsOutOfService(43) AndAlso program.Ui(Function() lines.A_O_IN.Checked))
-            program.Ui(Sub() lines.Close())
-        End Try
+        OverrideAndTypeIn(lines, 43, lines.A_O_IN, lines.O_IN, 70)
     End Sub
 
     <Fact>
@@ -370,8 +318,8 @@ Public Class WindowTests
 
     <Fact>
     Public Sub ParametersPageEditIsWrittenAndReadBack()
-        Dim before = BoardParameters()
-        Later(Sub() program.Main.ParametersToolStripMenuItem.PerformClick())
+        Dim before = program.BoardParameters()
+        program.Later(Sub() program.Main.ParametersToolStripMenuItem.PerformClick())
         program.Answer(DialogResult.Yes)    ' the warning before the page opens
         Dim page As frmParameters = Nothing
         ProgramFixture.WaitFor(Function() program.Ui(Function()
@@ -382,36 +330,36 @@ Public Class WindowTests
             ' The page opens with the board's values, without a SYNC.
             Assert.Equal(CStr(eepromparameters(0)), program.Ui(Function() CStr(page.ParameterList.Item(1, 0).Value)))
             ' S2_TIMED_ON (row 23) typed as 7.
-            Later(Sub()
-                      page.ParameterList.CurrentCell = page.ParameterList.Item(1, 23)
-                      page.ParameterList.BeginEdit(True)
-                      page.ParameterList.EditingControl.Text = "7"
-                      page.ParameterList.EndEdit()
-                  End Sub)
+            program.Later(Sub()
+                              page.ParameterList.CurrentCell = page.ParameterList.Item(1, 23)
+                              page.ParameterList.BeginEdit(True)
+                              page.ParameterList.EditingControl.Text = "7"
+                              page.ParameterList.EndEdit()
+                          End Sub)
             program.Answer(DialogResult.OK)    ' parameters have been updated
-            Assert.Equal(7US, BoardParameters(23)(23))
+            Assert.Equal(7US, program.BoardParameters(23)(23))
             program.AssertShows(Of Object)(7US, Function() page.ParameterList.Item(1, 23).Value)
         Finally
             program.Ui(Sub() page.Close())
-            RestoreParameters(before)
+            program.RestoreParameters(before)
         End Try
     End Sub
 
     <Fact>
     Public Sub AnalogInputOffsetEditReachesTheBoard()
-        Dim before = BoardParameters()
+        Dim before = program.BoardParameters()
         program.Ui(Sub() program.Main.AnalogInputsToolStripMenuItem.PerformClick())
         Dim inputs = program.Ui(Function() ALLETO.My.MyProject.Forms.frmAnalogInputs)
         Try
             ' EDIT, the AI1 offset typed in, SAVE: it is stored in hundredths as parameter 112.
-            program.Ui(Sub() Click(inputs.AI_Edit))
+            program.Ui(Sub() program.Click(inputs.AI_Edit))
             program.Ui(Sub() TypeIn(inputs.AI1_Offset, "1.5"))
-            program.Ui(Sub() Click(inputs.AI_Edit))
-            Assert.Equal(150US, BoardParameters(112)(112))
+            program.Ui(Sub() program.Click(inputs.AI_Edit))
+            Assert.Equal(150US, program.BoardParameters(112)(112))
             program.AssertShows(FormatNumber(1.5, 2), Function() inputs.AI1_Offset.Text)
         Finally
             program.Ui(Sub() inputs.Close())
-            RestoreParameters(before)
+            program.RestoreParameters(before)
         End Try
     End Sub
 
@@ -420,22 +368,13 @@ Public Class WindowTests
         ProgramFixture.WaitFor(Function() program.Ui(Function()
                                                          Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.GetType().Name <> "MessageBoxForm")
                                                          If dialog Is Nothing Then Return False
-                                                         Dim all = AllControls(dialog).ToList()
+                                                         Dim all = ProgramFixture.AllControls(dialog).ToList()
                                                          Dim name = all.OfType(Of ComboBox)().First(Function(c) c.Text = "*.set")
                                                          name.Text = path
                                                          all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
                                                          Return True
                                                      End Function))
     End Sub
-
-    Private Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each d In AllControls(c)
-                Yield d
-            Next
-        Next
-    End Function
 
     ' Open closes every child window first.
     <Fact>
@@ -450,14 +389,14 @@ Public Class WindowTests
         Try
             ' The EEV row shows EEV1 (object 70), not ESX1.
             ProgramFixture.WaitFor(Function() program.Ui(Function() Math.Abs(Val(ALLETO.My.MyProject.Forms.frmViewHP_ComW.ValueList.Items(9).SubItems(1).Text) - obj(70).SingleValue) < 2))
-            Later(Sub() program.Main.SaveToolStripMenuItem.PerformClick())
+            program.Later(Sub() program.Main.SaveToolStripMenuItem.PerformClick())
             AnswerFileDialog(file)
             ProgramFixture.WaitFor(Function() IO.File.Exists(file))
             program.Ui(Sub()
                            Alarms().Location = New Drawing.Point(300, 200)
                            ALLETO.My.MyProject.Forms.frmViewHP_ComW.Close()
                        End Sub)
-            Later(Sub() program.Main.OpenToolStripMenuItem.PerformClick())
+            program.Later(Sub() program.Main.OpenToolStripMenuItem.PerformClick())
             AnswerFileDialog(file)
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.MdiChildren.Any(Function(f) f.Name = "frmViewHP_ComW")))
             program.Ui(Sub()
