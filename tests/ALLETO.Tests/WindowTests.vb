@@ -389,6 +389,9 @@ Public Class WindowTests
         Try
             ' The EEV row shows EEV1 (object 70), not ESX1.
             ProgramFixture.WaitFor(Function() program.Ui(Function() Math.Abs(Val(ALLETO.My.MyProject.Forms.frmViewHP_ComW.ValueList.Items(9).SubItems(1).Text) - obj(70).SingleValue) < 2))
+            ' Mono's file dialog opens in the folder its config (~/.mono/mwf_config) last saved to, and in a
+            ' missing ~/Desktop, where it refuses every name, when that folder is gone: it starts in the test's.
+            GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", program.Folder})
             program.Later(Sub() program.Main.SaveToolStripMenuItem.PerformClick())
             AnswerFileDialog(file)
             ProgramFixture.WaitFor(Function() IO.File.Exists(file))
