@@ -45,14 +45,15 @@ Public Class WindowTests
         Return ALLETO.My.MyProject.Forms.frmAlarms
     End Function
 
-    Private Sub OpenAlarms()
-        program.Ui(Sub() program.Main.AlarmsMenu.PerformClick())
-        ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().Visible AndAlso program.Main.MdiChildren.Contains(Alarms())))
+    ''' <summary>Clicks a menu item and waits until its window shows as an MDI child.</summary>
+    Private Sub OpenChild(ByVal item As ToolStripItem, ByVal child As Func(Of Form))
+        program.Ui(Sub() item.PerformClick())
+        ProgramFixture.WaitFor(Function() program.Ui(Function() child().Visible AndAlso program.Main.MdiChildren.Contains(child())))
     End Sub
 
     <Fact>
     Public Sub AlarmFromTheBoardLightsItsLedAndEntersTheList()
-        OpenAlarms()
+        OpenChild(program.Main.AlarmsMenu, AddressOf Alarms)
         ' The board reports a stage 1 low pressure (heat) event in S1_EVENTS (object 78, bit 1).
         program.Ui(Sub() PushComd("OP", "OP 78 2"))
         Try
@@ -66,7 +67,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub ResetStage1ResetsTheCountTimersAndWritesParameter7Bit4()
-        OpenAlarms()
+        OpenChild(program.Main.AlarmsMenu, AddressOf Alarms)
         Dim before = program.BoardParameters()
         program.Ui(Sub()
                        For Each t In Stage1Timers.Concat({32})
@@ -93,7 +94,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub AlarmsRebuildsParameterPartsOnlyWhenParametersMoved()
-        OpenAlarms()
+        OpenChild(program.Main.AlarmsMenu, AddressOf Alarms)
         program.Idle()
         ' Maxima and disable LEDs as the board's parameters give them (8 = 255, 9 = 251, 195 = 64).
         ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text = CStr(eepromparameters(59))))
@@ -143,14 +144,9 @@ Public Class WindowTests
         Return ALLETO.My.MyProject.Forms.frmConfiguration
     End Function
 
-    Private Sub OpenConfiguration()
-        program.Ui(Sub() program.Main.ConfigurationToolStripMenuItem.PerformClick())
-        ProgramFixture.WaitFor(Function() program.Ui(Function() Configuration().Visible AndAlso program.Main.MdiChildren.Contains(Configuration())))
-    End Sub
-
     <Fact>
     Public Sub ConfigurationShowsTheBoardAndWritesADropDownChange()
-        OpenConfiguration()
+        OpenChild(program.Main.ConfigurationToolStripMenuItem, AddressOf Configuration)
         program.Idle()
         ' The stand-in is a single-stage Wcom 120 on R410A, controlled by signals, firmware 4.01.
         program.Ui(Sub()
@@ -189,7 +185,7 @@ Public Class WindowTests
     ' The model change closes the Alarms and Control Panel windows if they are open.
     <Fact>
     Public Sub FutureUseModelsGetTheirOwnBranches()
-        OpenConfiguration()
+        OpenChild(program.Main.ConfigurationToolStripMenuItem, AddressOf Configuration)
         Dim before = program.BoardParameters()
         Dim names = program.Ui(Function() {obj(OBJECT_INDEX_E.AI0).devName, obj(OBJECT_INDEX_E.AI2).devName})
         Try
@@ -224,8 +220,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub EEVParametersEditIsWrittenAfterTheDelay()
-        program.Ui(Sub() program.Main.EEV_PID_ParamtetersToolStripMenuItem.PerformClick())
-        ProgramFixture.WaitFor(Function() program.Ui(Function() EEV().Visible AndAlso program.Main.MdiChildren.Contains(EEV())))
+        OpenChild(program.Main.EEV_PID_ParamtetersToolStripMenuItem, AddressOf EEV)
         Dim before = program.BoardParameters()
         Refreshed()
         ' Its fields show the board's EEV 1 terms (132 = P, 133 = I, 134 = D).
@@ -257,9 +252,8 @@ Public Class WindowTests
     Public Sub ControlPanelForComWRefreshesAndOverridesASensor()
         ' The main window takes the model from the parameters at its next refresh.
         ProgramFixture.WaitFor(Function() program.Ui(Function() Unit_Model = EnumModels.Wcom))
-        program.Ui(Sub() program.Main.ControlPanelToolStripMenuItem.PerformClick())
+        OpenChild(program.Main.ControlPanelToolStripMenuItem, Function() ALLETO.My.MyProject.Forms.frmSeries_ComW)
         Dim panel = program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_ComW)
-        ProgramFixture.WaitFor(Function() program.Ui(Function() panel.Visible AndAlso program.Main.MdiChildren.Contains(panel)))
         program.Ui(Sub() panel.S1amps.Text = "x")
         ProgramFixture.WaitFor(Function() program.Ui(Function() panel.S1amps.Text <> "x"))
         ' In Manual Override, LPS1 put in manual and typed in reaches the board.
@@ -380,7 +374,7 @@ Public Class WindowTests
     <Fact>
     Public Sub SavedLayoutReopensWindowsAtTheirPlaces()
         Dim file = IO.Path.Combine(program.Folder, "layout-" & Guid.NewGuid().ToString("N") & ".set")
-        OpenAlarms()
+        OpenChild(program.Main.AlarmsMenu, AddressOf Alarms)
         program.Ui(Sub()
                        program.Main.CommercialWOperationToolStripMenuItem.PerformClick()
                        Alarms().Location = New Drawing.Point(40, 30)
