@@ -2,20 +2,34 @@ Namespace My
 
     Partial Friend Class MyApplication
 
-        Private Const Hidden = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Private Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
 
         ''' <summary>
         ''' On Mono the start sets right what Mono does differently from the framework: child windows
-        ''' that become MDI children in their Load (MdiChildList), labels and spinner arrows
-        ''' (ControlsFilter) and the serial port's DataReceived (PollSerialPort).
+        ''' that become MDI children in their Load (MdiChildList), labels, spinner arrows and closing
+        ''' forms (ControlsFilter), Validate (ValidateWriter) and the serial port's DataReceived
+        ''' (PollSerialPort).
         ''' </summary>
         Private Sub MyApplication_Startup(sender As Object, e As ApplicationServices.StartupEventArgs) Handles Me.Startup
             If Type.GetType("Mono.Runtime") Is Nothing Then Return
             GetType(MdiClient).GetField("mdi_child_list", Hidden).SetValue(frmJALNODEXMain.Controls.OfType(Of MdiClient)().Single(), New MdiChildList)
             System.Windows.Forms.Application.AddMessageFilter(New ControlsFilter)
+            Console.SetOut(New ValidateWriter(Console.Out))
             Dim poller As New System.Threading.Thread(AddressOf PollSerialPort)
             poller.IsBackground = True
             poller.Start()
+        End Sub
+
+        ''' <summary>
+        ''' Raises Validating and Validated on the form's active control and each container it is in, up
+        ''' to the form, stopping at one that cancels, as the framework's ContainerControl.Validate does.
+        ''' </summary>
+        Private Shared Sub ValidateActive(form As ContainerControl)
+            Dim c = form?.ActiveControl
+            Do Until c Is Nothing OrElse c Is form
+                If c.CausesValidation AndAlso Not CBool(GetType(ContainerControl).GetMethod("ValidateControl", Hidden).Invoke(form, {c})) Then Exit Do
+                c = c.Parent
+            Loop
         End Sub
 
         ''' <summary>
@@ -25,9 +39,8 @@ Namespace My
         ''' thread.
         ''' </summary>
         Private Sub PollSerialPort()
-            Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-            Dim raise = GetType(IO.Ports.SerialPort).GetMethod("OnDataReceived", flags, Nothing, {GetType(IO.Ports.SerialDataReceivedEventArgs)}, Nothing)
-            Dim args = Activator.CreateInstance(GetType(IO.Ports.SerialDataReceivedEventArgs), flags, Nothing, New Object() {IO.Ports.SerialData.Chars}, Nothing)
+            Dim raise = GetType(IO.Ports.SerialPort).GetMethod("OnDataReceived", Hidden, Nothing, {GetType(IO.Ports.SerialDataReceivedEventArgs)}, Nothing)
+            Dim args = Activator.CreateInstance(GetType(IO.Ports.SerialDataReceivedEventArgs), Hidden, Nothing, New Object() {IO.Ports.SerialData.Chars}, Nothing)
             Do
                 System.Threading.Thread.Sleep(5)
                 Dim main = TryCast(MainForm, frmJALNODEXMain)
@@ -104,7 +117,8 @@ Namespace My
         ''' label draws nothing where the framework draws it clipped: the filter clears LineLimit on a
         ''' label when a message for it comes. A NumericUpDown's arrows (UpDownBase's UpDownSpinner)
         ''' keep their mouse release to themselves where the framework passes it on to the control's
-        ''' MouseUp: the filter raises that MouseUp when the arrows are released.
+        ''' MouseUp: the filter raises that MouseUp when the arrows are released. A form closes through
+        ''' its CloseTarget, which the filter gives it.
         ''' </summary>
         Private Class ControlsFilter
             Implements IMessageFilter
@@ -118,10 +132,95 @@ Namespace My
                     Dim format = CType(labelFormat.GetValue(target), StringFormat)
                     format.FormatFlags = format.FormatFlags And Not StringFormatFlags.LineLimit
                 ElseIf m.Msg = &H202 AndAlso TypeOf target?.Parent Is UpDownBase AndAlso Not TypeOf target Is TextBox Then
-                    raiseMouseUp.Invoke(target.Parent, {New MouseEventArgs(MouseButtons.Left, 1, target.Left + (m.LParam.ToInt32() And &HFFFF), target.Top + (m.LParam.ToInt32() >> 16), 0)})
+                    raiseMouseUp.Invoke(target.Parent, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                ElseIf TypeOf target Is Form AndAlso Not TypeOf target.WindowTarget Is CloseTarget Then
+                    target.WindowTarget = New CloseTarget(CType(target, Form), target.WindowTarget)
                 End If
                 Return False
             End Function
+        End Class
+
+        ''' <summary>
+        ''' Mono's Form.WmClose validates every control of the form (ValidateChildren) before it raises
+        ''' FormClosing, so a close raises Validating on box after box and each one sends its value;
+        ''' then, when an MDI child has closed, the MdiClient removes it and the main form, whose active
+        ''' control it was, selects the next one (ContainerControl.ChildControlRemoved), which validates
+        ''' the closed form's active control again. The framework's WmClose validates the active control
+        ''' once (Validate). The form's messages pass through this target, which on WM_CLOSE validates
+        ''' the active control as the framework does and has no control of the form cause validation
+        ''' while the form handles the message.
+        ''' </summary>
+        Private Class CloseTarget
+            Implements IWindowTarget
+
+            Private ReadOnly form As Form
+            Private ReadOnly target As IWindowTarget
+
+            Public Sub New(form As Form, target As IWindowTarget)
+                Me.form = form
+                Me.target = target
+            End Sub
+
+            Public Sub OnHandleChange(newHandle As IntPtr) Implements IWindowTarget.OnHandleChange
+                target.OnHandleChange(newHandle)
+            End Sub
+
+            Public Sub OnMessage(ByRef m As Message) Implements IWindowTarget.OnMessage
+                If m.Msg <> &H10 Then
+                    target.OnMessage(m)
+                    Return
+                End If
+                ValidateActive(form)
+                Dim validating = Descendants(form).Where(Function(c) c.CausesValidation).ToList()
+                validating.ForEach(Sub(c) c.CausesValidation = False)
+                Try
+                    target.OnMessage(m)
+                Finally
+                    validating.ForEach(Sub(c) c.CausesValidation = True)
+                End Try
+            End Sub
+
+            Private Shared Function Descendants(parent As Control) As IEnumerable(Of Control)
+                Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+            End Function
+        End Class
+
+        ''' <summary>
+        ''' Mono's ContainerControl.Validate writes "ContainerControl.Validate is not yet implemented"
+        ''' to the console, once (ValidateWarned), and returns True, where the framework validates the
+        ''' active control (ValidateActive); the windows' key handlers call Validate on Enter so that
+        ''' the focused box sends its value. The console writes through this writer, which validates
+        ''' the active control of the focused control's form in place of that line and, once Validate
+        ''' has returned, clears ValidateWarned, so that Validate writes the line each time.
+        ''' </summary>
+        Private Class ValidateWriter
+            Inherits IO.TextWriter
+
+            Private Const Internal = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
+            Private ReadOnly console As IO.TextWriter
+
+            Public Sub New(console As IO.TextWriter)
+                Me.console = console
+            End Sub
+
+            Public Overrides ReadOnly Property Encoding As Text.Encoding
+                Get
+                    Return console.Encoding
+                End Get
+            End Property
+
+            Public Overrides Sub Write(value As Char)
+                console.Write(value)
+            End Sub
+
+            Public Overrides Sub WriteLine(value As String)
+                If value <> "ContainerControl.Validate is not yet implemented" Then
+                    console.WriteLine(value)
+                    Return
+                End If
+                Threading.SynchronizationContext.Current.Post(Sub() GetType(ContainerControl).GetField("ValidateWarned", Internal).SetValue(Nothing, False), Nothing)
+                ValidateActive(Control.FromHandle(CType(GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetFocus", Internal).Invoke(Nothing, Nothing), IntPtr))?.FindForm())
+            End Sub
         End Class
     End Class
 End Namespace

@@ -130,6 +130,16 @@ Public Class ProgramFixture
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyPressEventArgs(ChrW(13))})
     End Sub
 
+    ''' <summary>Runs an action on the UI thread and returns the commands it queued for the board.</summary>
+    Public Function Sent(ByVal action As Action) As String()
+        Dim texts = CType(GetType(frmJALNODEXMain).Assembly.GetType("ALLETO.Module2").GetField("ComdTexts", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), String())
+        Return Ui(Function()
+                      Dim start = head
+                      action()
+                      Return Enumerable.Range(0, (head - start + texts.Length) Mod texts.Length).Select(Function(k) texts((start + k) Mod texts.Length)).ToArray()
+                  End Function)
+    End Function
+
     Public Sub ManualOverride(ByVal isOn As Boolean)
         Ui(Sub() If Main.ManualOverrideButton.Checked <> isOn Then Click(Main.ManualOverrideButton))
     End Sub

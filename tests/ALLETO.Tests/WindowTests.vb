@@ -27,12 +27,6 @@ Public Class WindowTests
         GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
-    ''' <summary>Types into a box, presses Enter and moves on with Tab, as the user does; on the UI thread.</summary>
-    Private Sub TypeIn(ByVal box As TextBox, ByVal text As String)
-        program.Enter(box, text)
-        box.FindForm().SelectNextControl(box, True, True, True, True)
-    End Sub
-
     ''' <summary>Waits until the windows have been refreshed once more (after the next timer read).</summary>
     Private Sub Refreshed()
         Dim timers = CType(SysTimers.Clone(), UInteger())
@@ -256,26 +250,30 @@ Public Class WindowTests
         Dim panel = program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_ComW)
         program.Ui(Sub() panel.S1amps.Text = "x")
         ProgramFixture.WaitFor(Function() program.Ui(Function() panel.S1amps.Text <> "x"))
-        ' In Manual Override, LPS1 put in manual and typed in reaches the board.
-        OverrideAndTypeIn(panel, 51, panel.A_LPS1, panel.LPS1, 200)
+        ' In Manual Override, LPS1 put in manual and typed in reaches the board; EEV2 in manual
+        ' too, with nothing typed, is not sent when the panel closes.
+        OverrideAndTypeIn(panel, 51, panel.A_LPS1, panel.LPS1, 200, Sub() program.Override(71, Function() panel.A_EEV2))
     End Sub
 
     ''' <summary>
-    ''' In Manual Override, puts object i in manual with its A_ box and types a value into its box,
-    ''' which must reach the board while the A_ box shows Man; then leaves the override and closes the window.
+    ''' In Manual Override, puts object i in manual with its A_ box (after any other override given)
+    ''' and types a value into its box: Enter sends it once, and it reaches the board while the A_ box
+    ''' shows Man. Closing the window then sends only the focused box again (the framework validates
+    ''' only the active control on close); the override is left after.
     ''' </summary>
-    Private Sub OverrideAndTypeIn(ByVal window As Form, ByVal i As Integer, ByVal auto As CheckBox, ByVal box As TextBox, ByVal value As Integer)
+    Private Sub OverrideAndTypeIn(ByVal window As Form, ByVal i As Integer, ByVal auto As CheckBox, ByVal box As TextBox, ByVal value As Integer, Optional ByVal other As Action = Nothing)
         Try
             program.ManualOverride(True)
+            other?.Invoke()
             program.Override(i, Function() auto)
-            program.Ui(Sub() TypeIn(box, CStr(value)))
+            Dim typed = program.Sent(Sub() program.Enter(box, CStr(value))).Single(Function(c) c.EndsWith(" " & value))
             ProgramFixture.WaitFor(Function() obj(i).SingleValue = value)
             program.AssertShows("Man", Function() auto.Text)
+            Assert.Equal({typed}, program.Sent(Sub() window.Close()))
         Finally
             program.ManualOverride(False)
-            ' Closed only once it shows Auto again: under Mono closing validates the box, which sends it in manual.
-            ProgramFixture.WaitFor(Function() Not IsOutOfService(i) AndAlso program.Ui(Function() auto.Checked))
-            program.Ui(Sub() window.Close())
+            ProgramFixture.WaitFor(Function() Not IsOutOfService(i))
+            program.Ui(Sub() If Not window.IsDisposed Then window.Close())
         End Try
     End Sub
 
@@ -347,8 +345,11 @@ Public Class WindowTests
         Try
             ' EDIT, the AI1 offset typed in, SAVE: it is stored in hundredths as parameter 112.
             program.Ui(Sub() program.Click(inputs.AI_Edit))
-            program.Ui(Sub() TypeIn(inputs.AI1_Offset, "1.5"))
-            program.Ui(Sub() program.Click(inputs.AI_Edit))
+            program.Ui(Sub()
+                           program.Enter(inputs.AI1_Offset, "1.5")
+                           inputs.AI_Edit.Focus()
+                           program.Click(inputs.AI_Edit)
+                       End Sub)
             Assert.Equal(150US, program.BoardParameters(112)(112))
             program.AssertShows(FormatNumber(1.5, 2), Function() inputs.AI1_Offset.Text)
         Finally
