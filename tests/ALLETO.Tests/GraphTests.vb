@@ -1,4 +1,4 @@
-' The graph windows (issue 4): opened from the Graphs menu while connected to the board stand-in,
+' The graph windows: opened from the Graphs menu while connected to the board stand-in,
 ' they gain one point per graph refresh with the value of their object, in the program's units,
 ' and lose them on Clear.
 <Collection("Program")>
@@ -120,8 +120,12 @@ Public Class GraphTests
     End Sub
 
     <Fact>
-    Public Sub LeakDetectorGraphOpensFromItsMenu()
+    Public Sub LeakDetectorTankAndAI5GraphsShowTheBoardValues()
+        RefreshRate(0)
         program.Ui(Sub() program.Main.LeakDetectorGraphToolStripMenuItem.PerformClick())
+        Dim ai5 As Func(Of frmGraphAI_5) = Function() ALLETO.My.MyProject.Forms.frmGraphAI_5
+        Dim tank As Func(Of frmGraphHTS_CTS) = Function() ALLETO.My.MyProject.Forms.frmGraphHTS_CTS
+        Dim options = eepromparameters(6)
         Try
             program.Ui(Sub()
                            Dim f = ALLETO.My.MyProject.Forms.frmGraphLeakDetector
@@ -137,11 +141,20 @@ Public Class GraphTests
                            program.Main.HTSCTSGraphToolStripMenuItem.PerformClick()
                            program.Main.AI5GraphToolStripMenuItem.PerformClick()
                        End Sub)
-            ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmGraphAI_5.UnitsLabel1.Text = "°F" AndAlso
-                                       ALLETO.My.MyProject.Forms.frmGraphHTS_CTS.HTS.Text = GraphTemp(obj(61).SingleValue)))
+            program.AssertShows("°F", Function() ai5().UnitsLabel1.Text)
+            ' With the tank bits of parameter 6 (1 and 6) and metric (9), Analog Inputs shows AI5 in °C
+            ' whatever its unit, as the tank graph does; so does the AI5 graph, in the same refresh.
+            program.SetParameter(6, options Or &H242US)
+            program.AssertShows("°C", Function() ai5().UnitsLabel1.Text)
+            program.Ui(Sub()
+                           Assert.Equal("°C", tank().UnitsLabel1.Text)
+                           Assert.Equal(tank().HTS.Text, ai5().AI5.Text)
+                       End Sub)
         Finally
-            HideWindow(Function() ALLETO.My.MyProject.Forms.frmGraphAI_5)
-            HideWindow(Function() ALLETO.My.MyProject.Forms.frmGraphHTS_CTS)
+            program.SetParameter(6, options)
+            RefreshRate(3)
+            HideWindow(ai5)
+            HideWindow(tank)
             HideWindow(Function() ALLETO.My.MyProject.Forms.frmGraphLeakDetector)
         End Try
     End Sub
