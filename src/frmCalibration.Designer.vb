@@ -48,12 +48,14 @@ Partial Class frmCalibration
         Me.ColName.HeaderText = "Sensor"
         Me.ColName.Name = "ColName"
         Me.ColName.ReadOnly = True
+        Me.ColName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.ColName.Width = 160
         '
         'ColValue
         '
         Me.ColValue.HeaderText = "Offset"
         Me.ColValue.Name = "ColValue"
+        Me.ColValue.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.ColValue.Width = 70
         '
         'frmCalibration

@@ -49,6 +49,7 @@ Partial Class frmSystemTimers
         Me.ColIndex.HeaderText = "#"
         Me.ColIndex.Name = "ColIndex"
         Me.ColIndex.ReadOnly = True
+        Me.ColIndex.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.ColIndex.Width = 35
         '
         'ColName
@@ -56,12 +57,14 @@ Partial Class frmSystemTimers
         Me.ColName.HeaderText = "Timer"
         Me.ColName.Name = "ColName"
         Me.ColName.ReadOnly = True
+        Me.ColName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.ColName.Width = 190
         '
         'ColSeconds
         '
         Me.ColSeconds.HeaderText = "Seconds"
         Me.ColSeconds.Name = "ColSeconds"
+        Me.ColSeconds.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.ColSeconds.Width = 80
         '
         'ColTime
@@ -69,6 +72,7 @@ Partial Class frmSystemTimers
         Me.ColTime.HeaderText = "h:mm:ss"
         Me.ColTime.Name = "ColTime"
         Me.ColTime.ReadOnly = True
+        Me.ColTime.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.ColTime.Width = 80
         '
         'frmSystemTimers

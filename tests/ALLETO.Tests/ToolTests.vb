@@ -178,21 +178,30 @@ Public Class ToolTests
         End Try
     End Sub
 
-    ''' <summary>A negative calibration offset is written as its 16-bit word and shown signed when it comes back.</summary>
+    ''' <summary>
+    ''' A negative calibration offset is written as its 16-bit word and shown signed when it comes
+    ''' back, in the row it was typed in after a click on a column header.
+    ''' </summary>
     <Fact>
     Public Sub CalibrationEditWritesTheOffset()
         program.Ui(Sub() program.Main.CalibrationToolStripMenuItem.PerformClick())
         Dim grid = Function() ALLETO.My.MyProject.Forms.frmCalibration.CalList
         Dim original = eepromparameters(191)
+        Dim row As Integer
         Try
+            program.Ui(Sub()
+                           Dim header = grid().GetCellDisplayRectangle(0, -1, False)
+                           GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid(), New Object() {New MouseEventArgs(MouseButtons.Left, 1, header.X + header.Width \ 2, header.Y + header.Height \ 2, 0)})
+                           row = grid().Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Outdoor in (O_IN)").Index
+                       End Sub)
             program.WaitForReadBack(Sub()
-                                        grid().CurrentCell = grid().Item(1, 7)    ' Outdoor in, parameter 191
+                                        grid().CurrentCell = grid().Item(1, row)    ' Outdoor in, parameter 191
                                         grid().BeginEdit(True)
                                         grid().EditingControl.Text = "-3"
                                         grid().EndEdit()
                                     End Sub)
             Assert.Equal(65533US, eepromparameters(191))
-            program.AssertShows(Of Object)(-3.0F, Function() grid().Item(1, 7).Value)
+            program.AssertShows(Of Object)(-3.0F, Function() grid().Item(1, row).Value)
         Finally
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmCalibration.Close())
             program.SetParameter(191, original)
