@@ -48,8 +48,6 @@ Module Module2
     End Enum
 
     ' Bits of parameter 84: input n uses a 10K thermistor.
-    Public Const AI0_10K_SEL As Integer = 0
-    Public Const AI1_10K_SEL As Integer = 1
     Public Const AI2_10K_SEL As Integer = 2
     Public Const AI3_10K_SEL As Integer = 3
     Public Const AI4_10K_SEL As Integer = 4

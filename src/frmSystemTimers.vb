@@ -6,7 +6,6 @@ Public Class frmSystemTimers
 
     Private Sub frmSystemTimers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
-        TimerList.Rows.Clear()
         UpdateForm()
     End Sub
 
@@ -26,7 +25,6 @@ Public Class frmSystemTimers
     Private Sub TimerList_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles TimerList.CellEndEdit
         Dim t As Integer = e.RowIndex
         Dim v As Long = Val(TimerList.Rows(t).Cells(2).Value)
-        If v < 0 Then v = 0
         PushComd("WT", "WT " & Str(t) & " " & Str(v))
         PushComd("RTX", "RTX " & Trim(Str(t)))
     End Sub
