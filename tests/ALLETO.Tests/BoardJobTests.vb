@@ -313,7 +313,6 @@ Public Class BoardJobTests
         Assert.All(places, Sub(p) Assert.Equal(p.X, p.Y))
         program.Ui(Sub() program.Main.CloseAllToolStripMenuItem.PerformClick())
         program.AssertShows(0, Function() program.Main.MdiChildren.Length)
-        ' Under Mono closing a window validates its boxes, and Configuration then rewrites parameter 82.
         Drain()
         program.RestoreParameters(saved)
 

@@ -1,4 +1,4 @@
-' The control panels and input/output windows (issue 6), connected to the board stand-in: each
+' The control panels and input/output windows, connected to the board stand-in: each
 ' opens from its menu with the board's values; in Manual Override an A_ box puts its object out of
 ' service (OS) and its value box sets the value (OP), both seen on the board in the next poll.
 <Collection("Program")>

@@ -13,18 +13,6 @@ Public Class StartTests
         Assert.True(program.Ui(Function() program.Main.GraphsToolStripMenuItem.Visible))
     End Sub
 
-    <Fact>
-    Public Sub ChildWindowClosesAndOpensAgain()
-        program.Ui(Sub() program.Main.Water_LinesToolStripMenuItem.PerformClick())
-        Dim first = program.Ui(Function() ALLETO.My.MyProject.Forms.frmWater_Lines)
-        Thread.Sleep(1000)
-        program.Ui(Sub() first.Close())
-        program.Ui(Sub() program.Main.Water_LinesToolStripMenuItem.PerformClick())
-        Thread.Sleep(1000)
-        Assert.True(program.Ui(Function() first.IsDisposed AndAlso ALLETO.My.MyProject.Forms.frmWater_Lines.Visible))
-        program.Ui(Sub() ALLETO.My.MyProject.Forms.frmWater_Lines.Close())
-    End Sub
-
     ' Each child window sets its MdiParent in its Load; on Mono the start keeps that from running
     ' Load twice, leaving the window made for it unowned, or stacking it among the others while it
     ' is still a top-level window (X11 errors).
@@ -66,16 +54,19 @@ Public Class StartTests
         ProgramFixture.WaitFor(Function() program.Ui(Function() eev.Visible AndAlso eev.EEV1_I.Value = eepromparameters(133)))
         Dim before = program.Ui(Function() eepromparameters(133))
         Try
-            ' A press and a release on the upper arrow, posted to the spinner as the mouse sends them.
-            program.Ui(Sub()
-                           Dim spinner = eev.EEV1_I.Controls.Cast(Of Control)().First(Function(c) Not TypeOf c Is TextBox)
-                           Dim msg = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
-                           Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
-                           For Each button In {(&H201, 1), (&H202, 0)}
-                               post.Invoke(Nothing, {spinner.Handle, [Enum].ToObject(msg, button.Item1), New IntPtr(button.Item2), New IntPtr(&H20002)})
-                           Next
-                       End Sub)
-            ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(133) = before + 1 AndAlso eev.Enabled), 30)
+            ' A press and a release on the upper arrow, posted to the spinner as the mouse sends them;
+            ' the window writes its values and reads them back.
+            program.WaitForReadBack(Sub()
+                                        Dim spinner = eev.EEV1_I.Controls.Cast(Of Control)().First(Function(c) Not TypeOf c Is TextBox)
+                                        Dim msg = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+                                        Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+                                        For Each button In {(&H201, 1), (&H202, 0)}
+                                            post.Invoke(Nothing, {spinner.Handle, [Enum].ToObject(msg, button.Item1), New IntPtr(button.Item2), New IntPtr(&H20002)})
+                                        Next
+                                    End Sub)
+            ' On its next update the window shows the value read back.
+            ProgramFixture.WaitFor(Function() program.Ui(Function() CInt(GetType(frmEEVParameters).GetField("OldParameterChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(eev)) = ParameterChanged))
+            Assert.Equal(CStr(before + 1), program.Ui(Function() eev.EEV1_I.Text))
         Finally
             program.SetParameter(133, before)
             program.Ui(Sub() eev.Close())

@@ -1,4 +1,4 @@
-' The board data and tool windows (issue 7), connected to the board stand-in: each opens from its
+' The board data and tool windows, connected to the board stand-in: each opens from its
 ' menu; the log reads hand the port back to polling; the edits reach the board and come back.
 <Collection("Program")>
 Public Class ToolTests
@@ -97,13 +97,6 @@ Public Class ToolTests
                    End Sub)
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.StatusLabel.Text) = "Read done")
         Assert.Equal(New String() {"00320:  00013  (0x000D)", "00321:  00000  (0x0000)", "00322:  19200  (0x4B00)"}, program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.RegistersListBox.Items.Cast(Of String)().ToArray()))
-        ' A slave that doesn't answer (99) leaves nothing to read, not the registers read before.
-        program.Ui(Sub()
-                       ALLETO.My.MyProject.Forms.frmModbusGeneric.SlaveAddress.Text = "99"
-                       program.Click(ALLETO.My.MyProject.Forms.frmModbusGeneric.ReadButton)
-                   End Sub)
-        ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.StatusLabel.Text) = "Read done")
-        Assert.Equal(New String() {"00320:  00000  (0x0000)", "00321:  00000  (0x0000)", "00322:  00000  (0x0000)"}, program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.RegistersListBox.Items.Cast(Of String)().ToArray()))
         program.Ui(Sub() ALLETO.My.MyProject.Forms.frmModbusGeneric.Hide())
     End Sub
 

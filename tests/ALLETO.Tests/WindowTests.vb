@@ -1,4 +1,4 @@
-' The existing windows joined in issue 5: Alarms, Configuration, EEV PID Parameters, the ComW
+' The existing windows: Alarms, Configuration, EEV PID Parameters, the ComW
 ' Control Panel, Water Lines, the ATWC view, Parameters, Analog Inputs and the layout files, each
 ' driven as a user would against the board stand-in.
 <Collection("Program")>
