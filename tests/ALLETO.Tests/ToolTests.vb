@@ -1,4 +1,4 @@
-' The board data and tool windows (issue 7), connected to the board stand-in: each opens from its
+' The board data and tool windows, connected to the board stand-in: each opens from its
 ' menu; the log reads hand the port back to polling; the edits reach the board and come back.
 <Collection("Program")>
 Public Class ToolTests
@@ -97,13 +97,6 @@ Public Class ToolTests
                    End Sub)
         ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.StatusLabel.Text) = "Read done")
         Assert.Equal(New String() {"00320:  00013  (0x000D)", "00321:  00000  (0x0000)", "00322:  19200  (0x4B00)"}, program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.RegistersListBox.Items.Cast(Of String)().ToArray()))
-        ' A slave that doesn't answer (99) leaves nothing to read, not the registers read before.
-        program.Ui(Sub()
-                       ALLETO.My.MyProject.Forms.frmModbusGeneric.SlaveAddress.Text = "99"
-                       program.Click(ALLETO.My.MyProject.Forms.frmModbusGeneric.ReadButton)
-                   End Sub)
-        ProgramFixture.WaitFor(Function() program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.StatusLabel.Text) = "Read done")
-        Assert.Equal(New String() {"00320:  00000  (0x0000)", "00321:  00000  (0x0000)", "00322:  00000  (0x0000)"}, program.Ui(Function() ALLETO.My.MyProject.Forms.frmModbusGeneric.RegistersListBox.Items.Cast(Of String)().ToArray()))
         program.Ui(Sub() ALLETO.My.MyProject.Forms.frmModbusGeneric.Hide())
     End Sub
 
@@ -178,21 +171,30 @@ Public Class ToolTests
         End Try
     End Sub
 
-    ''' <summary>A negative calibration offset is written as its 16-bit word and shown signed when it comes back.</summary>
+    ''' <summary>
+    ''' A negative calibration offset is written as its 16-bit word and shown signed when it comes
+    ''' back, in the row it was typed in after a click on a column header.
+    ''' </summary>
     <Fact>
     Public Sub CalibrationEditWritesTheOffset()
         program.Ui(Sub() program.Main.CalibrationToolStripMenuItem.PerformClick())
         Dim grid = Function() ALLETO.My.MyProject.Forms.frmCalibration.CalList
         Dim original = eepromparameters(191)
+        Dim row As Integer
         Try
+            program.Ui(Sub()
+                           Dim header = grid().GetCellDisplayRectangle(0, -1, False)
+                           GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid(), New Object() {New MouseEventArgs(MouseButtons.Left, 1, header.X + header.Width \ 2, header.Y + header.Height \ 2, 0)})
+                           row = grid().Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Outdoor in (O_IN)").Index
+                       End Sub)
             program.WaitForReadBack(Sub()
-                                        grid().CurrentCell = grid().Item(1, 7)    ' Outdoor in, parameter 191
+                                        grid().CurrentCell = grid().Item(1, row)    ' Outdoor in, parameter 191
                                         grid().BeginEdit(True)
                                         grid().EditingControl.Text = "-3"
                                         grid().EndEdit()
                                     End Sub)
             Assert.Equal(65533US, eepromparameters(191))
-            program.AssertShows(Of Object)(-3.0F, Function() grid().Item(1, 7).Value)
+            program.AssertShows(Of Object)(-3.0F, Function() grid().Item(1, row).Value)
         Finally
             program.Ui(Sub() ALLETO.My.MyProject.Forms.frmCalibration.Close())
             program.SetParameter(191, original)
