@@ -191,7 +191,9 @@ Namespace My
         ''' active control (ValidateActive); the windows' key handlers call Validate on Enter so that
         ''' the focused box sends its value. The console writes through this writer, which validates
         ''' the active control of the focused control's form in place of that line and, once Validate
-        ''' has returned, clears ValidateWarned, so that Validate writes the line each time.
+        ''' has returned, clears ValidateWarned, so that Validate writes the line each time (cleared
+        ''' after the validation, as a message box it shows runs the posted clear before Validate
+        ''' sets ValidateWarned).
         ''' </summary>
         Private Class ValidateWriter
             Inherits IO.TextWriter
@@ -218,8 +220,8 @@ Namespace My
                     console.WriteLine(value)
                     Return
                 End If
-                Threading.SynchronizationContext.Current.Post(Sub() GetType(ContainerControl).GetField("ValidateWarned", Internal).SetValue(Nothing, False), Nothing)
                 ValidateActive(Control.FromHandle(CType(GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetFocus", Internal).Invoke(Nothing, Nothing), IntPtr))?.FindForm())
+                Threading.SynchronizationContext.Current.Post(Sub() GetType(ContainerControl).GetField("ValidateWarned", Internal).SetValue(Nothing, False), Nothing)
             End Sub
         End Class
     End Class

@@ -97,17 +97,20 @@ Public Class ProgramFixture
         WaitFor(Function() Not Main.SerialPort1.IsOpen)
     End Sub
 
-    ''' <summary>Answers the next message box the program shows, not answered yet (several may follow each other), with the given button.</summary>
+    ''' <summary>Answers the next message box the program shows, not answered yet (several may follow each other), with the given button, and waits until it has closed.</summary>
     Public Sub Answer(ByVal result As DialogResult, Optional ByVal seconds As Integer = 20)
+        Dim answered As Form = Nothing
         WaitFor(Function() Ui(Function()
                                   For Each form As Form In Application.OpenForms
                                       If form.Modal AndAlso form.GetType().Name = "MessageBoxForm" AndAlso form.DialogResult = DialogResult.None Then
                                           form.DialogResult = result
+                                          answered = form
                                           Return True
                                       End If
                                   Next
                                   Return False
                               End Function), seconds)
+        WaitFor(Function() Ui(Function() Not answered.Visible))
     End Sub
 
     ''' <summary>Runs an action on the UI thread without waiting, for one that shows a modal box.</summary>
@@ -123,7 +126,7 @@ Public Class ProgramFixture
 
     ''' <summary>Types into a box (or, not typed, puts the text there) and presses Enter, which sends it; on the UI thread.</summary>
     Public Sub Enter(ByVal box As TextBox, ByVal text As String, Optional ByVal typed As Boolean = True)
-        box.FindForm().Activate()
+        If Main.ActiveMdiChild IsNot box.FindForm() Then box.FindForm().Activate()
         box.Focus()
         box.Text = text
         box.Modified = typed

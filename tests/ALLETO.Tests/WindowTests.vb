@@ -257,7 +257,7 @@ Public Class WindowTests
 
     ''' <summary>
     ''' In Manual Override, puts object i in manual with its A_ box (after any other override given)
-    ''' and types a value into its box: Enter sends it once, and it reaches the board while the A_ box
+    ''' and types a value into its box after a refused one: Enter sends it once, and it reaches the board while the A_ box
     ''' shows Man. Closing the window then sends only the focused box again (the framework validates
     ''' only the active control on close); the override is left after.
     ''' </summary>
@@ -266,10 +266,14 @@ Public Class WindowTests
             program.ManualOverride(True)
             other?.Invoke()
             program.Override(i, Function() auto)
-            Dim typed = program.Sent(Sub() program.Enter(box, CStr(value))).Single(Function(c) c.EndsWith(" " & value))
+            ' An entry out of range is refused with a message; Enter sends the next one all the same.
+            program.Later(Sub() program.Enter(box, "400"))
+            program.Answer(DialogResult.OK)
+            Dim typed = program.Sent(Sub() program.Enter(box, CStr(value)))
+            Assert.Single(typed)
             ProgramFixture.WaitFor(Function() obj(i).SingleValue = value)
             program.AssertShows("Man", Function() auto.Text)
-            Assert.Equal({typed}, program.Sent(Sub() window.Close()))
+            Assert.Equal(typed, program.Sent(Sub() window.Close()))
         Finally
             program.ManualOverride(False)
             ProgramFixture.WaitFor(Function() Not IsOutOfService(i))
