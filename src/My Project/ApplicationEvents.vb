@@ -3,6 +3,8 @@ Namespace My
     Partial Friend Class MyApplication
 
         Private Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Private Const Internal As Reflection.BindingFlags = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
+        Private Shared ReadOnly WinForms As Reflection.Assembly = GetType(Control).Assembly
 
         ''' <summary>
         ''' On Mono the start sets right what Mono does differently from the framework: child windows
@@ -75,9 +77,6 @@ Namespace My
         ''' </summary>
         Private Class MdiChildList
             Inherits ArrayList
-
-            Private Const Internal = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
-            Private Shared ReadOnly WinForms As Reflection.Assembly = GetType(Control).Assembly
 
             Public Overrides Function Add(value As Object) As Integer
                 Dim child = CType(value, Form)
@@ -198,7 +197,6 @@ Namespace My
         Private Class ValidateWriter
             Inherits IO.TextWriter
 
-            Private Const Internal = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
             Private ReadOnly console As IO.TextWriter
 
             Public Sub New(console As IO.TextWriter)
@@ -220,7 +218,7 @@ Namespace My
                     console.WriteLine(value)
                     Return
                 End If
-                ValidateActive(Control.FromHandle(CType(GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetFocus", Internal).Invoke(Nothing, Nothing), IntPtr))?.FindForm())
+                ValidateActive(Control.FromHandle(CType(WinForms.GetType("System.Windows.Forms.XplatUI").GetMethod("GetFocus", Internal).Invoke(Nothing, Nothing), IntPtr))?.FindForm())
                 Threading.SynchronizationContext.Current.Post(Sub() GetType(ContainerControl).GetField("ValidateWarned", Internal).SetValue(Nothing, False), Nothing)
             End Sub
         End Class
