@@ -89,18 +89,22 @@ Module GraphCommon
         Return "GPM"
     End Function
 
-    ' An analog input in its own unit, formatted as frmAnalogInputs does; as there, the tanks (AI5
-    ' with bit 6 of parameter 6, AI4 with bits 6 and 1) are temperatures in °F or °C, whatever
-    ' their unit.
+    ' As frmAnalogInputs shows them, the tanks (AI5 with bit 6 of parameter 6, AI4 with bits 6 and
+    ' 1) are temperatures in °F or °C, whatever their unit.
+    Private Function GraphTank(i As Integer) As Boolean
+        Return CheckBitParameter(6, 6) And (i = 61 Or (i = 60 And CheckBitParameter(6, 1)))
+    End Function
+
+    ' An analog input in its own unit, formatted as frmAnalogInputs does.
     Function GraphAI(i As Integer) As String
-        If CheckBitParameter(6, 6) And (i = 61 Or (i = 60 And CheckBitParameter(6, 1))) Then Return GraphTemp(obj(i).SingleValue)
+        If GraphTank(i) Then Return GraphTemp(obj(i).SingleValue)
         If obj(i).unit = 62 Then Return FormatNumber((obj(i).SingleValue - 32) * 5 / 9, 1)
         If obj(i).unit = 64 Then Return FormatNumber(obj(i).SingleValue, 1)
         Return FormatNumber(obj(i).SingleValue, 2)
     End Function
 
     Function GraphAIUnits(i As Integer) As String
-        If CheckBitParameter(6, 6) And (i = 61 Or (i = 60 And CheckBitParameter(6, 1))) Then Return GraphTempUnits()
+        If GraphTank(i) Then Return GraphTempUnits()
         Dim u As Integer = GetUnitIndex(obj(i).unit)
         If u < 0 Then Return ""
         Return UnitNames(u).name
