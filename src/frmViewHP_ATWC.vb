@@ -177,7 +177,11 @@ Public Class frmViewHP_ATWC
         ODFanSpeed.Text = FormatNumber(obj(63).SingleValue, 0)
 
         ' Outdoor Temp
-        OutsideTemp.Text = FormatNumber(obj(39).SingleValue, 1)
+        If CheckBitParameter(6, 9) = True Then
+            OutsideTemp.Text = FormatNumber(((obj(39).SingleValue - 32) * 5 / 9), 1)
+        Else
+            OutsideTemp.Text = FormatNumber(obj(39).SingleValue, 1)
+        End If
 
         ' Evaporating Temp 1
         If CheckBitParameter(6, 9) = True Then

@@ -8,8 +8,8 @@ Namespace My
 
         ''' <summary>
         ''' On Mono the start sets right what Mono does differently from the framework: child windows
-        ''' that become MDI children in their Load (MdiChildList), labels, spinner arrows and closing
-        ''' forms (ControlsFilter), Validate (ValidateWriter) and the serial port's DataReceived
+        ''' that become MDI children in their Load (MdiChildList), labels, spinner arrows, closing
+        ''' forms and message boxes (ControlsFilter), Validate (ValidateWriter) and the serial port's DataReceived
         ''' (PollSerialPort).
         ''' </summary>
         Private Sub MyApplication_Startup(sender As Object, e As ApplicationServices.StartupEventArgs) Handles Me.Startup
@@ -116,27 +116,59 @@ Namespace My
         ''' label draws nothing where the framework draws it clipped: the filter clears LineLimit on a
         ''' label when a message for it comes. A NumericUpDown's arrows (UpDownBase's UpDownSpinner)
         ''' keep their mouse release to themselves where the framework passes it on to the control's
-        ''' MouseUp: the filter raises that MouseUp when the arrows are released. A form closes through
-        ''' its CloseTarget, which the filter gives it.
+        ''' MouseUp, and change the value without the focus that the framework moves to the control
+        ''' first (so the box left is clamped to its range): the filter focuses the control when the
+        ''' arrows are pressed and raises its MouseUp when they are released. A form closes through
+        ''' its CloseTarget, which the filter gives it. Mono's ShowDialog turns off Enabled on every
+        ''' other open form for as long as the box is open (disabled_by_showdialog), so a button's
+        ''' PerformClick does nothing there, where the framework only disables their windows: the
+        ''' first message of a box gives those forms their Enabled back with their windows disabled,
+        ''' and its close enables the windows again.
         ''' </summary>
         Private Class ControlsFilter
             Implements IMessageFilter
 
             Private ReadOnly labelFormat As Reflection.FieldInfo = GetType(Label).GetField("string_format", Hidden)
             Private ReadOnly raiseMouseUp As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseUp", Hidden)
+            Private ReadOnly disabledByBox As Reflection.FieldInfo = GetType(Form).GetField("disabled_by_showdialog", Hidden)
 
             Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
                 Dim target = Control.FromHandle(m.HWnd)
                 If TypeOf target Is Label Then
                     Dim format = CType(labelFormat.GetValue(target), StringFormat)
                     format.FormatFlags = format.FormatFlags And Not StringFormatFlags.LineLimit
+                ElseIf m.Msg = &H201 AndAlso TypeOf target?.Parent Is UpDownBase AndAlso Not TypeOf target Is TextBox Then
+                    target.Parent.Focus()
                 ElseIf m.Msg = &H202 AndAlso TypeOf target?.Parent Is UpDownBase AndAlso Not TypeOf target Is TextBox Then
                     raiseMouseUp.Invoke(target.Parent, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
-                ElseIf TypeOf target Is Form AndAlso Not TypeOf target.WindowTarget Is CloseTarget Then
-                    target.WindowTarget = New CloseTarget(CType(target, Form), target.WindowTarget)
+                ElseIf TypeOf target Is Form Then
+                    For Each form As Form In DisabledBy(target)
+                        If form.Enabled Then Continue For
+                        form.Enabled = True
+                        EnableWindow(form, False)
+                    Next
+                    If Not TypeOf target.WindowTarget Is CloseTarget Then
+                        target.WindowTarget = New CloseTarget(CType(target, Form), target.WindowTarget)
+                        AddHandler CType(target, Form).FormClosed, AddressOf BoxClosed
+                    End If
                 End If
                 Return False
             End Function
+
+            ''' <summary>Enables the windows of the forms that a closed box disabled, unless another open box disabled them too.</summary>
+            Private Sub BoxClosed(box As Object, e As FormClosedEventArgs)
+                For Each form As Form In DisabledBy(box)
+                    If Not System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Any(Function(other) other IsNot box AndAlso DisabledBy(other).Contains(form)) Then EnableWindow(form, True)
+                Next
+            End Sub
+
+            Private Function DisabledBy(box As Object) As ArrayList
+                Return CType(disabledByBox.GetValue(box), ArrayList)
+            End Function
+
+            Private Shared Sub EnableWindow(form As Form, enable As Boolean)
+                If form.IsHandleCreated Then WinForms.GetType("System.Windows.Forms.XplatUI").GetMethod("EnableWindow", Internal).Invoke(Nothing, {form.Handle, enable})
+            End Sub
         End Class
 
         ''' <summary>

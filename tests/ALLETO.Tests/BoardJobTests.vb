@@ -186,11 +186,12 @@ Public Class BoardJobTests
         program.Later(AddressOf program.Main.PORToolStripMenuItem.PerformClick)
         Try
             program.Answer(DialogResult.Yes)
-            program.Answer(DialogResult.OK)    ' in progress, wait for the next box
             ProgramFixture.WaitFor(Function() IsOutOfService(1) AndAlso IsOutOfService(7) AndAlso IsOutOfService(8))
-            ' P goes out after 5 s, the port is dropped 4 s later and Connect is held off meanwhile.
+            ' P goes out after 5 s, the port is dropped 4 s later and Connect is held off meanwhile,
+            ' while the "in progress" box is still open, as its text asks.
             ProgramFixture.WaitFor(Function() Not program.Main.SerialPort1.IsOpen, 60)
             Assert.False(program.Ui(Function() program.Main.ConnectButton.Enabled))
+            program.Answer(DialogResult.OK)    ' in progress, wait for the next box
             program.Answer(DialogResult.OK, 60)    ' 25 s later: has been reset, you may reconnect
             Assert.True(program.Ui(Function() program.Main.ConnectButton.Enabled))
         Finally

@@ -45,7 +45,8 @@ Public Class StartTests
         Assert.DoesNotContain("X11 Error", printed.ToString())
     End Sub
 
-    ' The EEV PID window writes its values on the control's MouseUp, which Mono's arrows keep.
+    ' The EEV PID window writes its values on the control's MouseUp, which Mono's arrows keep, and the
+    ' arrows take the focus first, as on the framework.
     <Fact>
     Public Sub SpinnerArrowClickReachesTheBoard()
         program.Connect()
@@ -53,7 +54,15 @@ Public Class StartTests
         Dim eev = program.Ui(Function() ALLETO.My.MyProject.Forms.frmEEVParameters)
         ProgramFixture.WaitFor(Function() program.Ui(Function() eev.Visible AndAlso eev.EEV1_I.Value = eepromparameters(133)))
         Dim before = program.Ui(Function() eepromparameters(133))
+        Dim p = program.Ui(Function() eepromparameters(132))
         Try
+            ' 995 typed into EEV1 P (Maximum 60) first, key by key: the arrow takes the focus, so that box is clamped.
+            program.Ui(Sub()
+                           eev.EEV1_P.Focus()
+                           For Each typed In {"9", "99", "995"}
+                               eev.EEV1_P.Controls.OfType(Of TextBox)().Single().Text = typed
+                           Next
+                       End Sub)
             ' A press and a release on the upper arrow, posted to the spinner as the mouse sends them;
             ' the window writes its values and reads them back.
             program.WaitForReadBack(Sub()
@@ -67,7 +76,9 @@ Public Class StartTests
             ' On its next update the window shows the value read back.
             ProgramFixture.WaitFor(Function() program.Ui(Function() CInt(GetType(frmEEVParameters).GetField("OldParameterChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(eev)) = ParameterChanged))
             Assert.Equal(CStr(before + 1), program.Ui(Function() eev.EEV1_I.Text))
+            Assert.Equal(60, CInt(program.Ui(Function() eepromparameters(132))))
         Finally
+            program.SetParameter(132, p)
             program.SetParameter(133, before)
             program.Ui(Sub() eev.Close())
         End Try

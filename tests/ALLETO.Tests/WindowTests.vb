@@ -292,6 +292,7 @@ Public Class WindowTests
     Public Sub AtwcViewShowsTheBoard()
         program.Ui(Sub() program.Main.ATWCOperationToolStripMenuItem.PerformClick())
         Dim view = program.Ui(Function() ALLETO.My.MyProject.Forms.frmViewHP_ATWC)
+        Dim options = eepromparameters(6)
         Try
             ' Stage 1 runs on the stand-in; stopped on the board, the view shows it off.
             program.AssertShows("ON", Function() view.S1_OnAlarm_Label.Text)
@@ -305,7 +306,12 @@ Public Class WindowTests
                                            Return Enumerable.Range(0, view.LPS1.Width * view.LPS1.Height).Select(Function(i) picture.GetPixel(i Mod view.LPS1.Width, i \ view.LPS1.Width)).Any(Function(c) c.B > 150 AndAlso c.R < 100 AndAlso c.G < 100)
                                        End Using
                                    End Function))
+            ' In metric (bit 9 of parameter 6) the outdoor temperature (object 39, in °F) shows in °C, as its label.
+            program.SetParameter(6, options Or &H200US)
+            program.AssertShows("°C", Function() view.UnitsLabel14.Text)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() view.OutsideTemp.Text = FormatNumber((obj(39).SingleValue - 32) * 5 / 9, 1)))
         Finally
+            program.SetParameter(6, options)
             program.Ui(Sub() PushComd("OP", "OP 17 1"))
             ProgramFixture.WaitFor(Function() obj(17).BoolValue)
             program.Ui(Sub() view.Close())
