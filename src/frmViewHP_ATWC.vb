@@ -177,11 +177,7 @@ Public Class frmViewHP_ATWC
         ODFanSpeed.Text = FormatNumber(obj(63).SingleValue, 0)
 
         ' Outdoor Temp
-        If CheckBitParameter(6, 9) = True Then
-            OutsideTemp.Text = FormatNumber(((obj(39).SingleValue - 32) * 5 / 9), 1)
-        Else
-            OutsideTemp.Text = FormatNumber(obj(39).SingleValue, 1)
-        End If
+        OutsideTemp.Text = GraphTemp(obj(39).SingleValue)
 
         ' Evaporating Temp 1
         If CheckBitParameter(6, 9) = True Then
