@@ -5,12 +5,13 @@ Namespace My
         Private Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
         Private Const Internal As Reflection.BindingFlags = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
         Private Shared ReadOnly WinForms As Reflection.Assembly = GetType(Control).Assembly
+        Private Shared ReadOnly XplatUI As Type = WinForms.GetType("System.Windows.Forms.XplatUI")
 
         ''' <summary>
         ''' On Mono the start sets right what Mono does differently from the framework: child windows
         ''' that become MDI children in their Load (MdiChildList), labels, spinner arrows, closing
-        ''' forms and message boxes (ControlsFilter), Validate (ValidateWriter) and the serial port's DataReceived
-        ''' (PollSerialPort).
+        ''' forms and message boxes (ControlsFilter), Validate (ValidateWriter) and the serial port's
+        ''' DataReceived (PollSerialPort).
         ''' </summary>
         Private Sub MyApplication_Startup(sender As Object, e As ApplicationServices.StartupEventArgs) Handles Me.Startup
             If Type.GetType("Mono.Runtime") Is Nothing Then Return
@@ -81,7 +82,7 @@ Namespace My
             Public Overrides Function Add(value As Object) As Integer
                 Dim child = CType(value, Form)
                 If child.IsHandleCreated Then
-                    WinForms.GetType("System.Windows.Forms.XplatUI").GetMethod("SetParent", Internal).Invoke(Nothing, {child.Handle, child.MdiParent.Controls.OfType(Of MdiClient)().Single().Handle})
+                    XplatUI.GetMethod("SetParent", Internal).Invoke(Nothing, {child.Handle, child.MdiParent.Controls.OfType(Of MdiClient)().Single().Handle})
                     Dim handlers = CType(GetType(ComponentModel.Component).GetProperty("Events", Hidden).GetValue(child), ComponentModel.EventHandlerList)
                     Dim load = GetType(Form).GetField("LoadEvent", Internal).GetValue(Nothing)
                     handlers.RemoveHandler(load, handlers(load))
@@ -137,10 +138,8 @@ Namespace My
                 If TypeOf target Is Label Then
                     Dim format = CType(labelFormat.GetValue(target), StringFormat)
                     format.FormatFlags = format.FormatFlags And Not StringFormatFlags.LineLimit
-                ElseIf m.Msg = &H201 AndAlso TypeOf target?.Parent Is UpDownBase AndAlso Not TypeOf target Is TextBox Then
-                    target.Parent.Focus()
-                ElseIf m.Msg = &H202 AndAlso TypeOf target?.Parent Is UpDownBase AndAlso Not TypeOf target Is TextBox Then
-                    raiseMouseUp.Invoke(target.Parent, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                ElseIf (m.Msg = &H201 OrElse m.Msg = &H202) AndAlso TypeOf target?.Parent Is UpDownBase AndAlso Not TypeOf target Is TextBox Then
+                    If m.Msg = &H201 Then target.Parent.Focus() Else raiseMouseUp.Invoke(target.Parent, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
                 ElseIf TypeOf target Is Form Then
                     For Each form As Form In DisabledBy(target)
                         If form.Enabled Then Continue For
@@ -167,7 +166,7 @@ Namespace My
             End Function
 
             Private Shared Sub EnableWindow(form As Form, enable As Boolean)
-                If form.IsHandleCreated Then WinForms.GetType("System.Windows.Forms.XplatUI").GetMethod("EnableWindow", Internal).Invoke(Nothing, {form.Handle, enable})
+                If form.IsHandleCreated Then XplatUI.GetMethod("EnableWindow", Internal).Invoke(Nothing, {form.Handle, enable})
             End Sub
         End Class
 
@@ -250,7 +249,7 @@ Namespace My
                     console.WriteLine(value)
                     Return
                 End If
-                ValidateActive(Control.FromHandle(CType(WinForms.GetType("System.Windows.Forms.XplatUI").GetMethod("GetFocus", Internal).Invoke(Nothing, Nothing), IntPtr))?.FindForm())
+                ValidateActive(Control.FromHandle(CType(XplatUI.GetMethod("GetFocus", Internal).Invoke(Nothing, Nothing), IntPtr))?.FindForm())
                 Threading.SynchronizationContext.Current.Post(Sub() GetType(ContainerControl).GetField("ValidateWarned", Internal).SetValue(Nothing, False), Nothing)
             End Sub
         End Class
