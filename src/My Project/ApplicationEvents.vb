@@ -119,12 +119,17 @@ Namespace My
         ''' keep their mouse release to themselves where the framework passes it on to the control's
         ''' MouseUp, and change the value without the focus that the framework moves to the control
         ''' first (so the box left is clamped to its range): the filter focuses the control when the
-        ''' arrows are pressed and raises its MouseUp when they are released. A form closes through
+        ''' arrows are pressed and raises its MouseUp when they are released. UpDownBase takes the
+        ''' first TextChanged after UpdateEditText for its own (ChangingText), and none comes when the
+        ''' text was already the same, so the user's next key is not taken as an edit: a key for a
+        ''' NumericUpDown clears ChangingText first. A form closes through
         ''' its CloseTarget, which the filter gives it. Mono's ShowDialog turns off Enabled on every
         ''' other open form for as long as the box is open (disabled_by_showdialog), so a button's
         ''' PerformClick does nothing there, where the framework only disables their windows: the
         ''' first message of a box gives those forms their Enabled back with their windows disabled,
-        ''' and its close enables the windows again.
+        ''' and its close enables the windows again. Mono hands a click on a disabled window to the
+        ''' main window (Hwnd.EnabledHwnd), which then moves the focus: the filter drops mouse and key
+        ''' messages for a disabled window, which the framework never sends.
         ''' </summary>
         Private Class ControlsFilter
             Implements IMessageFilter
@@ -132,12 +137,18 @@ Namespace My
             Private ReadOnly labelFormat As Reflection.FieldInfo = GetType(Label).GetField("string_format", Hidden)
             Private ReadOnly raiseMouseUp As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseUp", Hidden)
             Private ReadOnly disabledByBox As Reflection.FieldInfo = GetType(Form).GetField("disabled_by_showdialog", Hidden)
+            Private ReadOnly windowEnabled As Reflection.MethodInfo = XplatUI.GetMethod("IsEnabled", Internal)
+            Private ReadOnly changingText As Reflection.PropertyInfo = GetType(UpDownBase).GetProperty("ChangingText", Hidden)
 
             Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                Dim key = m.Msg >= &H100 AndAlso m.Msg <= &H109
+                If (key OrElse m.Msg >= &H200 AndAlso m.Msg <= &H20E) AndAlso Not CBool(windowEnabled.Invoke(Nothing, {m.HWnd})) Then Return True
                 Dim target = Control.FromHandle(m.HWnd)
                 If TypeOf target Is Label Then
                     Dim format = CType(labelFormat.GetValue(target), StringFormat)
                     format.FormatFlags = format.FormatFlags And Not StringFormatFlags.LineLimit
+                ElseIf key AndAlso TypeOf target?.Parent Is UpDownBase Then
+                    changingText.SetValue(target.Parent, False)
                 ElseIf (m.Msg = &H201 OrElse m.Msg = &H202) AndAlso TypeOf target?.Parent Is UpDownBase AndAlso Not TypeOf target Is TextBox Then
                     If m.Msg = &H201 Then target.Parent.Focus() Else raiseMouseUp.Invoke(target.Parent, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
                 ElseIf TypeOf target Is Form Then

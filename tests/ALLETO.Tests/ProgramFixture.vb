@@ -124,6 +124,20 @@ Public Class ProgramFixture
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Posts a window message to a control, as the program's input arrives; on the UI thread.</summary>
+    Public Sub Post(ByVal c As Control, ByVal message As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
+        Dim msg = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+        Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, message), New IntPtr(wParam), New IntPtr(lParam)})
+    End Sub
+
+    ''' <summary>Clicks the middle of a control through the X server, as the mouse does, and gives the program a second to take the click.</summary>
+    Public Sub UserClick(ByVal c As Control)
+        Dim p = Ui(Function() c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2)))
+        Process.Start("xdotool", "mousemove " & p.X & " " & p.Y & " click 1").WaitForExit()
+        Thread.Sleep(1000)
+    End Sub
+
     ''' <summary>Types into a box (or, not typed, puts the text there) and presses Enter, which sends it; on the UI thread.</summary>
     Public Sub Enter(ByVal box As TextBox, ByVal text As String, Optional ByVal typed As Boolean = True)
         If Main.ActiveMdiChild IsNot box.FindForm() Then box.FindForm().Activate()
@@ -135,12 +149,17 @@ Public Class ProgramFixture
 
     ''' <summary>Runs an action on the UI thread and returns the commands it queued for the board.</summary>
     Public Function Sent(ByVal action As Action) As String()
-        Dim texts = CType(GetType(frmJALNODEXMain).Assembly.GetType("ALLETO.Module2").GetField("ComdTexts", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), String())
         Return Ui(Function()
                       Dim start = head
                       action()
-                      Return Enumerable.Range(0, (head - start + texts.Length) Mod texts.Length).Select(Function(k) texts((start + k) Mod texts.Length)).ToArray()
+                      Return Queued(start)
                   End Function)
+    End Function
+
+    ''' <summary>The commands queued for the board since the queue's head stood at start.</summary>
+    Public Function Queued(ByVal start As Integer) As String()
+        Dim texts = CType(GetType(frmJALNODEXMain).Assembly.GetType("ALLETO.Module2").GetField("ComdTexts", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), String())
+        Return Enumerable.Range(0, (head - start + texts.Length) Mod texts.Length).Select(Function(k) texts((start + k) Mod texts.Length)).ToArray()
     End Function
 
     Public Sub ManualOverride(ByVal isOn As Boolean)

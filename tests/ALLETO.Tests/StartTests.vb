@@ -67,11 +67,8 @@ Public Class StartTests
             ' the window writes its values and reads them back.
             program.WaitForReadBack(Sub()
                                         Dim spinner = eev.EEV1_I.Controls.Cast(Of Control)().First(Function(c) Not TypeOf c Is TextBox)
-                                        Dim msg = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
-                                        Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
-                                        For Each button In {(&H201, 1), (&H202, 0)}
-                                            post.Invoke(Nothing, {spinner.Handle, [Enum].ToObject(msg, button.Item1), New IntPtr(button.Item2), New IntPtr(&H20002)})
-                                        Next
+                                        program.Post(spinner, &H201, 1, &H20002)
+                                        program.Post(spinner, &H202, 0, &H20002)
                                     End Sub)
             ' On its next update the window shows the value read back.
             ProgramFixture.WaitFor(Function() program.Ui(Function() CInt(GetType(frmEEVParameters).GetField("OldParameterChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(eev)) = ParameterChanged))

@@ -150,9 +150,19 @@ Public Class ToolTests
         program.Ui(Sub() program.Main.SetAuxiliaryDelaysToolStripMenuItem.PerformClick())
         Dim original = {eepromparameters(23), eepromparameters(24), eepromparameters(25)}
         Try
+            ' Typed into the stage 2 delay's text box key by key, as the user does: two keys and Set, then one key and Set.
+            For Each typed In {"12", "7"}
+                program.Ui(Sub()
+                               Dim box = ALLETO.My.MyProject.Forms.frmSetStage2.S2TimedOn.Controls.OfType(Of TextBox)().Single()
+                               box.Focus()
+                               box.SelectAll()
+                               For Each key In typed
+                                   program.Post(box, &H102, AscW(key), 1)
+                               Next
+                           End Sub)
+                program.WaitForReadBack(Sub() program.Click(ALLETO.My.MyProject.Forms.frmSetStage2.SetButton))
+            Next
             program.WaitForReadBack(Sub()
-                                        ALLETO.My.MyProject.Forms.frmSetStage2.S2TimedOn.Value = 7
-                                        program.Click(ALLETO.My.MyProject.Forms.frmSetStage2.SetButton)
                                         ALLETO.My.MyProject.Forms.frmSetAirAUX.AuxStage1Delay.Value = 11
                                         ALLETO.My.MyProject.Forms.frmSetAirAUX.AuxStage2Delay.Value = 13
                                         program.Click(ALLETO.My.MyProject.Forms.frmSetAirAUX.SetButton)

@@ -268,6 +268,12 @@ Public Class WindowTests
             program.Override(i, Function() auto)
             ' An entry out of range is refused with a message; Enter sends the next one all the same.
             program.Later(Sub() program.Enter(box, "400"))
+            ' While the message is up, the user's click on the window's A_ box sends nothing and leaves the focus in the box.
+            ProgramFixture.WaitFor(Function() program.Ui(Function() Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal)))
+            Dim start = head
+            program.UserClick(auto)
+            Assert.DoesNotContain(program.Queued(start), Function(command) command.StartsWith("W"))
+            Assert.Same(box, program.Ui(Function() window.ActiveControl))
             program.Answer(DialogResult.OK)
             Dim typed = program.Sent(Sub() program.Enter(box, CStr(value)))
             Assert.Single(typed)
