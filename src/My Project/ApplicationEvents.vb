@@ -129,7 +129,12 @@ Namespace My
         ''' first message of a box gives those forms their Enabled back with their windows disabled,
         ''' and its close enables the windows again. Mono hands a click on a disabled window to the
         ''' main window (Hwnd.EnabledHwnd), which then moves the focus: the filter drops mouse and key
-        ''' messages for a disabled window, which the framework never sends.
+        ''' messages for a disabled window, which the framework never sends. Mono's WmLButtonDown takes
+        ''' the mouse capture after the focus has moved, so a box shown by the box left takes the
+        ''' release and the capture stays, sending the next click to the same control: the capture
+        ''' is released at MouseDown when no button is pressed any longer. A list's selection that a
+        ''' key changes raises no SelectionChangeCommitted (Mono raises it only on a mouse pick): the
+        ''' filter raises it when a list's SelectedIndexChanged comes from a key.
         ''' </summary>
         Private Class ControlsFilter
             Implements IMessageFilter
@@ -139,11 +144,18 @@ Namespace My
             Private ReadOnly disabledByBox As Reflection.FieldInfo = GetType(Form).GetField("disabled_by_showdialog", Hidden)
             Private ReadOnly windowEnabled As Reflection.MethodInfo = XplatUI.GetMethod("IsEnabled", Internal)
             Private ReadOnly changingText As Reflection.PropertyInfo = GetType(UpDownBase).GetProperty("ChangingText", Hidden)
+            Private ReadOnly raiseCommitted As Reflection.MethodInfo = GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Hidden)
+            Private keyed As ComboBox
 
             Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
                 Dim key = m.Msg >= &H100 AndAlso m.Msg <= &H109
                 If (key OrElse m.Msg >= &H200 AndAlso m.Msg <= &H20E) AndAlso Not CBool(windowEnabled.Invoke(Nothing, {m.HWnd})) Then Return True
                 Dim target = Control.FromHandle(m.HWnd)
+                keyed = If(key, TryCast(target, ComboBox), Nothing)
+                If keyed IsNot Nothing Then
+                    RemoveHandler keyed.SelectedIndexChanged, AddressOf KeyedSelection
+                    AddHandler keyed.SelectedIndexChanged, AddressOf KeyedSelection
+                End If
                 If TypeOf target Is Label Then
                     Dim format = CType(labelFormat.GetValue(target), StringFormat)
                     format.FormatFlags = format.FormatFlags And Not StringFormatFlags.LineLimit
@@ -161,9 +173,25 @@ Namespace My
                         target.WindowTarget = New CloseTarget(CType(target, Form), target.WindowTarget)
                         AddHandler CType(target, Form).FormClosed, AddressOf BoxClosed
                     End If
+                ElseIf m.Msg = &H201 AndAlso target IsNot Nothing Then
+                    RemoveHandler target.MouseDown, AddressOf Pressed
+                    AddHandler target.MouseDown, AddressOf Pressed
                 End If
                 Return False
             End Function
+
+            ''' <summary>Raises SelectionChangeCommitted, once, for a change of a list's selection that a key made.</summary>
+            Private Sub KeyedSelection(list As Object, e As EventArgs)
+                If list IsNot keyed Then Return
+                keyed = Nothing
+                raiseCommitted.Invoke(list, {e})
+            End Sub
+
+            ''' <summary>Releases the capture that a press takes once a box shown on its way has taken the release.</summary>
+            Private Sub Pressed(c As Object, e As MouseEventArgs)
+                RemoveHandler CType(c, Control).MouseDown, AddressOf Pressed
+                If Control.MouseButtons = MouseButtons.None Then CType(c, Control).Capture = False
+            End Sub
 
             ''' <summary>Enables the windows of the forms that a closed box disabled, unless another open box disabled them too.</summary>
             Private Sub BoxClosed(box As Object, e As FormClosedEventArgs)

@@ -158,7 +158,11 @@ Public Class WindowTests
         Dim y2 = program.Ui(Function() Find(Of ComboBox)(Configuration(), "Y2CoolDisabledDropBox"))
         Dim before = program.BoardParameters()
         Try
-            program.Ui(Sub() Commit(y2, 1))
+            ' The first choice is the user's Down key on the list, posted as the keyboard's input comes.
+            program.Ui(Sub()
+                           y2.Focus()
+                           program.Post(y2, &H100, Keys.Down, 0)
+                       End Sub)
             Dim board = program.BoardParameters(6)
             Assert.True(CheckBit(board(6), 14))
             Assert.Equal(before(6) Or (1 << 14), board(6))
@@ -258,7 +262,7 @@ Public Class WindowTests
     ''' <summary>
     ''' In Manual Override, puts object i in manual with its A_ box (after any other override given)
     ''' and types a value into its box after a refused one: Enter sends it once, and it reaches the board while the A_ box
-    ''' shows Man. Closing the window then sends only the focused box again (the framework validates
+    ''' shows Man, and once more after an entry refused on leaving the box by a click. Closing the window then sends only the focused box again (the framework validates
     ''' only the active control on close); the override is left after.
     ''' </summary>
     Private Sub OverrideAndTypeIn(ByVal window As Form, ByVal i As Integer, ByVal auto As CheckBox, ByVal box As TextBox, ByVal value As Integer, Optional ByVal other As Action = Nothing)
@@ -279,6 +283,17 @@ Public Class WindowTests
             Assert.Single(typed)
             ProgramFixture.WaitFor(Function() obj(i).SingleValue = value)
             program.AssertShows("Man", Function() auto.Text)
+            ' Refused again as the user leaves the box by a click on the A_ box: after the message, the
+            ' user's click on the box reaches it, and what is typed there is sent as object i.
+            program.Ui(Sub()
+                           box.Text = "400"
+                           box.Modified = True
+                       End Sub)
+            program.UserClick(auto)
+            program.Answer(DialogResult.OK)
+            program.UserClick(box)
+            Assert.Same(box, program.Ui(Function() window.ActiveControl))
+            Assert.Equal(typed, program.Sent(Sub() program.Enter(box, CStr(value))))
             Assert.Equal(typed, program.Sent(Sub() window.Close()))
         Finally
             program.ManualOverride(False)
