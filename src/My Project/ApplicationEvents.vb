@@ -6,6 +6,7 @@ Namespace My
         Private Const Internal As Reflection.BindingFlags = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
         Private Shared ReadOnly WinForms As Reflection.Assembly = GetType(Control).Assembly
         Private Shared ReadOnly XplatUI As Type = WinForms.GetType("System.Windows.Forms.XplatUI")
+        Private Shared ReadOnly Hwnd As Type = WinForms.GetType("System.Windows.Forms.Hwnd")
 
         ''' <summary>
         ''' On Mono the start sets right what Mono does differently from the framework: child windows
@@ -74,7 +75,14 @@ Namespace My
         ''' Load's handlers off once Load has run (the framework raises Load once) and Mono's MDI
         ''' handler off LocationChanged when the form is disposed (a form closed in its Load is still
         ''' sent LocationChanged, which that handler fails on); when the form is shown, it gives the
-        ''' form back the window made for it and destroys the old windows of its controls.
+        ''' form back the window made for it and destroys the old windows of its controls. While another
+        ''' child is maximized, the MdiClient makes the form maximized: the new window's MapWindow then
+        ''' sends no WM_SHOWWINDOW but, as the first one's is still being handled (waiting_showwindow),
+        ''' waits for one that never comes, running the timers on the half-loaded form, so the list
+        ''' clears that flag. Form.SetVisibleCore asks a maximized form for its handle before Shown and
+        ''' so makes the third window then: its controls are moved into it and the window made for the
+        ''' form is destroyed. Mono moves a maximized child that is given a place (MdiWindowManager keeps
+        ''' only its size), where the framework keeps it filling the area and restores it to that place.
         ''' </summary>
         Private Class MdiChildList
             Inherits ArrayList
@@ -82,19 +90,39 @@ Namespace My
             Public Overrides Function Add(value As Object) As Integer
                 Dim child = CType(value, Form)
                 If child.IsHandleCreated Then
+                    GetType(Form).GetField("waiting_showwindow", Hidden).SetValue(child, False)
                     XplatUI.GetMethod("SetParent", Internal).Invoke(Nothing, {child.Handle, child.MdiParent.Controls.OfType(Of MdiClient)().Single().Handle})
                     Dim handlers = CType(GetType(ComponentModel.Component).GetProperty("Events", Hidden).GetValue(child), ComponentModel.EventHandlerList)
                     Dim load = GetType(Form).GetField("LoadEvent", Internal).GetValue(Nothing)
                     handlers.RemoveHandler(load, handlers(load))
                     Dim moved = GetType(Control).GetField("LocationChangedEvent", Internal).GetValue(Nothing)
                     AddHandler child.Disposed, Sub() handlers.RemoveHandler(moved, handlers(moved))
+                    Dim manager = GetType(Form).GetField("window_manager", Hidden).GetValue(child)
+                    Dim normal = manager.GetType().GetProperty("NormalBounds", Hidden)
+                    AddHandler child.LocationChanged,
+                        Sub()
+                            Dim maximized = CType(manager.GetType().GetProperty("MaximizedBounds", Hidden).GetValue(manager), Rectangle)
+                            If child.WindowState <> FormWindowState.Maximized OrElse child.Location = maximized.Location Then Return
+                            normal.SetValue(manager, New Rectangle(child.Location, CType(normal.GetValue(manager), Rectangle).Size))
+                            child.Bounds = maximized
+                        End Sub
                     Dim oldWindows = ChildWindows(child)
                     Dim recreated As IntPtr
                     AddHandler child.HandleCreated, Sub() If recreated = IntPtr.Zero Then recreated = child.Handle
                     AddHandler child.Shown,
                         Sub()
                             If child.IsDisposed Then Return
-                            If Not child.IsHandleCreated Then GetType(NativeWindow).GetField("window_handle", Hidden).SetValue(GetType(Control).GetField("window", Hidden).GetValue(child), recreated)
+                            If Not child.IsHandleCreated Then
+                                GetType(NativeWindow).GetField("window_handle", Hidden).SetValue(GetType(Control).GetField("window", Hidden).GetValue(child), recreated)
+                            ElseIf child.Handle <> recreated Then
+                                For Each c In child.Controls.Cast(Of Control)().Reverse().Where(Function(inner) inner.IsHandleCreated)
+                                    XplatUI.GetMethod("SetParent", Internal).Invoke(Nothing, {c.Handle, child.Handle})
+                                Next
+                                Dim orphan = Hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {recreated})
+                                Hwnd.GetField("zombie", Hidden).SetValue(orphan, True)
+                                CType(GetType(NativeWindow).GetField("window_collection", Internal).GetValue(Nothing), Hashtable).Remove(recreated)
+                                oldWindows = New List(Of Object) From {Hwnd.GetProperty("WholeWindow").GetValue(orphan)}
+                            End If
                             Dim x11 = WinForms.GetType("System.Windows.Forms.XplatUIX11")
                             For Each window In oldWindows
                                 x11.GetMethod("XDestroyWindow", Internal).Invoke(Nothing, {x11.GetField("DisplayHandle", Internal).GetValue(Nothing), window})
@@ -106,8 +134,7 @@ Namespace My
 
             ''' <summary>The X windows of a control's children, those inside each child before its own.</summary>
             Private Shared Function ChildWindows(parent As Control) As List(Of Object)
-                Dim hwnd = WinForms.GetType("System.Windows.Forms.Hwnd")
-                Return parent.Controls.Cast(Of Control)().Where(Function(c) c.IsHandleCreated AndAlso c.Visible).SelectMany(Function(c) ChildWindows(c).Concat({hwnd.GetProperty("WholeWindow").GetValue(hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {c.Handle}))})).ToList()
+                Return parent.Controls.Cast(Of Control)().Where(Function(c) c.IsHandleCreated AndAlso c.Visible).SelectMany(Function(c) ChildWindows(c).Concat({Hwnd.GetProperty("WholeWindow").GetValue(Hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {c.Handle}))})).ToList()
             End Function
         End Class
 

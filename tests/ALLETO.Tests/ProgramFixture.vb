@@ -218,6 +218,14 @@ Public Class ProgramFixture
         Assert.Equal(before.Take(sizeofparameters), BoardParameters().Take(sizeofparameters))
     End Sub
 
+    ''' <summary>The colour on the screen at a point of a control, by default its middle.</summary>
+    Public Shared Function ScreenColor(ByVal c As Control, Optional ByVal at As Drawing.Point? = Nothing) As Drawing.Color
+        Using bmp As New Drawing.Bitmap(1, 1), g = Drawing.Graphics.FromImage(bmp)
+            g.CopyFromScreen(c.PointToScreen(If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2))), Drawing.Point.Empty, New Drawing.Size(1, 1))
+            Return bmp.GetPixel(0, 0)
+        End Using
+    End Function
+
     Public Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         For Each c As Control In parent.Controls
             Yield c

@@ -23,14 +23,29 @@ Public Class StartTests
         Dim console = System.Console.Out
         System.Console.SetOut(printed)
         Try
+            ' From no open window (an earlier test may leave Configuration open).
+            program.Ui(Sub() Array.ForEach(program.Main.MdiChildren, Sub(f) f.Close()))
             program.Later(Sub() program.Main.ParametersToolStripMenuItem.PerformClick())
             program.Answer(DialogResult.Yes)
             ProgramFixture.WaitFor(Function() program.Ui(Function() program.Main.MdiChildren.Any(Function(f) TypeOf f Is frmParameters)))
-            program.Ui(Sub()
-                           program.Main.EEV_PID_ParamtetersToolStripMenuItem.PerformClick()
-                           program.Main.AlarmsMenu.PerformClick()
-                           program.Main.ConfigurationToolStripMenuItem.PerformClick()
-                       End Sub)
+            ' With a child maximized, each window opened from its menu opens maximized and shows the
+            ' board's values; Configuration's item moves it to x 1000, where it goes when restored.
+            program.Ui(Sub() ALLETO.My.MyProject.Forms.frmParameters.WindowState = FormWindowState.Maximized)
+            Dim full = program.Ui(Function() ALLETO.My.MyProject.Forms.frmParameters.Bounds)
+            For Each item In {program.Main.EEV_PID_ParamtetersToolStripMenuItem, program.Main.AlarmsMenu, program.Main.ConfigurationToolStripMenuItem}
+                program.Ui(Sub() item.PerformClick())
+            Next
+            Dim configuration = program.Ui(Function() ALLETO.My.MyProject.Forms.frmConfiguration)
+            Assert.Equal(full, program.Ui(Function() configuration.Bounds))
+            program.Ui(Sub() program.Main.AnalogInputsToolStripMenuItem.PerformClick())
+            Dim inputs = program.Ui(Function() ALLETO.My.MyProject.Forms.frmAnalogInputs)
+            program.AssertShows(True, Function() obj(57).devName IsNot Nothing AndAlso inputs.AI1_Name.Text = obj(57).devName)
+            ' Restored, no window is left where a maximized one stood: the MDI area shows where none is.
+            program.Ui(Sub() inputs.WindowState = FormWindowState.Normal)
+            Assert.Equal(New Drawing.Point(1000, 0), program.Ui(Function() configuration.Location))
+            Dim area = program.Ui(Function() program.Main.Controls.OfType(Of MdiClient)().Single())
+            Dim bare = program.Ui(Function() (From x In Enumerable.Range(1, 30) From y In Enumerable.Range(1, 20) Select New Drawing.Point(x * 30, y * 30)).First(Function(p) area.ClientRectangle.Contains(p) AndAlso Not program.Main.MdiChildren.Any(Function(f) f.Bounds.Contains(p))))
+            program.AssertShows(area.BackColor.ToArgb(), Function() ProgramFixture.ScreenColor(area, bare).ToArgb())
             program.Ui(Sub()
                            For Each child In program.Main.MdiChildren
                                Assert.True(child.IsHandleCreated, child.Name & " lost its window")

@@ -119,20 +119,12 @@ Public Class WindowTests
             ProgramFixture.WaitFor(Function() program.Ui(Function() Alarms().LPSMaxCount.Text <> "stale"))
             program.Ui(Sub() Alarms().AlarmsTabControl.SelectedIndex = 0)
             Refreshed()
-            Assert.True(program.Ui(Function() ScreenColor(Alarms().LedDisablePM1)).G > 200)
+            Assert.True(program.Ui(Function() ProgramFixture.ScreenColor(Alarms().LedDisablePM1)).G > 200)
         Finally
             program.Ui(Sub() Alarms().AlarmsTabControl.SelectedIndex = 0)
             program.RestoreParameters(before)
         End Try
     End Sub
-
-    ''' <summary>The colour on the screen at the middle of a control.</summary>
-    Private Shared Function ScreenColor(ByVal c As Control) As Drawing.Color
-        Using bmp As New Drawing.Bitmap(1, 1), g = Drawing.Graphics.FromImage(bmp)
-            g.CopyFromScreen(c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2)), Drawing.Point.Empty, New Drawing.Size(1, 1))
-            Return bmp.GetPixel(0, 0)
-        End Using
-    End Function
 
     Private Function Configuration() As frmConfiguration
         Return ALLETO.My.MyProject.Forms.frmConfiguration
