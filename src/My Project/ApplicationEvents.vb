@@ -160,8 +160,9 @@ Namespace My
         ''' the mouse capture after the focus has moved, so a box shown by the box left takes the
         ''' release and the capture stays, sending the next click to the same control: the capture
         ''' is released at MouseDown when no button is pressed any longer. A list's selection that a
-        ''' key changes raises no SelectionChangeCommitted (Mono raises it only on a mouse pick): the
-        ''' filter raises it when a list's SelectedIndexChanged comes from a key.
+        ''' key or the mouse wheel changes raises no SelectionChangeCommitted (Mono raises it only on a
+        ''' mouse pick): the filter raises it when a list's SelectedIndexChanged comes from a key or a
+        ''' wheel step.
         ''' </summary>
         Private Class ControlsFilter
             Implements IMessageFilter
@@ -178,7 +179,7 @@ Namespace My
                 Dim key = m.Msg >= &H100 AndAlso m.Msg <= &H109
                 If (key OrElse m.Msg >= &H200 AndAlso m.Msg <= &H20E) AndAlso Not CBool(windowEnabled.Invoke(Nothing, {m.HWnd})) Then Return True
                 Dim target = Control.FromHandle(m.HWnd)
-                keyed = If(key, TryCast(target, ComboBox), Nothing)
+                keyed = If(key OrElse m.Msg = &H20A, TryCast(target, ComboBox), Nothing)
                 If keyed IsNot Nothing Then
                     RemoveHandler keyed.SelectedIndexChanged, AddressOf KeyedSelection
                     AddHandler keyed.SelectedIndexChanged, AddressOf KeyedSelection

@@ -162,7 +162,8 @@ Public Class WindowTests
             program.Ui(Sub() y2.SelectedIndex = 0)
             program.BoardParameters()
             ProgramFixture.WaitFor(Function() program.Ui(Function() y2.SelectedIndex = 1))
-            program.Ui(Sub() Commit(y2, 0))
+            ' The second is a wheel step up over the focused list.
+            program.Ui(Sub() program.Post(y2, &H20A, 120 << 16, 0))
             Assert.Equal(before(6), program.BoardParameters(6)(6))
             ' Closing the page leaves the serial date (parameter 82) as it was.
             program.Ui(Sub() Configuration().Close())
