@@ -99,9 +99,10 @@ Namespace My
                     AddHandler child.Disposed, Sub() handlers.RemoveHandler(moved, handlers(moved))
                     Dim manager = GetType(Form).GetField("window_manager", Hidden).GetValue(child)
                     Dim normal = manager.GetType().GetProperty("NormalBounds", Hidden)
+                    Dim maximizedBounds = manager.GetType().GetProperty("MaximizedBounds", Hidden)
                     AddHandler child.LocationChanged,
                         Sub()
-                            Dim maximized = CType(manager.GetType().GetProperty("MaximizedBounds", Hidden).GetValue(manager), Rectangle)
+                            Dim maximized = CType(maximizedBounds.GetValue(manager), Rectangle)
                             If child.WindowState <> FormWindowState.Maximized OrElse child.Location = maximized.Location Then Return
                             normal.SetValue(manager, New Rectangle(child.Location, CType(normal.GetValue(manager), Rectangle).Size))
                             child.Bounds = maximized
@@ -208,7 +209,7 @@ Namespace My
                 Return False
             End Function
 
-            ''' <summary>Raises SelectionChangeCommitted, once, for a change of a list's selection that a key made.</summary>
+            ''' <summary>Raises SelectionChangeCommitted, once, for a change of a list's selection that a key or a wheel step made.</summary>
             Private Sub KeyedSelection(list As Object, e As EventArgs)
                 If list IsNot keyed Then Return
                 keyed = Nothing

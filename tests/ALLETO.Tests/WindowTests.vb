@@ -254,8 +254,9 @@ Public Class WindowTests
 
     ''' <summary>
     ''' In Manual Override, puts object i in manual with its A_ box (after any other override given)
-    ''' and types a value into its box after a refused one: Enter sends it once, and it reaches the board while the A_ box
-    ''' shows Man, and once more after an entry refused on leaving the box by a click. Closing the window then sends only the focused box again (the framework validates
+    ''' and types a value into its box after a refused one: Enter sends it once, and it reaches the
+    ''' board while the A_ box shows Man, and once more after an entry refused on leaving the box by
+    ''' a click. Closing the window then sends only the focused box again (the framework validates
     ''' only the active control on close); the override is left after.
     ''' </summary>
     Private Sub OverrideAndTypeIn(ByVal window As Form, ByVal i As Integer, ByVal auto As CheckBox, ByVal box As TextBox, ByVal value As Integer, Optional ByVal other As Action = Nothing)
