@@ -160,10 +160,13 @@ Namespace My
         ''' messages for a disabled window, which the framework never sends. Mono's WmLButtonDown takes
         ''' the mouse capture after the focus has moved, so a box shown by the box left takes the
         ''' release and the capture stays, sending the next click to the same control: the capture
-        ''' is released at MouseDown when no button is pressed any longer. A list's selection that a
+        ''' is released at MouseDown when no button is pressed any longer; a list (also for a press in
+        ''' its text box) takes the capture again in its own MouseDown, so its press ends there as its
+        ''' MouseUp does, which hands the capture to the list it opened. A list's selection that a
         ''' key or the mouse wheel changes raises no SelectionChangeCommitted (Mono raises it only on a
         ''' mouse pick): the filter raises it when a list's SelectedIndexChanged comes from a key or a
-        ''' wheel step.
+        ''' wheel step. Mono's editable list clears its SelectedIndex at any character typed, Enter
+        ''' and Escape included: their characters are dropped for a list.
         ''' </summary>
         Private Class ControlsFilter
             Implements IMessageFilter
@@ -180,6 +183,7 @@ Namespace My
                 Dim key = m.Msg >= &H100 AndAlso m.Msg <= &H109
                 If (key OrElse m.Msg >= &H200 AndAlso m.Msg <= &H20E) AndAlso Not CBool(windowEnabled.Invoke(Nothing, {m.HWnd})) Then Return True
                 Dim target = Control.FromHandle(m.HWnd)
+                If m.Msg = &H102 AndAlso (CInt(m.WParam) = 13 OrElse CInt(m.WParam) = 27) AndAlso TypeOf target Is ComboBox Then Return True
                 keyed = If(key OrElse m.Msg = &H20A, TryCast(target, ComboBox), Nothing)
                 If keyed IsNot Nothing Then
                     RemoveHandler keyed.SelectedIndexChanged, AddressOf KeyedSelection
@@ -203,6 +207,7 @@ Namespace My
                         AddHandler CType(target, Form).FormClosed, AddressOf BoxClosed
                     End If
                 ElseIf m.Msg = &H201 AndAlso target IsNot Nothing Then
+                    If TypeOf target.Parent Is ComboBox Then target = target.Parent
                     RemoveHandler target.MouseDown, AddressOf Pressed
                     AddHandler target.MouseDown, AddressOf Pressed
                 End If
@@ -216,10 +221,11 @@ Namespace My
                 raiseCommitted.Invoke(list, {e})
             End Sub
 
-            ''' <summary>Releases the capture that a press takes once a box shown on its way has taken the release.</summary>
+            ''' <summary>Releases the capture that a press takes once a box shown on its way has taken the release (a list's press ends as its MouseUp does).</summary>
             Private Sub Pressed(c As Object, e As MouseEventArgs)
                 RemoveHandler CType(c, Control).MouseDown, AddressOf Pressed
-                If Control.MouseButtons = MouseButtons.None Then CType(c, Control).Capture = False
+                If Control.MouseButtons <> MouseButtons.None Then Return
+                If TypeOf c Is ComboBox Then raiseMouseUp.Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}) Else CType(c, Control).Capture = False
             End Sub
 
             ''' <summary>Enables the windows of the forms that a closed box disabled, unless another open box disabled them too.</summary>

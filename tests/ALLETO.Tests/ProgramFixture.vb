@@ -131,9 +131,9 @@ Public Class ProgramFixture
         post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, message), New IntPtr(wParam), New IntPtr(lParam)})
     End Sub
 
-    ''' <summary>Clicks the middle of a control through the X server, as the mouse does, and gives the program a second to take the click.</summary>
-    Public Sub UserClick(ByVal c As Control)
-        Dim p = Ui(Function() c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2)))
+    ''' <summary>Clicks a control (at its middle unless a point is given) through the X server, as the mouse does, and gives the program a second to take the click.</summary>
+    Public Sub UserClick(ByVal c As Control, Optional ByVal at As Drawing.Point? = Nothing)
+        Dim p = Ui(Function() c.PointToScreen(If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2))))
         Process.Start("xdotool", "mousemove " & p.X & " " & p.Y & " click 1").WaitForExit()
         Thread.Sleep(1000)
     End Sub

@@ -367,9 +367,42 @@ Public Class WindowTests
         Dim before = program.BoardParameters()
         program.Ui(Sub() program.Main.AnalogInputsToolStripMenuItem.PerformClick())
         Dim inputs = program.Ui(Function() ALLETO.My.MyProject.Forms.frmAnalogInputs)
+        ProgramFixture.WaitFor(Function() program.Ui(Function() inputs.AI1_Units.SelectedIndex >= 0))    ' the board's units are shown
+        Dim unit = obj(57).unit
         Try
             ' EDIT, the AI1 offset typed in, SAVE: it is stored in hundredths as parameter 112.
             program.Ui(Sub() program.Click(inputs.AI_Edit))
+            ' Multiplier 600 is refused as the user leaves it by a click into Units' text; after the
+            ' message the click on Multiplier reaches it. Refused again by a click on Units' arrow, the
+            ' list drops down after the message, and a click elsewhere closes it.
+            Dim multiplier = program.Ui(Function() inputs.AI1_Mult.Text)
+            program.UserClick(inputs.AI1_Mult)
+            program.Ui(Sub() inputs.AI1_Mult.Text = "600")
+            program.UserClick(inputs.AI1_Units)
+            program.Answer(DialogResult.OK)
+            program.UserClick(inputs.AI1_Mult)
+            Assert.Same(inputs.AI1_Mult, program.Ui(Function() inputs.ActiveControl))
+            program.UserClick(inputs.AI1_Units, New Drawing.Point(inputs.AI1_Units.Width - 8, 10))
+            program.Answer(DialogResult.OK)
+            program.UserClick(inputs.AI1_Name)
+            Assert.False(program.Ui(Function() inputs.AI1_Units.DroppedDown))
+            ' AI1's unit chosen with the keyboard in the open list (Down, Enter) and left with Tab: the board gets the next unit.
+            program.Ui(Sub()
+                           inputs.AI1_Mult.Text = multiplier
+                           inputs.AI1_Units.Focus()
+                           inputs.AI1_Units.DroppedDown = True
+                           program.Post(inputs.AI1_Units, &H100, Keys.Down, 0)
+                           program.Post(inputs.AI1_Units, &H100, Keys.Enter, 0)
+                           program.Post(inputs.AI1_Units, &H102, 13, 0)
+                           program.Post(inputs.AI1_Units, &H100, Keys.Tab, 0)
+                       End Sub)
+            program.Idle()
+            program.Ui(Sub()
+                           obj(57).unit = 0
+                           PushComd("RU", "RU 57")
+                       End Sub)
+            program.Idle()
+            Assert.Equal(UnitNames(GetUnitIndex(unit) + 1).Unit, obj(57).unit)
             program.Ui(Sub()
                            program.Enter(inputs.AI1_Offset, "1.5")
                            inputs.AI_Edit.Focus()
@@ -378,7 +411,11 @@ Public Class WindowTests
             Assert.Equal(150US, program.BoardParameters(112)(112))
             program.AssertShows(FormatNumber(1.5, 2), Function() inputs.AI1_Offset.Text)
         Finally
-            program.Ui(Sub() inputs.Close())
+            program.Ui(Sub()
+                           inputs.Close()
+                           obj(57).unit = unit
+                           PushComd("WU", "WU 57 " & unit)
+                       End Sub)
             program.RestoreParameters(before)
         End Try
     End Sub
