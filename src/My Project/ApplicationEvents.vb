@@ -91,7 +91,8 @@ Namespace My
                 Dim child = CType(value, Form)
                 If child.IsHandleCreated Then
                     GetType(Form).GetField("waiting_showwindow", Hidden).SetValue(child, False)
-                    XplatUI.GetMethod("SetParent", Internal).Invoke(Nothing, {child.Handle, child.MdiParent.Controls.OfType(Of MdiClient)().Single().Handle})
+                    Dim setParent = XplatUI.GetMethod("SetParent", Internal)
+                    setParent.Invoke(Nothing, {child.Handle, child.MdiParent.Controls.OfType(Of MdiClient)().Single().Handle})
                     Dim handlers = CType(GetType(ComponentModel.Component).GetProperty("Events", Hidden).GetValue(child), ComponentModel.EventHandlerList)
                     Dim load = GetType(Form).GetField("LoadEvent", Internal).GetValue(Nothing)
                     handlers.RemoveHandler(load, handlers(load))
@@ -117,7 +118,7 @@ Namespace My
                                 GetType(NativeWindow).GetField("window_handle", Hidden).SetValue(GetType(Control).GetField("window", Hidden).GetValue(child), recreated)
                             ElseIf child.Handle <> recreated Then
                                 For Each c In child.Controls.Cast(Of Control)().Reverse().Where(Function(inner) inner.IsHandleCreated)
-                                    XplatUI.GetMethod("SetParent", Internal).Invoke(Nothing, {c.Handle, child.Handle})
+                                    setParent.Invoke(Nothing, {c.Handle, child.Handle})
                                 Next
                                 Dim orphan = Hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {recreated})
                                 Hwnd.GetField("zombie", Hidden).SetValue(orphan, True)
@@ -195,7 +196,7 @@ Namespace My
                 ElseIf key AndAlso TypeOf target?.Parent Is UpDownBase Then
                     changingText.SetValue(target.Parent, False)
                 ElseIf (m.Msg = &H201 OrElse m.Msg = &H202) AndAlso TypeOf target?.Parent Is UpDownBase AndAlso Not TypeOf target Is TextBox Then
-                    If m.Msg = &H201 Then target.Parent.Focus() Else raiseMouseUp.Invoke(target.Parent, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                    If m.Msg = &H201 Then target.Parent.Focus() Else ReleaseLeft(target.Parent)
                 ElseIf TypeOf target Is Form Then
                     For Each form As Form In DisabledBy(target)
                         If form.Enabled Then Continue For
@@ -225,7 +226,12 @@ Namespace My
             Private Sub Pressed(c As Object, e As MouseEventArgs)
                 RemoveHandler CType(c, Control).MouseDown, AddressOf Pressed
                 If Control.MouseButtons <> MouseButtons.None Then Return
-                If TypeOf c Is ComboBox Then raiseMouseUp.Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}) Else CType(c, Control).Capture = False
+                If TypeOf c Is ComboBox Then ReleaseLeft(CType(c, Control)) Else CType(c, Control).Capture = False
+            End Sub
+
+            ''' <summary>Raises a control's MouseUp for the left button, as its release does.</summary>
+            Private Sub ReleaseLeft(c As Control)
+                raiseMouseUp.Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
             End Sub
 
             ''' <summary>Enables the windows of the forms that a closed box disabled, unless another open box disabled them too.</summary>

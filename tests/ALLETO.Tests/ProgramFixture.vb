@@ -133,7 +133,7 @@ Public Class ProgramFixture
 
     ''' <summary>Clicks a control (at its middle unless a point is given) through the X server, as the mouse does, and gives the program a second to take the click.</summary>
     Public Sub UserClick(ByVal c As Control, Optional ByVal at As Drawing.Point? = Nothing)
-        Dim p = Ui(Function() c.PointToScreen(If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2))))
+        Dim p = Ui(Function() ScreenPoint(c, at))
         Process.Start("xdotool", "mousemove " & p.X & " " & p.Y & " click 1").WaitForExit()
         Thread.Sleep(1000)
     End Sub
@@ -221,9 +221,14 @@ Public Class ProgramFixture
     ''' <summary>The colour on the screen at a point of a control, by default its middle.</summary>
     Public Shared Function ScreenColor(ByVal c As Control, Optional ByVal at As Drawing.Point? = Nothing) As Drawing.Color
         Using bmp As New Drawing.Bitmap(1, 1), g = Drawing.Graphics.FromImage(bmp)
-            g.CopyFromScreen(c.PointToScreen(If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2))), Drawing.Point.Empty, New Drawing.Size(1, 1))
+            g.CopyFromScreen(ScreenPoint(c, at), Drawing.Point.Empty, New Drawing.Size(1, 1))
             Return bmp.GetPixel(0, 0)
         End Using
+    End Function
+
+    ''' <summary>A point of a control on the screen, by default its middle.</summary>
+    Private Shared Function ScreenPoint(ByVal c As Control, ByVal at As Drawing.Point?) As Drawing.Point
+        Return c.PointToScreen(If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2)))
     End Function
 
     Public Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
