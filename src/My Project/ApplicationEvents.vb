@@ -82,7 +82,8 @@ Namespace My
         ''' clears that flag. Form.SetVisibleCore asks a maximized form for its handle before Shown and
         ''' so makes the third window then: its controls are moved into it and the window made for the
         ''' form is destroyed. Mono moves a maximized child that is given a place (MdiWindowManager keeps
-        ''' only its size), where the framework keeps it filling the area and restores it to that place.
+        ''' only its size), where the framework keeps it filling the area and restores it to that place;
+        ''' a child maximized from its icon first reports the icon's place, which is not taken for one.
         ''' </summary>
         Private Class MdiChildList
             Inherits ArrayList
@@ -101,10 +102,11 @@ Namespace My
                     Dim manager = GetType(Form).GetField("window_manager", Hidden).GetValue(child)
                     Dim normal = manager.GetType().GetProperty("NormalBounds", Hidden)
                     Dim maximizedBounds = manager.GetType().GetProperty("MaximizedBounds", Hidden)
+                    Dim iconicBounds = manager.GetType().GetProperty("IconicBounds", Hidden)
                     AddHandler child.LocationChanged,
                         Sub()
                             Dim maximized = CType(maximizedBounds.GetValue(manager), Rectangle)
-                            If child.WindowState <> FormWindowState.Maximized OrElse child.Location = maximized.Location Then Return
+                            If child.WindowState <> FormWindowState.Maximized OrElse child.Location = maximized.Location OrElse child.Location = CType(iconicBounds.GetValue(manager), Rectangle).Location Then Return
                             normal.SetValue(manager, New Rectangle(child.Location, CType(normal.GetValue(manager), Rectangle).Size))
                             child.Bounds = maximized
                         End Sub

@@ -46,6 +46,12 @@ Public Class StartTests
             Dim area = program.Ui(Function() program.Main.Controls.OfType(Of MdiClient)().Single())
             Dim bare = program.Ui(Function() (From x In Enumerable.Range(1, 30) From y In Enumerable.Range(1, 20) Select New Drawing.Point(x * 30, y * 30)).First(Function(p) area.ClientRectangle.Contains(p) AndAlso Not program.Main.MdiChildren.Any(Function(f) f.Bounds.Contains(p))))
             program.AssertShows(area.BackColor.ToArgb(), Function() ProgramFixture.ScreenColor(area, bare).ToArgb())
+            ' Maximized, minimized, maximized again from its icon and restored, a window goes back where it was.
+            program.Ui(Sub() inputs.Location = New Drawing.Point(130, 130))
+            For Each state In {FormWindowState.Maximized, FormWindowState.Minimized, FormWindowState.Maximized, FormWindowState.Normal}
+                program.Ui(Sub() inputs.WindowState = state)
+            Next
+            Assert.Equal(New Drawing.Point(130, 130), program.Ui(Function() inputs.Location))
             program.Ui(Sub()
                            For Each child In program.Main.MdiChildren
                                Assert.True(child.IsHandleCreated, child.Name & " lost its window")
