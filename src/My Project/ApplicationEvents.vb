@@ -83,7 +83,7 @@ Namespace My
         ''' so makes the third window then: its controls are moved into it and the window made for the
         ''' form is destroyed. Mono moves a maximized child that is given a place (MdiWindowManager keeps
         ''' only its size), where the framework keeps it filling the area and restores it to that place;
-        ''' a child maximized from its icon first reports the icon's place, which is not taken for one.
+        ''' a child maximized from its icon first reports the icon's bounds, which are not taken for one.
         ''' </summary>
         Private Class MdiChildList
             Inherits ArrayList
@@ -106,7 +106,7 @@ Namespace My
                     AddHandler child.LocationChanged,
                         Sub()
                             Dim maximized = CType(maximizedBounds.GetValue(manager), Rectangle)
-                            If child.WindowState <> FormWindowState.Maximized OrElse child.Location = maximized.Location OrElse child.Location = CType(iconicBounds.GetValue(manager), Rectangle).Location Then Return
+                            If child.WindowState <> FormWindowState.Maximized OrElse child.Location = maximized.Location OrElse child.Bounds = CType(iconicBounds.GetValue(manager), Rectangle) Then Return
                             normal.SetValue(manager, New Rectangle(child.Location, CType(normal.GetValue(manager), Rectangle).Size))
                             child.Bounds = maximized
                         End Sub
