@@ -151,6 +151,7 @@ Partial Public Class frmAlarms
         frmJALNODEXMain.FaultRecordedKeyboard = False
         frmJALNODEXMain.FaultRecordedMODBUS = False
         frmJALNODEXMain.FaultRecordedBACNet = False
+        frmJALNODEXMain.FaultRecordedBAPISTAT = False
         frmJALNODEXMain.FaultRecordedLocalEEV = False
         frmJALNODEXMain.FaultRecordedRemoteEEV = False
         frmJALNODEXMain.FaultRecordedODflowmeter = False
