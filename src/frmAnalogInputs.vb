@@ -154,7 +154,7 @@ Public Class frmAnalogInputs
 
         ' The value is stored in hundredths, so "2.5" becomes 250. Each input's parameters are
         ' three apart, from 108/109 for AI0 up to 123/124 for AI5.
-        ChangeParameterValue(108, Val(AI0_Mult.Text * 100))
+        ChangeParameterValue(108, Val(AI0_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -168,6 +168,10 @@ Public Class frmAnalogInputs
 
         ' The offset is stored in hundredths through an Int16, so "-1.25" becomes -125. The other
         ' inputs pass the product on without this local.
+        If Val(AI0_Offset.Text) * 100 < Int16.MinValue Or Val(AI0_Offset.Text) * 100 > Int16.MaxValue Then
+            MsgBox("Offset out of range")
+            Exit Sub
+        End If
         offset = Val(AI0_Offset.Text) * 100
         ChangeParameterValue(109, offset)
         SendReadParameters()
@@ -208,7 +212,7 @@ Public Class frmAnalogInputs
             AI1_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(111, Val(AI1_Mult.Text * 100))
+        ChangeParameterValue(111, Val(AI1_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -219,6 +223,10 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
+        If Val(AI1_Offset.Text) * 100 < Int16.MinValue Or Val(AI1_Offset.Text) * 100 > Int16.MaxValue Then
+            MsgBox("Offset out of range")
+            Exit Sub
+        End If
         ChangeParameterValue(112, Val(AI1_Offset.Text) * 100)
         SendReadParameters()
     End Sub
@@ -254,7 +262,7 @@ Public Class frmAnalogInputs
             AI2_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(114, Val(AI2_Mult.Text * 100))
+        ChangeParameterValue(114, Val(AI2_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -264,6 +272,10 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
+        If Val(AI2_Offset.Text) * 100 < Int16.MinValue Or Val(AI2_Offset.Text) * 100 > Int16.MaxValue Then
+            MsgBox("Offset out of range")
+            Exit Sub
+        End If
         ChangeParameterValue(115, Val(AI2_Offset.Text) * 100)
         SendReadParameters()
     End Sub
@@ -318,7 +330,7 @@ Public Class frmAnalogInputs
             AI3_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(117, Val(AI3_Mult.Text * 100))
+        ChangeParameterValue(117, Val(AI3_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -328,6 +340,10 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
+        If Val(AI3_Offset.Text) * 100 < Int16.MinValue Or Val(AI3_Offset.Text) * 100 > Int16.MaxValue Then
+            MsgBox("Offset out of range")
+            Exit Sub
+        End If
         ChangeParameterValue(118, Val(AI3_Offset.Text) * 100)
         SendReadParameters()
     End Sub
@@ -383,7 +399,7 @@ Public Class frmAnalogInputs
             AI4_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(120, Val(AI4_Mult.Text * 100))
+        ChangeParameterValue(120, Val(AI4_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -393,6 +409,10 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
+        If Val(AI4_Offset.Text) * 100 < Int16.MinValue Or Val(AI4_Offset.Text) * 100 > Int16.MaxValue Then
+            MsgBox("Offset out of range")
+            Exit Sub
+        End If
         ChangeParameterValue(121, Val(AI4_Offset.Text) * 100)
         SendReadParameters()
     End Sub
@@ -446,7 +466,7 @@ Public Class frmAnalogInputs
             AI5_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(123, Val(AI5_Mult.Text * 100))
+        ChangeParameterValue(123, Val(AI5_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -457,6 +477,10 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
+        If Val(AI5_Offset.Text) * 100 < Int16.MinValue Or Val(AI5_Offset.Text) * 100 > Int16.MaxValue Then
+            MsgBox("Offset out of range")
+            Exit Sub
+        End If
         ChangeParameterValue(124, Val(AI5_Offset.Text) * 100)
         SendReadParameters()
     End Sub
