@@ -199,7 +199,7 @@ Partial Public Class frmConfiguration
                 ChangeParameterValue(74, 1350)
                 ChangeParameterValue(75, 1900)
                 ChangeParameterValue(76, 2400)
-                ChangeParameterValue(77, 2500)
+                ChangeParameterValue(77, 2400)
                 ChangeParameterValue(78, 1900)
                 ChangeParameterValue(79, 2400)
         End Select
