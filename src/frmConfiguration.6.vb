@@ -498,6 +498,7 @@ Partial Public Class frmConfiguration
             e.Handled = True
             ' Enter validates the field at once, which writes the value to the controller.
             Me.Validate()
+            If sender Is Ser_YY Then System.Windows.Forms.SendKeys.Send(vbTab)
         End If
 
         ' Make sure the key pressed is a digit.
@@ -586,7 +587,6 @@ Partial Public Class frmConfiguration
             tempstring$ = "100" & Ser_YY.Text
         End If
         TabIndex = 600
-        System.Windows.Forms.SendKeys.Send(vbTab)
         ' Parameter 83 gets the serial number and 82 the date word, both built from the text
         ' fields above.
         ChangeParameterValue(83, lo)
@@ -623,7 +623,7 @@ Partial Public Class frmConfiguration
             If InstanceNo.Text < 1 Then
                 InstanceNo.Text = 1
             ElseIf InstanceNo.Text > 4194303 Then
-                InstanceNo.Text = 24
+                InstanceNo.Text = 4194303
             End If
             theNumber = InstanceNo.Text
             ' The 32-bit instance number is split into two 16-bit words, low word to 129 and high
