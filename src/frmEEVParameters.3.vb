@@ -63,63 +63,63 @@ Partial Public Class frmEEVParameters
 
     Private Sub DelayChangeReadParametersTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DelayChangeReadParametersTimer.Tick
 
-        ' Every value on the form is written on each tick, not only the one that was edited.
-        ChangeParameterValue(132, EEV1_P.Text)
-        ChangeParameterValue(133, EEV1_I.Text)
-        ChangeParameterValue(134, EEV1_D.Text)
+        ' Every value on the form is written on each tick, not only the one that was edited. A box
+        ' whose text is not a number, such as one being cleared, is skipped.
+        If IsNumeric(EEV1_P.Text) Then ChangeParameterValue(132, EEV1_P.Text)
+        If IsNumeric(EEV1_I.Text) Then ChangeParameterValue(133, EEV1_I.Text)
+        If IsNumeric(EEV1_D.Text) Then ChangeParameterValue(134, EEV1_D.Text)
 
-        ChangeParameterValue(171, EEV1_P_pos.Text)
-        ChangeParameterValue(170, EEV1_Pexp_pos.Text)
-        ChangeParameterValue(169, EEV1_D_pos.Text)
-        ChangeParameterValue(172, EEV1_P_neg.Text)
-        ChangeParameterValue(173, EEV1_Pexp_neg.Text)
-        ChangeParameterValue(174, EEV1_D_neg.Text)
+        If IsNumeric(EEV1_P_pos.Text) Then ChangeParameterValue(171, EEV1_P_pos.Text)
+        If IsNumeric(EEV1_Pexp_pos.Text) Then ChangeParameterValue(170, EEV1_Pexp_pos.Text)
+        If IsNumeric(EEV1_D_pos.Text) Then ChangeParameterValue(169, EEV1_D_pos.Text)
+        If IsNumeric(EEV1_P_neg.Text) Then ChangeParameterValue(172, EEV1_P_neg.Text)
+        If IsNumeric(EEV1_Pexp_neg.Text) Then ChangeParameterValue(173, EEV1_Pexp_neg.Text)
+        If IsNumeric(EEV1_D_neg.Text) Then ChangeParameterValue(174, EEV1_D_neg.Text)
 
-        ChangeParameterValue(135, EEV2_P.Text)
-        ChangeParameterValue(136, EEV2_I.Text)
-        ChangeParameterValue(137, EEV2_D.Text)
+        If IsNumeric(EEV2_P.Text) Then ChangeParameterValue(135, EEV2_P.Text)
+        If IsNumeric(EEV2_I.Text) Then ChangeParameterValue(136, EEV2_I.Text)
+        If IsNumeric(EEV2_D.Text) Then ChangeParameterValue(137, EEV2_D.Text)
 
-        ChangeParameterValue(166, EEV2_P_pos.Text)
-        ChangeParameterValue(165, EEV2_Pexp_pos.Text)
-        ChangeParameterValue(164, EEV2_D_pos.Text)
-        ChangeParameterValue(177, EEV2_P_neg.Text)
-        ChangeParameterValue(178, EEV2_Pexp_neg.Text)
-        ChangeParameterValue(179, EEV2_D_neg.Text)
+        If IsNumeric(EEV2_P_pos.Text) Then ChangeParameterValue(166, EEV2_P_pos.Text)
+        If IsNumeric(EEV2_Pexp_pos.Text) Then ChangeParameterValue(165, EEV2_Pexp_pos.Text)
+        If IsNumeric(EEV2_D_pos.Text) Then ChangeParameterValue(164, EEV2_D_pos.Text)
+        If IsNumeric(EEV2_P_neg.Text) Then ChangeParameterValue(177, EEV2_P_neg.Text)
+        If IsNumeric(EEV2_Pexp_neg.Text) Then ChangeParameterValue(178, EEV2_Pexp_neg.Text)
+        If IsNumeric(EEV2_D_neg.Text) Then ChangeParameterValue(179, EEV2_D_neg.Text)
 
 
-        ChangeParameterValue(138, ESX1_P.Text)
-        ChangeParameterValue(139, ESX1_I.Text)
-        ChangeParameterValue(140, ESX1_D.Text)
+        If IsNumeric(ESX1_P.Text) Then ChangeParameterValue(138, ESX1_P.Text)
+        If IsNumeric(ESX1_I.Text) Then ChangeParameterValue(139, ESX1_I.Text)
+        If IsNumeric(ESX1_D.Text) Then ChangeParameterValue(140, ESX1_D.Text)
 
-        ChangeParameterValue(141, ESX2_P.Text)
-        ChangeParameterValue(142, ESX2_I.Text)
-        ChangeParameterValue(143, ESX2_D.Text)
+        If IsNumeric(ESX2_P.Text) Then ChangeParameterValue(141, ESX2_P.Text)
+        If IsNumeric(ESX2_I.Text) Then ChangeParameterValue(142, ESX2_I.Text)
+        If IsNumeric(ESX2_D.Text) Then ChangeParameterValue(143, ESX2_D.Text)
 
-        ChangeParameterValue(144, ESX3_P.Text)
-        ChangeParameterValue(145, ESX3_I.Text)
-        ChangeParameterValue(146, ESX3_D.Text)
+        If IsNumeric(ESX3_P.Text) Then ChangeParameterValue(144, ESX3_P.Text)
+        If IsNumeric(ESX3_I.Text) Then ChangeParameterValue(145, ESX3_I.Text)
+        If IsNumeric(ESX3_D.Text) Then ChangeParameterValue(146, ESX3_D.Text)
 
-        ChangeParameterValue(147, ESX4_P.Text)
-        ChangeParameterValue(148, ESX4_I.Text)
-        ChangeParameterValue(149, ESX4_D.Text)
+        If IsNumeric(ESX4_P.Text) Then ChangeParameterValue(147, ESX4_P.Text)
+        If IsNumeric(ESX4_I.Text) Then ChangeParameterValue(148, ESX4_I.Text)
+        If IsNumeric(ESX4_D.Text) Then ChangeParameterValue(149, ESX4_D.Text)
 
-        ChangeParameterValue(4, SH_Setpoint_Heat.Text)
-        ChangeParameterValue(5, SH_Setpoint_Cool.Text)
+        If IsNumeric(SH_Setpoint_Heat.Text) Then ChangeParameterValue(4, SH_Setpoint_Heat.Text)
+        If IsNumeric(SH_Setpoint_Cool.Text) Then ChangeParameterValue(5, SH_Setpoint_Cool.Text)
 
-        ChangeParameterValue(89, CompDelayHeat.Text)
-        ChangeParameterValue(91, EEVStartDelayHeat.Text)
-        ' Positions are sent in tenths, so 12.5 in the box reaches the board as 125. CDbl throws
-        ' if the box text is not a number.
-        ChangeParameterValue(93, (CDbl(EEVStartPosHeat.Text) * 10))
-        ChangeParameterValue(95, (CDbl(EEVS2BoostHeat.Text) * 10))
+        If IsNumeric(CompDelayHeat.Text) Then ChangeParameterValue(89, CompDelayHeat.Text)
+        If IsNumeric(EEVStartDelayHeat.Text) Then ChangeParameterValue(91, EEVStartDelayHeat.Text)
+        ' Positions are sent in tenths, so 12.5 in the box reaches the board as 125.
+        If IsNumeric(EEVStartPosHeat.Text) Then ChangeParameterValue(93, (CDbl(EEVStartPosHeat.Text) * 10))
+        If IsNumeric(EEVS2BoostHeat.Text) Then ChangeParameterValue(95, (CDbl(EEVS2BoostHeat.Text) * 10))
 
-        ChangeParameterValue(90, CompDelayCool.Text)
-        ChangeParameterValue(92, EEVStartDelayCool.Text)
-        ChangeParameterValue(94, (CDbl(EEVStartPosCool.Text) * 10))
-        ChangeParameterValue(96, (CDbl(EEVS2BoostCool.Text) * 10))
+        If IsNumeric(CompDelayCool.Text) Then ChangeParameterValue(90, CompDelayCool.Text)
+        If IsNumeric(EEVStartDelayCool.Text) Then ChangeParameterValue(92, EEVStartDelayCool.Text)
+        If IsNumeric(EEVStartPosCool.Text) Then ChangeParameterValue(94, (CDbl(EEVStartPosCool.Text) * 10))
+        If IsNumeric(EEVS2BoostCool.Text) Then ChangeParameterValue(96, (CDbl(EEVS2BoostCool.Text) * 10))
 
-        ChangeParameterValue(98, (CDbl(EEVMinPosition.Text) * 10))
-        ChangeParameterValue(97, (CDbl(EEVShutdownPosition.Text) * 10))
+        If IsNumeric(EEVMinPosition.Text) Then ChangeParameterValue(98, (CDbl(EEVMinPosition.Text) * 10))
+        If IsNumeric(EEVShutdownPosition.Text) Then ChangeParameterValue(97, (CDbl(EEVShutdownPosition.Text) * 10))
 
         ' A Windows Forms timer keeps ticking while enabled. Turning it off here makes the write
         ' run once per burst of edits.
