@@ -50,7 +50,7 @@ Public Class frmGraphLeakDetector
         If (CabinetTempchkbox.Checked) Then
             LeakDetectorChart.Series("Cabinet Temp").Enabled = True
             If (IsNumeric(CabinetTemp.Text)) Then
-                LeakDetectorChart.Series("Cabinet Temp").Points.AddY(Val(CabinetTemp.Text))
+                LeakDetectorChart.Series("Cabinet Temp").Points.AddY(CDbl(CabinetTemp.Text))
             End If
         Else
             LeakDetectorChart.Series("Cabinet Temp").Enabled = False
