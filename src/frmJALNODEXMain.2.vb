@@ -163,12 +163,19 @@ Partial Public Class frmJALNODEXMain
 
                 ' Str puts a leading space before positive numbers, which Trim removes. For
                 ' example, Str(3) is " 3", giving "COM3".
+                CloseSerialPortTimer.Enabled = False
+                If SerialPort1.IsOpen Then SerialPort1.Close()
                 SerialPort1.PortName = "COM" & Trim(Str(Comport))
                 SerialPort1.BaudRate = 115200
                 SerialPort1.Parity = IO.Ports.Parity.None
                 SerialPort1.StopBits = IO.Ports.StopBits.One
                 SerialPort1.DataBits = 8
-                SerialPort1.Open()
+                Try
+                    SerialPort1.Open()
+                Catch ex As Exception
+                    MsgBox("COM" & Trim(Str(Comport)) & " could not be opened, Check USB and retry.")
+                    Exit Sub
+                End Try
                 ConnectButton.Text = "Disconnect"
                 ManualOverrideButton.Checked = False
 
