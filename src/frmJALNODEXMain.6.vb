@@ -102,27 +102,29 @@ Partial Public Class frmJALNODEXMain
     ''' </summary>
     Private Function GetHeatPumpCom() As UInt16
         Dim info As String = "", value As String
-        Dim searcher As New System.Management.ManagementObjectSearcher("Select * from Win32_PnPEntity")
-        Dim collection As ManagementObjectCollection = searcher.Get()
-        For Each device As System.Management.ManagementObject In collection
-            ' Only devices with this vendor and product ID are looked at. Any other USB serial
-            ' adapter is ignored even when it exposes a COM port.
-            If CStr(device.Properties("DeviceID").Value).Contains("VID_04D8&PID_000A") Then
-                ' info is not cleared between devices. A matching device without "COM" in its name
-                ' stays in the text, and the next match is searched after it.
-                info = info + CStr(device.Properties("Name").Value) + vbNewLine
-                info = info + CStr(device.Properties("DeviceID").Value) + vbNewLine
-                ' InStr is 1-based and gives 0 when "COM" is absent, so a non-zero result is the
-                ' position of the "C".
-                GetHeatPumpCom = CType(InStr(info, "COM"), UInt16)
-                If GetHeatPumpCom Then
-                    ' Takes the two characters after "COM". Val stops at the first non-digit, so
-                    ' "(COM7)" reads "7)" and gives 7, and "(COM12)" reads "12" and gives 12.
-                    value = Mid(info, GetHeatPumpCom + 3, 2)
-                    Return CUShort(Val(value))
-                End If
-            End If
-        Next
+        Using searcher As New System.Management.ManagementObjectSearcher("Select * from Win32_PnPEntity")
+            Using collection As ManagementObjectCollection = searcher.Get()
+                For Each device As System.Management.ManagementObject In collection
+                    ' Only devices with this vendor and product ID are looked at. Any other USB serial
+                    ' adapter is ignored even when it exposes a COM port.
+                    If CStr(device.Properties("DeviceID").Value).Contains("VID_04D8&PID_000A") Then
+                        ' info is not cleared between devices. A matching device without "COM" in its name
+                        ' stays in the text, and the next match is searched after it.
+                        info = info + CStr(device.Properties("Name").Value) + vbNewLine
+                        info = info + CStr(device.Properties("DeviceID").Value) + vbNewLine
+                        ' InStr is 1-based and gives 0 when "COM" is absent, so a non-zero result is the
+                        ' position of the "C".
+                        GetHeatPumpCom = CType(InStr(info, "COM"), UInt16)
+                        If GetHeatPumpCom Then
+                            ' Takes the two characters after "COM". Val stops at the first non-digit, so
+                            ' "(COM7)" reads "7)" and gives 7, and "(COM12)" reads "12" and gives 12.
+                            value = Mid(info, GetHeatPumpCom + 3, 2)
+                            Return CUShort(Val(value))
+                        End If
+                    End If
+                Next
+            End Using
+        End Using
         ' 0 is the "not found" result, since no real COM port is numbered 0.
         Return 0
     End Function

@@ -6,6 +6,8 @@
 Namespace System.Management
 
     Public Class ManagementObjectSearcher
+        Implements IDisposable
+
         Private ReadOnly query As String
 
         Public Sub New(ByVal queryString As String)
@@ -30,10 +32,14 @@ Namespace System.Management
             End If
             Return New ManagementObjectCollection(found)
         End Function
+
+        ' Holds no handle, so there is nothing to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable
+        Implements IEnumerable, IDisposable
 
         Private ReadOnly items As List(Of ManagementObject)
 
@@ -44,6 +50,9 @@ Namespace System.Management
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return items.GetEnumerator()
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObject
