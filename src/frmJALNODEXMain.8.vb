@@ -826,6 +826,7 @@ Partial Public Class frmJALNODEXMain
             End If
         Else
             frmAlarms.TS1FaultLED.Image = GrnOn16.Image
+            FaultRecordedTS1 = False
         End If
 
         'LED for TS2 Fault
@@ -842,6 +843,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.TS2FaultLED.Image = GrnOn16.Image
+                FaultRecordedTS2 = False
             End If
         Else
             frmAlarms.TS2FaultLabel.Enabled = False
@@ -859,6 +861,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.HTSFaultLED.Image = GrnOn16.Image
+                FaultRecordedHTS = False
             End If
         Else
             frmAlarms.HTSFaultLabel.Enabled = False
@@ -874,6 +877,7 @@ Partial Public Class frmJALNODEXMain
             End If
         Else
             frmAlarms.CTSFaultLED.Image = GrnOn16.Image
+            FaultRecordedCTS = False
         End If
 
         'LED for I_IN Fault
@@ -887,6 +891,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.I_INFaultLED.Image = GrnOn16.Image
+                FaultRecordedI_IN = False
             End If
         Else
             frmAlarms.I_INFaultLabel.Enabled = False
@@ -904,6 +909,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.I_OUTFaultLED.Image = GrnOn16.Image
+                FaultRecordedI_OUT = False
             End If
         Else
             frmAlarms.I_OUTFaultLabel.Enabled = False
@@ -921,6 +927,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.O_INFaultLED.Image = GrnOn16.Image
+                FaultRecordedO_IN = False
             End If
         Else
             frmAlarms.O_INFaultLabel.Enabled = False
@@ -938,6 +945,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.O_OUTFaultLED.Image = GrnOn16.Image
+                FaultRecordedO_OUT = False
             End If
         Else
             frmAlarms.O_OUTFaultLabel.Enabled = False
@@ -955,6 +963,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.ColdTankFaultLED.Image = GrnOn16.Image
+                FaultRecordedCOLD_TANK = False
             End If
         Else
             frmAlarms.ColdTankFaultLabel.Enabled = False
@@ -972,6 +981,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.HotTankFaultLED.Image = GrnOn16.Image
+                FaultRecordedHOT_TANK = False
             End If
         Else
             frmAlarms.HotTankFaultLabel.Enabled = False
