@@ -216,12 +216,18 @@ Partial Public Class frmJALNODEXMain
         EEV1_Pos = FormatNumber(obj(70).SingleValue, 1)
         ' Both positions are formatted to one decimal place, so 12.345 is written as "12.3".
         EEV2_Pos = FormatNumber(obj(71).SingleValue, 1)
-        Dasylab_filename = My.Computer.FileSystem.OpenTextFileWriter(SelectedFilename, False)
-        Dasylab_filename.WriteLine("")
-        Dasylab_filename.WriteLine("Number of Channels : 2")
-        Dasylab_filename.WriteLine("EEV1" & ControlChars.Tab & "EEV2")
-        Dasylab_filename.WriteLine(EEV1_Pos & ControlChars.Tab & EEV2_Pos)
-        Dasylab_filename.Close()
+        Try
+            Dasylab_filename = My.Computer.FileSystem.OpenTextFileWriter(SelectedFilename, False)
+            Dasylab_filename.WriteLine("")
+            Dasylab_filename.WriteLine("Number of Channels : 2")
+            Dasylab_filename.WriteLine("EEV1" & ControlChars.Tab & "EEV2")
+            Dasylab_filename.WriteLine(EEV1_Pos & ControlChars.Tab & EEV2_Pos)
+            Dasylab_filename.Close()
+        Catch ex As IOException
+            If Dasylab_filename IsNot Nothing Then Dasylab_filename.Close()
+            ToDasylabTimer.Enabled = True
+            Exit Sub
+        End Try
 
         ' The LED flips on every successful write, so a steady blink shows the export is still
         ' running.
