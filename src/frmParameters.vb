@@ -373,7 +373,13 @@ Public Class frmParameters
         ' The implicit conversion to UInt16 accepts only 0 to 65535. Non-numeric text throws
         ' InvalidCastException, values outside the range throw OverflowException, and fractions
         ' are rounded. In each failing case nothing is sent.
-        CurrentParameterValue = curRowCell.Value
+        Try
+            CurrentParameterValue = curRowCell.Value
+        Catch ex As InvalidCastException
+            Exit Sub
+        Catch ex As OverflowException
+            Exit Sub
+        End Try
         CurrentlySelectedRow = Nothing
 
         ' Change parameter to the value entered in the grid
