@@ -980,7 +980,7 @@ Partial Class frmSeries_ComW
         Me.AuxOnlyTempDropBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AuxOnlyTempDropBox.ForeColor = System.Drawing.Color.Black
         Me.AuxOnlyTempDropBox.FormattingEnabled = True
-        Me.AuxOnlyTempDropBox.Items.AddRange(New Object() {"41F (5.0C)", "37F (2.8C)", "33F (0.6C)", "29F (-1.7C)", "25F (-3.9C)", "21F (-6.1C)", "17F (-8.3C)", "13F (-10.6C)", "9F  (-12.8C)", "5F   (-15.0C)", "1F   (-17.2C)", "-3F (-18.4C)", "-7F (-21.7C)"})
+        Me.AuxOnlyTempDropBox.Items.AddRange(New Object() {"41F (5.0C)", "37F (2.8C)", "33F (0.6C)", "29F (-1.7C)", "25F (-3.9C)", "21F (-6.1C)", "17F (-8.3C)", "13F (-10.6C)", "9F  (-12.8C)", "5F   (-15.0C)", "1F   (-17.2C)", "-3F (-19.4C)", "-7F (-21.7C)"})
         Me.AuxOnlyTempDropBox.Location = New System.Drawing.Point(471, 724)
         Me.AuxOnlyTempDropBox.Name = "AuxOnlyTempDropBox"
         Me.AuxOnlyTempDropBox.Size = New System.Drawing.Size(108, 21)
