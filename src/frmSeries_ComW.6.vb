@@ -9,8 +9,8 @@ Partial Public Class frmSeries_ComW
     Inherits System.Windows.Forms.Form
 
     Public Sub UpdateForm()
-        Dim TS1_15 As UShort
-        Dim TS2_15 As UShort
+        Dim TS1_15 As Integer
+        Dim TS2_15 As Integer
         Dim TS1_5 As UShort
         Dim TS2_5 As UShort
         Dim FSP As Object
@@ -230,8 +230,9 @@ Partial Public Class frmSeries_ComW
         End If
 
         ' TS1_15 and TS2_15 take the stage low-side readings (obj 51 and 53), and TS1_5 and TS2_5
-        ' the high-side readings (obj 52 and 54). Conversion to UShort rounds to a whole number,
-        ' and a negative or over-65535 reading raises OverflowException.
+        ' the high-side readings (obj 52 and 54). Conversion rounds to a whole number; the
+        ' high-side values are UShort, so a negative or over-65535 high-side reading raises
+        ' OverflowException.
         TS1_15 = obj(51).SingleValue
         TS2_15 = obj(53).SingleValue
         TS1_5 = obj(52).SingleValue
@@ -646,7 +647,7 @@ Partial Public Class frmSeries_ComW
             'V1.49 Control #4 is preferred over control #6 for group 4 when less
             If Unit_Model = 4 Then
                 If (obj(17).BoolValue And obj(18).BoolValue) Then
-                    If HPS2.Text > HPS1.Text Then
+                    If Val(HPS2.Text) > Val(HPS1.Text) Then
                         CurrentPressure.Text = HPS2.Text
                     Else
                         CurrentPressure.Text = HPS1.Text
@@ -684,7 +685,7 @@ Partial Public Class frmSeries_ComW
                 ElseIf Not obj(17).BoolValue And obj(18).BoolValue Then
                     CurrentPressure.Text = LPS2.Text
                 ElseIf obj(17).BoolValue And obj(18).BoolValue Then
-                    If LPS2.Text < LPS1.Text Then
+                    If Val(LPS2.Text) < Val(LPS1.Text) Then
                         CurrentPressure.Text = LPS2.Text
                     Else
                         CurrentPressure.Text = LPS1.Text
@@ -724,7 +725,7 @@ Partial Public Class frmSeries_ComW
                 ElseIf Not obj(17).BoolValue And obj(18).BoolValue Then
                     CurrentPressure.Text = HPS2.Text
                 ElseIf obj(17).BoolValue And obj(18).BoolValue Then
-                    If HPS2.Text > HPS1.Text Then
+                    If Val(HPS2.Text) > Val(HPS1.Text) Then
                         CurrentPressure.Text = HPS2.Text
                     Else
                         CurrentPressure.Text = HPS1.Text
