@@ -95,7 +95,7 @@ Public Class frmWater_Lines
             ' Bit 6,9 selects Celsius display, but the controller takes °F. For example, typing 20
             ' sends 20*9/5+32 = 68.
             If CheckBitParameter(6, 9) Then
-                SendFloat("OP", "O_IN", Val(CType(O_IN.Text, Double) * 9 / 5 + 32))
+                SendFloat("OP", "O_IN", Val(Val(O_IN.Text) * 9 / 5 + 32))
             Else
                 SendFloat("OP", "O_IN", Val(O_IN.Text))
             End If
@@ -124,7 +124,7 @@ Public Class frmWater_Lines
                 Exit Sub
             End If
             If CheckBitParameter(6, 9) Then
-                SendFloat("OP", "O_OUT", Val(CType(O_OUT.Text, Double) * 9 / 5 + 32))
+                SendFloat("OP", "O_OUT", Val(Val(O_OUT.Text) * 9 / 5 + 32))
                 ' When eepromparameters(11) is 2 and bit 6,6 is clear, the outdoor OUT override is
                 ' also copied to the setpoint form's ColdTank box. In this Celsius branch the
                 ' typed °C text is copied unchanged.
@@ -139,7 +139,7 @@ Public Class frmWater_Lines
                     If frmSetpointControl.SetpointsUnitsButton.Checked Then
                         frmSetpointControl.ColdTank.Text = FormatNumber(Val(O_OUT.Text), 1)
                     Else
-                        frmSetpointControl.ColdTank.Text = FormatNumber(Val((CType(O_OUT.Text, Double) - 32) * 5 / 9), 1)
+                        frmSetpointControl.ColdTank.Text = FormatNumber(Val((Val(O_OUT.Text) - 32) * 5 / 9), 1)
                     End If
                 End If
             End If
@@ -167,7 +167,7 @@ Public Class frmWater_Lines
                 Exit Sub
             End If
             If CheckBitParameter(6, 9) Then
-                SendFloat("OP", "I_IN", Val(CType(I_IN.Text, Double) * 9 / 5 + 32))
+                SendFloat("OP", "I_IN", Val(Val(I_IN.Text) * 9 / 5 + 32))
             Else
                 SendFloat("OP", "I_IN", Val(I_IN.Text))
             End If
@@ -195,7 +195,7 @@ Public Class frmWater_Lines
                 Exit Sub
             End If
             If CheckBitParameter(6, 9) Then
-                SendFloat("OP", "I_OUT", Val(CType(I_OUT.Text, Double) * 9 / 5 + 32))
+                SendFloat("OP", "I_OUT", Val(Val(I_OUT.Text) * 9 / 5 + 32))
                 ' Same mirroring as O_OUT, but the indoor OUT override goes to HotTank. The IN
                 ' overrides are never mirrored.
                 If eepromparameters(11) = 2 And (CheckBitParameter(6, 6) = False) Then
@@ -207,7 +207,7 @@ Public Class frmWater_Lines
                     If frmSetpointControl.SetpointsUnitsButton.Checked Then
                         frmSetpointControl.HotTank.Text = FormatNumber(Val(I_OUT.Text), 1)
                     Else
-                        frmSetpointControl.HotTank.Text = FormatNumber(Val((CType(I_OUT.Text, Double) - 32) * 5 / 9), 1)
+                        frmSetpointControl.HotTank.Text = FormatNumber(Val((Val(I_OUT.Text) - 32) * 5 / 9), 1)
                     End If
                 End If
             End If
@@ -240,7 +240,7 @@ Public Class frmWater_Lines
             ' 0.0630902 L/s is one US gallon per minute. The controller takes GPM, so typing 0.631
             ' L/s sends about 10.0.
             If CheckBitParameter(6, 9) Then
-                SendFloat("OP", "OD_FLOW", Val(CType(OD_Flow.Text, Double) / 0.0630902))
+                SendFloat("OP", "OD_FLOW", Val(Val(OD_Flow.Text) / 0.0630902))
             Else
                 SendFloat("OP", "OD_FLOW", Val(OD_Flow.Text))
             End If
@@ -268,7 +268,7 @@ Public Class frmWater_Lines
                 Exit Sub
             End If
             If CheckBitParameter(6, 9) Then
-                SendFloat("OP", "ID_FLOW", Val(CType(ID_Flow.Text, Double) / 0.0630902))
+                SendFloat("OP", "ID_FLOW", Val(Val(ID_Flow.Text) / 0.0630902))
             Else
                 SendFloat("OP", "ID_FLOW", Val(ID_Flow.Text))
             End If
