@@ -47,6 +47,15 @@ Public Class BoardJobTests
         program.Connect()
         program.Ui(Sub() PushComd("Z", "Z"))
         ProgramFixture.WaitFor(Function() AllOutOfService(False))
+
+        ' Disconnect and Connect again before the port has closed: the program stays online.
+        program.Ui(Sub()
+                       program.Main.ConnectButton.PerformClick()
+                       program.Main.ConnectButton.PerformClick()
+                   End Sub)
+        program.Connect()
+        Threading.Thread.Sleep(1500)
+        Assert.True(program.Main.SerialPort1.IsOpen)
     End Sub
 
     <Fact>

@@ -57,6 +57,20 @@ Public Class WindowTests
             program.Ui(Sub() PushComd("OP", "OP 78 0"))
         End Try
         program.AssertShows(program.Main.BlueOff16.Image, Function() Alarms().LedLPS1_Alarm.Image)
+
+        ' A TS1 sensor fault (object 83, bit 0) that clears and comes back enters the list again.
+        Dim ts1Faults = Function() program.Ui(Function() Alarms().AlarmsList.Items.Cast(Of String)().Count(Function(s) s.StartsWith("TS1 Sensor Fault")))
+        Dim first = ts1Faults()
+        Try
+            For Each k In {1, 2}
+                program.Ui(Sub() PushComd("OP", "OP 83 1"))
+                ProgramFixture.WaitFor(Function() ts1Faults() = first + k)
+                program.Ui(Sub() PushComd("OP", "OP 83 0"))
+                program.AssertShows(program.Main.GrnOn16.Image, Function() Alarms().TS1FaultLED.Image)
+            Next
+        Finally
+            program.Ui(Sub() PushComd("OP", "OP 83 0"))
+        End Try
     End Sub
 
     <Fact>
@@ -247,6 +261,16 @@ Public Class WindowTests
         Dim panel = program.Ui(Function() ALLETO.My.MyProject.Forms.frmSeries_ComW)
         program.Ui(Sub() panel.S1amps.Text = "x")
         ProgramFixture.WaitFor(Function() program.Ui(Function() panel.S1amps.Text <> "x"))
+        ' A low side below zero (a vacuum) still refreshes the panel: LPS1 shows 0.
+        Try
+            program.Ui(Sub()
+                           panel.LPS1.Text = "x"
+                           PushComd("OP", "OP 51 -5")
+                       End Sub)
+            program.AssertShows("0", Function() panel.LPS1.Text)
+        Finally
+            program.Ui(Sub() PushComd("OP", "OP 51 118.4"))
+        End Try
         ' In Manual Override, LPS1 put in manual and typed in reaches the board; EEV2 in manual
         ' too, with nothing typed, is not sent when the panel closes.
         OverrideAndTypeIn(panel, 51, panel.A_LPS1, panel.LPS1, 200, Sub() program.Override(71, Function() panel.A_EEV2))
@@ -403,6 +427,9 @@ Public Class WindowTests
                        End Sub)
             program.Idle()
             Assert.Equal(UnitNames(GetUnitIndex(unit) + 1).Unit, obj(57).unit)
+            ' A multiplier typed with a letter after the number is sent as that number.
+            program.Ui(Sub() program.Enter(inputs.AI1_Mult, "2x"))
+            Assert.Equal(200US, program.BoardParameters(111)(111))
             program.Ui(Sub()
                            program.Enter(inputs.AI1_Offset, "1.5")
                            inputs.AI_Edit.Focus()
