@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Vapor Line Temperatures Graph: Vapor line temperatures TS1 and TS2 (objects 37, 38). The TS2
 ''' controls stay hidden until the main window's units label is double-clicked
-''' (frmConfiguration.3.vb).
+''' (frmConfiguration.DebugFirmwareReset.vb).
 ''' </summary>
 Public Class frmGraphVaporLines
 
