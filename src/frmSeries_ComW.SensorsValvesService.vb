@@ -17,7 +17,7 @@ Partial Public Class frmSeries_ComW
     ''' nothing is sent for it.
     ''' </summary>
     Private Sub LPS1_Validating(sender As Object, e As CancelEventArgs) Handles LPS1.Validating
-        Dim PACKETS As UShort
+        Dim psig As UShort
 
         'ABORT IF IN AUTO MODE
         If Not A_LPS1.Checked Then
@@ -36,8 +36,8 @@ Partial Public Class frmSeries_ComW
                         ' The typed value is divided by 6.89 and 14.7 is taken off, then rounded
                         ' to a whole number before sending. For example, 689 gives 100 - 14.7 =
                         ' 85.3, which is sent as "85".
-                        PACKETS = CUShort(Math.Max(0.0, Val(LPS1.Text) / 6.89 - 14.7))
-                        SendFloat("OP", "LPS1", CStr(PACKETS))
+                        psig = CUShort(Math.Max(0.0, Val(LPS1.Text) / 6.89 - 14.7))
+                        SendFloat("OP", "LPS1", CStr(psig))
                     Else
                         Exit Sub
                     End If
@@ -80,8 +80,8 @@ Partial Public Class frmSeries_ComW
 
                         ' Same conversion as the low side. For example, 2067 gives 300 - 14.7 =
                         ' 285.3, which is sent as "285".
-                        Dim PACKETS As UShort = CUShort(Math.Max(0.0, Val(HPS1.Text) / 6.89 - 14.7))
-                        SendFloat("OP", "HPS1", CStr(PACKETS))
+                        Dim psig As UShort = CUShort(Math.Max(0.0, Val(HPS1.Text) / 6.89 - 14.7))
+                        SendFloat("OP", "HPS1", CStr(psig))
                     Else
                         Exit Sub
                     End If
@@ -108,7 +108,7 @@ Partial Public Class frmSeries_ComW
     End Sub
 
     Private Sub LPS2_Validating(sender As Object, e As CancelEventArgs) Handles LPS2.Validating
-        Dim PACKETS As UShort
+        Dim psig As UShort
 
         'ABORT IF IN AUTO MODE
         If Not A_LPS2.Checked Then
@@ -122,8 +122,8 @@ Partial Public Class frmSeries_ComW
                     If Val(LPS2.Text) <= 2000 And Val(LPS2.Text) >= 0 Then
 
 
-                        PACKETS = CUShort(Math.Max(0.0, Val(LPS2.Text) / 6.89 - 14.7))
-                        SendFloat("OP", "LPS2", CStr(PACKETS))
+                        psig = CUShort(Math.Max(0.0, Val(LPS2.Text) / 6.89 - 14.7))
+                        SendFloat("OP", "LPS2", CStr(psig))
                     Else
                         Exit Sub
                     End If
@@ -163,8 +163,8 @@ Partial Public Class frmSeries_ComW
                     If Val(HPS2.Text) <= 4200 And Val(HPS2.Text) >= 0 Then
 
 
-                        Dim PACKETS As UShort = CUShort(Math.Max(0.0, Val(HPS2.Text) / 6.89 - 14.7))
-                        SendFloat("OP", "HPS2", CStr(PACKETS))
+                        Dim psig As UShort = CUShort(Math.Max(0.0, Val(HPS2.Text) / 6.89 - 14.7))
+                        SendFloat("OP", "HPS2", CStr(psig))
                     Else
                         Exit Sub
                     End If
@@ -204,8 +204,8 @@ Partial Public Class frmSeries_ComW
                         ' The text is coerced to a number and converted from Celsius to Fahrenheit
                         ' when the pressure-units bit is set. For example, 20 is sent as "68". The
                         ' -250..250 range is checked on the typed value, before the conversion.
-                        Dim PACKETS As Single = CSng(Val(VaporLineTemp1.Text) * 9 / 5 + 32)
-                        SendFloat("OP", "TS1", CStr(PACKETS))
+                        Dim degF As Single = CSng(Val(VaporLineTemp1.Text) * 9 / 5 + 32)
+                        SendFloat("OP", "TS1", CStr(degF))
                     Else
                         SendFloat("OP", "TS1", VaporLineTemp1.Text)
                     End If
@@ -231,8 +231,8 @@ Partial Public Class frmSeries_ComW
             Else
                 If Val(VaporLineTemp2.Text) <= 250 And Val(VaporLineTemp2.Text) >= -250 Then
                     If CheckBitParameter(OPTIONS_E.PRESSURE_INPUT_UNITS, OPTIONS_BITPOS.PRESSURE_INPUT_UNITS) Then
-                        Dim PACKETS As Single = CSng(Val(VaporLineTemp2.Text) * 9 / 5 + 32)
-                        SendFloat("OP", "TS2", CStr(PACKETS))
+                        Dim degF As Single = CSng(Val(VaporLineTemp2.Text) * 9 / 5 + 32)
+                        SendFloat("OP", "TS2", CStr(degF))
                     Else
                         SendFloat("OP", "TS2", VaporLineTemp2.Text)
                     End If

@@ -9,13 +9,13 @@ Partial Public Class frmSeries_ComW
     Inherits System.Windows.Forms.Form
 
     Public Sub UpdateForm()
-        Dim TS1_15 As Integer
-        Dim TS2_15 As Integer
-        Dim TS1_5 As UShort
-        Dim TS2_5 As UShort
+        Dim lowPressure1 As Integer
+        Dim lowPressure2 As Integer
+        Dim highPressure1 As UShort
+        Dim highPressure2 As UShort
         Dim FSP As Object
         Dim CR As Decimal
-        Dim Direction As Int16
+        Dim auxOnlyTemp As Int16
 
         ' The "HP#" placeholder is drawn in the control background colour, so it stays hidden
         ' until a real ID is set.
@@ -229,14 +229,14 @@ Partial Public Class frmSeries_ComW
             T_Y2A.Checked = False
         End If
 
-        ' TS1_15 and TS2_15 take the stage low-side readings (obj 51 and 53), and TS1_5 and TS2_5
-        ' the high-side readings (obj 52 and 54). Conversion rounds to a whole number; the
-        ' high-side values are UShort, so a negative or over-65535 high-side reading raises
-        ' OverflowException.
-        TS1_15 = obj(51).SingleValue
-        TS2_15 = obj(53).SingleValue
-        TS1_5 = obj(52).SingleValue
-        TS2_5 = obj(54).SingleValue
+        ' lowPressure1 and lowPressure2 take the stage low-side readings (obj 51 and 53), and
+        ' highPressure1 and highPressure2 the high-side readings (obj 52 and 54). Conversion rounds
+        ' to a whole number; the high-side values are UShort, so a negative or over-65535 high-side
+        ' reading raises OverflowException.
+        lowPressure1 = obj(51).SingleValue
+        lowPressure2 = obj(53).SingleValue
+        highPressure1 = obj(52).SingleValue
+        highPressure2 = obj(54).SingleValue
 
         ' Colour bands compare raw readings, not displayed text, so they behave the same in metric
         ' and imperial display. Low side: below limit + 3 is SteelBlue, below limit + 6 SkyBlue;
@@ -250,20 +250,20 @@ Partial Public Class frmSeries_ComW
             T_O.Text = "COOL"
 
             'Adjust Alarm Relative to TES1
-            If TS1_15 < (eepromparameters(56) + 3) Then
+            If lowPressure1 < (eepromparameters(56) + 3) Then
                 LPS1.BackColor = Color.SteelBlue
             Else
-                If TS1_15 < (eepromparameters(56) + 6) Then
+                If lowPressure1 < (eepromparameters(56) + 6) Then
                     LPS1.BackColor = Color.SkyBlue
                 Else
                     LPS1.BackColor = Color.White
                 End If
             End If
 
-            If TS1_5 > (eepromparameters(64) - 10) Then
+            If highPressure1 > (eepromparameters(64) - 10) Then
                 HPS1.BackColor = Color.Red
             Else
-                If TS1_5 > (eepromparameters(64) - 25) Then
+                If highPressure1 > (eepromparameters(64) - 25) Then
                     HPS1.BackColor = Color.DarkSalmon
                 Else
                     HPS1.BackColor = Color.White
@@ -272,20 +272,20 @@ Partial Public Class frmSeries_ComW
 
             ' display Slave status
             'Adjust Alarm Relative to TES1
-            If TS2_15 < (eepromparameters(56) + 3) Then
+            If lowPressure2 < (eepromparameters(56) + 3) Then
                 LPS2.BackColor = Color.SteelBlue
             Else
-                If TS2_15 < (eepromparameters(56) + 6) Then
+                If lowPressure2 < (eepromparameters(56) + 6) Then
                     LPS2.BackColor = Color.SkyBlue
                 Else
                     LPS2.BackColor = Color.White
                 End If
             End If
 
-            If TS2_5 > (eepromparameters(64) - 10) Then
+            If highPressure2 > (eepromparameters(64) - 10) Then
                 HPS2.BackColor = Color.Red
             Else
-                If TS2_5 > (eepromparameters(64) - 25) Then
+                If highPressure2 > (eepromparameters(64) - 25) Then
                     HPS2.BackColor = Color.DarkSalmon
                 Else
                     HPS2.BackColor = Color.White
@@ -300,22 +300,22 @@ Partial Public Class frmSeries_ComW
             T_O.Text = "HEAT"
 
             'Adjust Alarm Relative to TES1
-            If TS1_15 < (eepromparameters(55) + 3) Then
+            If lowPressure1 < (eepromparameters(55) + 3) Then
                 ' Heating uses eepromparameters(55) as the low limit for stage 1, with the same +3
                 ' and +6 steps.
                 LPS1.BackColor = Color.SteelBlue
             Else
-                If TS1_15 < (eepromparameters(55) + 6) Then
+                If lowPressure1 < (eepromparameters(55) + 6) Then
                     LPS1.BackColor = Color.SkyBlue
                 Else
                     LPS1.BackColor = Color.White
                 End If
             End If
 
-            If TS1_5 > (eepromparameters(64) - 10) Then
+            If highPressure1 > (eepromparameters(64) - 10) Then
                 HPS1.BackColor = Color.Red
             Else
-                If TS1_5 > (eepromparameters(64) - 25) Then
+                If highPressure1 > (eepromparameters(64) - 25) Then
                     HPS1.BackColor = Color.DarkSalmon
                 Else
                     HPS1.BackColor = Color.White
@@ -329,20 +329,20 @@ Partial Public Class frmSeries_ComW
                 ' On models 18 and 5, stage 2 keeps the cooling low limit and takes
                 ' eepromparameters(65) as its high limit even in heating mode, while stage 1 uses
                 ' the heating values.
-                If TS2_15 < (eepromparameters(56) + 3) Then
+                If lowPressure2 < (eepromparameters(56) + 3) Then
                     LPS2.BackColor = Color.SteelBlue
                 Else
-                    If TS2_15 < (eepromparameters(56) + 6) Then
+                    If lowPressure2 < (eepromparameters(56) + 6) Then
                         LPS2.BackColor = Color.SkyBlue
                     Else
                         LPS2.BackColor = Color.White
                     End If
                 End If
 
-                If TS2_5 > (eepromparameters(65) - 10) Then
+                If highPressure2 > (eepromparameters(65) - 10) Then
                     HPS2.BackColor = Color.Red
                 Else
-                    If TS2_5 > (eepromparameters(65) - 25) Then
+                    If highPressure2 > (eepromparameters(65) - 25) Then
                         HPS2.BackColor = Color.DarkSalmon
                     Else
                         HPS2.BackColor = Color.White
@@ -351,20 +351,20 @@ Partial Public Class frmSeries_ComW
 
             Else
 
-                If TS2_15 < (eepromparameters(55) + 3) Then
+                If lowPressure2 < (eepromparameters(55) + 3) Then
                     LPS2.BackColor = Color.SteelBlue
                 Else
-                    If TS2_15 < (eepromparameters(55) + 6) Then
+                    If lowPressure2 < (eepromparameters(55) + 6) Then
                         LPS2.BackColor = Color.SkyBlue
                     Else
                         LPS2.BackColor = Color.White
                     End If
                 End If
 
-                If TS2_5 > (eepromparameters(64) - 10) Then
+                If highPressure2 > (eepromparameters(64) - 10) Then
                     HPS2.BackColor = Color.Red
                 Else
-                    If TS2_5 > (eepromparameters(64) - 25) Then
+                    If highPressure2 > (eepromparameters(64) - 25) Then
                         HPS2.BackColor = Color.DarkSalmon
                     Else
                         HPS2.BackColor = Color.White
@@ -2624,12 +2624,12 @@ Partial Public Class frmSeries_ComW
         End Select
 
         'Aux Only Set up for Units with Cascade Heating
-        Direction = frmCalibration.CalUIntToSingle(eepromparameters(26))
+        auxOnlyTemp = frmCalibration.CalUIntToSingle(eepromparameters(26))
 
         ' Allowed values are 4 apart and map to index = (41 - value) / 4, so 17 selects 6 and -7
         ' selects 12. Any other value selects -7, changes parameter 26 to -7 and calls
         ' SendReadParameters; this fallback is skipped when eepromparameters(0) is 65000 or more.
-        Select Case Direction
+        Select Case auxOnlyTemp
 
             Case -7
                 AuxOnlyTempDropBox.SelectedIndex = 12
