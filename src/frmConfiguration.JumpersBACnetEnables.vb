@@ -543,9 +543,9 @@ Partial Public Class frmConfiguration
     End Sub
 
     Private Sub Ser_YY_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Ser_YY.Validating
-        Dim lo As Short
-        Dim hi As Short
-        Dim temps As UShort
+        Dim signedSerial As Short
+        Dim magnitude As Short
+        Dim serialNumber As UShort
 
         ' Key filtering does not stop pasted text, so a non-numeric year is replaced by "00"
         ' before the date word is built.
@@ -554,43 +554,43 @@ Partial Public Class frmConfiguration
 
         If IsNumeric(Ser_Num.Text) Then
             If Ser_Num.Text > 0 And Ser_Num.Text <= 65535 Then
-                temps = Ser_Num.Text
+                serialNumber = Ser_Num.Text
                 ' Ser_Num (1..65535) is stored in a signed 16-bit parameter with the same bit
                 ' pattern. 32768 becomes -32768, and above that 65536 - n is negated, so 40000
                 ' gives -25536, which is 0x9C40 (40000 unsigned). Values up to 32767 pass through
                 ' unchanged. Zero, out-of-range or non-numeric input stores 0.
-                If temps > 32767 Then
-                    If temps = 32768 Then
-                        lo = temps * -1
+                If serialNumber > 32767 Then
+                    If serialNumber = 32768 Then
+                        signedSerial = serialNumber * -1
                     Else
-                        hi = 65536 - temps
-                        lo = hi * -1
+                        magnitude = 65536 - serialNumber
+                        signedSerial = magnitude * -1
                     End If
                 Else
-                    lo = temps
+                    signedSerial = serialNumber
                 End If
             Else
-                lo = 0
+                signedSerial = 0
             End If
         Else
-            lo = 0
+            signedSerial = 0
         End If
         Ser_MM.Text = Trim(Ser_MM.Text)
         Ser_YY.Text = (Trim(Ser_YY.Text))
-        Dim tempstring$
+        Dim dateWord$
         ' The date word is "1" followed by the month and year digits as typed. Month "3" and year
         ' "24" give 1324, month "11" gives 11124. An empty or out-of-range month gives "100" plus
         ' the year, e.g. 10024.
         If (IsNumeric(Ser_MM.Text) And (Val(Ser_MM.Text) > 0 And Val(Ser_MM.Text) < 13)) Then
-            tempstring$ = "1" & Ser_MM.Text & Ser_YY.Text
+            dateWord$ = "1" & Ser_MM.Text & Ser_YY.Text
         Else
-            tempstring$ = "100" & Ser_YY.Text
+            dateWord$ = "100" & Ser_YY.Text
         End If
         TabIndex = 600
         ' Parameter 83 gets the serial number and 82 the date word, both built from the text
         ' fields above.
-        ChangeParameterValue(83, lo)
-        ChangeParameterValue(82, Int(tempstring$))
+        ChangeParameterValue(83, signedSerial)
+        ChangeParameterValue(82, Int(dateWord$))
         SendReadParameters()
 
     End Sub

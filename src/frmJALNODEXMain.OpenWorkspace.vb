@@ -43,7 +43,7 @@ Partial Public Class frmJALNODEXMain
 
                 ' Loop through the fields in the file. 
                 ' If any lines are corrupt, report an error and continue parsing. 
-                Dim threadcnt As Integer = 0
+                Dim fieldIndex As Integer = 0
                 Do While Not MyReader.EndOfData
                     Try
                         ' A line that cannot be parsed raises MalformedLineException here, before
@@ -51,10 +51,10 @@ Partial Public Class frmJALNODEXMain
                         currentRow = MyReader.ReadFields()
                         ' Restart at slot 0 so that each row's fields are stored from the window
                         ' key onward.
-                        threadcnt = 0
+                        fieldIndex = 0
                         For Each currentField In currentRow
-                            currentItem(threadcnt) = currentField
-                            threadcnt += 1
+                            currentItem(fieldIndex) = currentField
+                            fieldIndex += 1
                         Next
                         ' Val reads the leading number, stops at the first non-numeric character
                         ' and gives 0 when there is no number. For example, "120px" becomes 120

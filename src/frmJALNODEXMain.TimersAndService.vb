@@ -197,9 +197,9 @@ Partial Public Class frmJALNODEXMain
         If (ToDasylabSaveFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
             ' Opening with append False creates or empties the chosen file at once, and it is
             ' closed straight away. The timer later reopens it by SelectedFilename.
-            Dasylab_filename = My.Computer.FileSystem.OpenTextFileWriter(ToDasylabSaveFileDialog.FileName, False)
+            DasylabWriter = My.Computer.FileSystem.OpenTextFileWriter(ToDasylabSaveFileDialog.FileName, False)
             SelectedFilename = ToDasylabSaveFileDialog.FileName
-            Dasylab_filename.Close()
+            DasylabWriter.Close()
             ToDasylabTimer.Enabled = True
             ToDasylabLabel.Visible = True
             ToDasylabLED.Visible = True
@@ -217,14 +217,14 @@ Partial Public Class frmJALNODEXMain
         ' Both positions are formatted to one decimal place, so 12.345 is written as "12.3".
         EEV2_Pos = FormatNumber(obj(71).SingleValue, 1)
         Try
-            Dasylab_filename = My.Computer.FileSystem.OpenTextFileWriter(SelectedFilename, False)
-            Dasylab_filename.WriteLine("")
-            Dasylab_filename.WriteLine("Number of Channels : 2")
-            Dasylab_filename.WriteLine("EEV1" & ControlChars.Tab & "EEV2")
-            Dasylab_filename.WriteLine(EEV1_Pos & ControlChars.Tab & EEV2_Pos)
-            Dasylab_filename.Close()
+            DasylabWriter = My.Computer.FileSystem.OpenTextFileWriter(SelectedFilename, False)
+            DasylabWriter.WriteLine("")
+            DasylabWriter.WriteLine("Number of Channels : 2")
+            DasylabWriter.WriteLine("EEV1" & ControlChars.Tab & "EEV2")
+            DasylabWriter.WriteLine(EEV1_Pos & ControlChars.Tab & EEV2_Pos)
+            DasylabWriter.Close()
         Catch ex As IOException
-            If Dasylab_filename IsNot Nothing Then Dasylab_filename.Close()
+            If DasylabWriter IsNot Nothing Then DasylabWriter.Close()
             ToDasylabTimer.Enabled = True
             Exit Sub
         End Try

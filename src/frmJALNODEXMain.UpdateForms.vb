@@ -1630,11 +1630,11 @@ Partial Public Class frmJALNODEXMain
         Unit_Size = eepromparameters(1)
         Unit_Function = eepromparameters(2)
         Unit_Refrigerant = eepromparameters(3)
-        Dim remain = Str(eepromparameters(82))       'Get edit number
-        ' Str puts a leading space before a non-negative number, so Mid(remain, 3, 2) takes the
-        ' second and third digits. Example: parameter 83 = 7 and parameter 82 = 1234 give remain "
-        ' 1234", Mid "23" and Right "34", so the label reads 7-23-34.
-        SerNumLabel.Text = Trim(Str(eepromparameters(83))) & "-" & Mid(remain, 3, 2) & "-" & Strings.Right(remain, 2)    'Get serial number
+        Dim dateWord = Str(eepromparameters(82))       'Get edit number
+        ' Str puts a leading space before a non-negative number, so Mid(dateWord, 3, 2) takes the
+        ' second and third digits. Example: parameter 83 = 7 and parameter 82 = 1234 give
+        ' dateWord " 1234", Mid "23" and Right "34", so the label reads 7-23-34.
+        SerNumLabel.Text = Trim(Str(eepromparameters(83))) & "-" & Mid(dateWord, 3, 2) & "-" & Strings.Right(dateWord, 2)    'Get serial number
 
         'Check Triple Functions or not
         If Unit_Model = EnumModels.ATF Or Unit_Model = EnumModels.TF_Series Then

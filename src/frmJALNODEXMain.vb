@@ -17,7 +17,7 @@ Partial Public Class frmJALNODEXMain
     Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExportToDasylabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     ''' <summary>
-    ''' This is a UI-thread timer like the others. Any write it makes through Dasylab_filename is
+    ''' This is a UI-thread timer like the others. Any write it makes through DasylabWriter is
     ''' never interleaved with another Tick handler, but it can still overlap with SerialPort1
     ''' events.
     ''' </summary>
@@ -215,11 +215,11 @@ Partial Public Class frmJALNODEXMain
     Private m_ChildFormNumber As Integer
 
     ''' <summary>
-    ''' Dasylab_filename holds a StreamWriter, not a path. Text written through it is buffered and
+    ''' DasylabWriter is the export file's StreamWriter. Text written through it is buffered and
     ''' reaches the file only on Flush, Close or Dispose. While it is open, the file stays locked
     ''' against other writers, so it must be closed before it is reassigned or the form goes away.
     ''' </summary>
-    Dim Dasylab_filename As System.IO.StreamWriter
+    Dim DasylabWriter As System.IO.StreamWriter
     ''' <summary>
     ''' EEV1_Pos and EEV2_Pos are Strings and start as Nothing, so text built from them before
     ''' assignment contains nothing for these values.

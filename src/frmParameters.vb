@@ -355,7 +355,7 @@ Public Class frmParameters
         Dim msg, title As String
         Dim style As MsgBoxStyle
         Dim CurParameterChanged As UInt16
-        Dim CurrentlySelectedRow As DataGridViewCell
+        Dim selectedCell As DataGridViewCell
         Dim curRowCell As DataGridViewCell
         Dim CurrentRowIndex, CurrentColIndex As UInt16
         Dim CurrentParameterValue As UInt16
@@ -364,7 +364,7 @@ Public Class frmParameters
         title = "System Parameters"
         style = vbCritical Or vbQuestion Or MsgBoxStyle.MsgBoxSetForeground
 
-        CurrentlySelectedRow = ParameterList.Rows.Item(e.RowIndex).Cells(e.ColumnIndex)
+        selectedCell = ParameterList.Rows.Item(e.RowIndex).Cells(e.ColumnIndex)
         CurrentRowIndex = e.RowIndex
         CurrentColIndex = e.ColumnIndex
 
@@ -380,7 +380,7 @@ Public Class frmParameters
         Catch ex As OverflowException
             Exit Sub
         End Try
-        CurrentlySelectedRow = Nothing
+        selectedCell = Nothing
 
         ' Change parameter to the value entered in the grid
         ChangeParameterValue(CurrentRowIndex, CurrentParameterValue)
