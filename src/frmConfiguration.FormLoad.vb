@@ -91,7 +91,7 @@ Partial Public Class frmConfiguration
     ''' Debug mode opens only on a double click of SC_DebugLabel. There is no single-click or button
     ''' path here.
     ''' </summary>
-    Private Sub DebugButton_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SC_DebugLabel.DoubleClick
+    Private Sub SC_DebugLabel_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SC_DebugLabel.DoubleClick
         DebugMode()
     End Sub
 

@@ -2,7 +2,7 @@ Public Class frmGraphLeakDetector
 
     Dim OldParameterChanged As UInt16
 
-    Private Sub frmGraphWaterLines_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmGraphLeakDetector_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         ' The offset keeps the first UpdateForm from seeing a match.
         OldParameterChanged = ParameterChanged + 2
@@ -70,7 +70,7 @@ Public Class frmGraphLeakDetector
         End While
     End Sub
 
-    Private Sub Graph_WaterLines_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub frmGraphLeakDetector_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
         ' The 55 pixels leave room for the controls above the chart.
         LeakDetectorChart.Height = Me.Height - 55

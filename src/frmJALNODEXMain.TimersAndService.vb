@@ -104,7 +104,7 @@ Partial Public Class frmJALNODEXMain
         ' GraphRefreshTimer_Tick it is only ever set, never cleared.
         RefreshGraphs = True
     End Sub
-    Private Sub Label6_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitsLabel.DoubleClick
+    Private Sub UnitsLabel_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitsLabel.DoubleClick
         ' A double-click on the units label is the only place in this file, apart from MenusTimer,
         ' that enables the Tools menu.
         ToolsToolStripMenuItem.Enabled = True

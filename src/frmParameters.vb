@@ -350,7 +350,7 @@ Public Class frmParameters
     ''' Runs when the user finishes editing a cell. It writes that single value to the unit, then
     ''' reads all parameters back so the grid shows what the unit now holds.
     ''' </summary>
-    Private Sub lstpara_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles ParameterList.CellEndEdit
+    Private Sub ParameterList_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles ParameterList.CellEndEdit
 
         Dim msg, title As String
         Dim style As MsgBoxStyle
@@ -397,7 +397,7 @@ Public Class frmParameters
     ''' <summary>
     ''' Runs the same read-back as after an edit, but on demand, without changing any value.
     ''' </summary>
-    Private Sub Refresh1_Click_1(sender As Object, e As EventArgs) Handles SYNCParameters.Click
+    Private Sub SYNCParameters_Click(sender As Object, e As EventArgs) Handles SYNCParameters.Click
         SendReadParameters()
     End Sub
 

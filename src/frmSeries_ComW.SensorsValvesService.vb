@@ -542,7 +542,7 @@ Partial Public Class frmSeries_ComW
     ''' <summary>
     ''' This is a one-shot timer: it sends once and stops itself.
     ''' </summary>
-    Private Sub DelaySendReapParametersTimer_Tick(sender As Object, e As EventArgs) Handles DelaySendReadParametersTimer.Tick
+    Private Sub DelaySendReadParametersTimer_Tick(sender As Object, e As EventArgs) Handles DelaySendReadParametersTimer.Tick
         SendReadParameters()
         DelaySendReadParametersTimer.Enabled = False
     End Sub

@@ -76,7 +76,7 @@ Public Class frmWater_Lines
         End If
     End Sub
     ''' <summary>
-    ''' Runs when focus leaves the box or Enter is pressed (see KeyPress1). Nothing is sent while
+    ''' Runs when focus leaves the box or Enter is pressed (see Override_KeyPress). Nothing is sent while
     ''' the sensor is in Auto.
     ''' </summary>
     Private Sub O_IN_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles O_IN.Validating
@@ -278,7 +278,7 @@ Public Class frmWater_Lines
     ''' <summary>
     ''' One key filter for all six override boxes.
     ''' </summary>
-    Private Sub KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles I_IN.KeyPress, O_IN.KeyPress, O_OUT.KeyPress, I_OUT.KeyPress, OD_Flow.KeyPress, ID_Flow.KeyPress
+    Private Sub Override_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles I_IN.KeyPress, O_IN.KeyPress, O_OUT.KeyPress, I_OUT.KeyPress, OD_Flow.KeyPress, ID_Flow.KeyPress
         ' Enter runs validation on the focused box, which sends the override without leaving it.
         ' Handled stops the key's default handling.
         If e.KeyChar = vbCr Then
