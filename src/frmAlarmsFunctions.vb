@@ -3,7 +3,6 @@ Partial Public Class frmAlarms
 
     Private Sub ResetStage1Button_Click(sender As Object, e As EventArgs) Handles ResetStage1Button.Click
         Dim comd As String
-        Dim bittoggle As UInt16
         Dim i As Object
 
         ' The warning appears only for the model codes listed here; other codes reset without it.
@@ -15,8 +14,7 @@ Partial Public Class frmAlarms
 
         ' Bit 4 of parameter 7 goes with stage 1 and bit 5 with stage 2. The dual-comp branches
         ' swap the pairs, so keep them matched in both handlers if either changes.
-        bittoggle = SetBitParameter(7, 4)
-        ChangeParameterValue(7, bittoggle)
+        ChangeParameterValue(7, SetBitParameter(7, 4))
         frmJALNODEXMain.AlarmRecordedLPS1 = False
         frmJALNODEXMain.AlarmRecordedHPS1 = False
         frmJALNODEXMain.AlarmRecordedPM_1 = False
@@ -75,8 +73,7 @@ Partial Public Class frmAlarms
         ' On a dual-comp unit one button resets both stages, so this block mirrors the stage 2
         ' handler with bit 5 and the stage 2 timers.
         If eepromparameters(0) = 18 Then  ' dual comp
-            bittoggle = SetBitParameter(7, 5)
-            ChangeParameterValue(7, bittoggle)
+            ChangeParameterValue(7, SetBitParameter(7, 5))
             frmJALNODEXMain.AlarmRecordedLPS2 = False
             frmJALNODEXMain.AlarmRecordedHPS2 = False
             frmJALNODEXMain.AlarmRecordedPM_2 = False
@@ -114,14 +111,12 @@ Partial Public Class frmAlarms
     Private Sub ResetStage2Button_Click(sender As Object, e As EventArgs) Handles ResetStage2Button.Click
         Dim comd As String
         Dim i As Object
-        Dim bittoggle As UInt16
 
         ' This warning appears for every model code, unlike the one in the stage 1 reset. Its
         ' answer is not read either.
         i = MsgBox("                     ******WARNING******" & vbCr & "Reapeated RESETS can cause the heat exchanger" & vbCr & " to freeze and rupture ruining the heat pump" & vbCr & "                  VOIDING THE WARRANTY", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.MsgBoxSetForeground, "Reset Warning")
 
-        bittoggle = SetBitParameter(7, 5)
-        ChangeParameterValue(7, bittoggle)
+        ChangeParameterValue(7, SetBitParameter(7, 5))
         frmJALNODEXMain.AlarmRecordedLPS2 = False
         frmJALNODEXMain.AlarmRecordedHPS2 = False
         frmJALNODEXMain.AlarmRecordedPM_2 = False
@@ -175,8 +170,7 @@ Partial Public Class frmAlarms
         ' On a dual-comp unit a stage 2 reset also resets stage 1 with bit 4 and the stage 1
         ' timers.
         If eepromparameters(0) = 18 Then  ' dual comp
-            bittoggle = SetBitParameter(7, 4)
-            ChangeParameterValue(7, bittoggle)
+            ChangeParameterValue(7, SetBitParameter(7, 4))
             frmJALNODEXMain.AlarmRecordedLPS1 = False
             frmJALNODEXMain.AlarmRecordedHPS1 = False
             frmJALNODEXMain.AlarmRecordedPM_1 = False

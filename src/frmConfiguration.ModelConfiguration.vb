@@ -452,7 +452,7 @@ Partial Public Class frmConfiguration
             PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI3)) & " 64")
             ChangeParameterValue(117, 100)
             ChangeParameterValue(118, 0)
-            SetBitParameter(84, CUShort(AI3_10K_SEL))
+            SetBitParameter(84, AI3_10K_SEL)
             ' For parameter 0 of 18 or 4, bits 7 and 11 are set without looking at the stage bit.
             ' For 20 (below) they follow bit 12 of parameter 6, so the stage count must already be
             ' chosen.
@@ -463,7 +463,7 @@ Partial Public Class frmConfiguration
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 64")
                 ChangeParameterValue(114, 100)
                 ChangeParameterValue(115, 0)
-                SetBitParameter(84, CUShort(AI2_10K_SEL))
+                SetBitParameter(84, AI2_10K_SEL)
             End If
 
             If eepromparameters(0) = 20 Then
@@ -472,7 +472,7 @@ Partial Public Class frmConfiguration
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 64")
                 ChangeParameterValue(114, 100)
                 ChangeParameterValue(115, 0)
-                SetBitParameter(84, CUShort(AI2_10K_SEL))
+                SetBitParameter(84, AI2_10K_SEL)
                 ' The stage handler later changes bit 7 of parameter 8 but never bit 11.
                 If CheckBitParameter(6, 12) = True Then
                     SetBitParameter(8, 7)
@@ -486,19 +486,16 @@ Partial Public Class frmConfiguration
         ChangeParameterValue(8, eepromparameters(8))
         ChangeParameterValue(84, eepromparameters(84))
         ' ClearBitParameter returns the updated word, which is written directly.
-        Dim qw8 As UInt16 = ClearBitParameter(7, 0)
-        ChangeParameterValue(7, qw8)
+        ChangeParameterValue(7, ClearBitParameter(7, 0))
         SetDischargeControlLimits()
         ChangeParameterValue(203, defrosttempmax)
         SendReadParameters()
     End Sub
 
     Private Sub NumberOfStages_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles NumberOfStagesDropBox.SelectionChangeCommitted
-        Dim qw16 As UInt16
         'If the number of total stages of a unit is 2, and if one stage failed, both stages should be shut down 
         If NumberOfStagesDropBox.SelectedIndex = 1 Then
-            qw16 = SetBitParameter(6, 12)
-            ChangeParameterValue(6, qw16)
+            ChangeParameterValue(6, SetBitParameter(6, 12))
             If eepromparameters(0) = 20 Or eepromparameters(0) = 21 Then ' defrost = 20 , coolonly =21
                 SetBitParameter(8, 1)
                 SetBitParameter(8, 5)
@@ -512,8 +509,7 @@ Partial Public Class frmConfiguration
                 ClearBitParameter(8, 7)
             End If
         Else ' If the number of total stages of a unit is 0 or 1, only the stage could turn on or off
-            qw16 = ClearBitParameter(6, 12)
-            ChangeParameterValue(6, qw16)
+            ChangeParameterValue(6, ClearBitParameter(6, 12))
 
             ClearBitParameter(8, 1)
             ClearBitParameter(8, 5)

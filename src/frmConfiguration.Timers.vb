@@ -69,12 +69,10 @@ Partial Public Class frmConfiguration
     ''' 0, the "B" command goes out on the tick that sees 16, leaving 18.
     ''' </summary>
     Private Sub SendFirmwareUpdateTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendFirmwareUpdateTimer.Tick
-        Dim Temp As UShort
         SendFirmwareUpdateTimer.Enabled = False
         If FirmTimeCount >= 16 Then
-            Temp = ClearBitParameter(6, 15)  'Clear Start Bit 
-            Temp = SetBitParameter(6, 3)  'Set Separate Protocols Bit
-            ChangeParameterValue(6, CShort(Temp))
+            ClearBitParameter(6, 15)  'Clear Start Bit 
+            ChangeParameterValue(6, SetBitParameter(6, 3))  'Set Separate Protocols Bit
 
             PushComd("B", "B")
             DisconnectTimer.Enabled = True

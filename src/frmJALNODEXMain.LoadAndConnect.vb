@@ -248,7 +248,7 @@ Partial Public Class frmJALNODEXMain
                         ' Each chunk is appended after the bytes already held, so inpacket must
                         ' have room for inpacketlen + iNewRxCnt bytes.
                         SerialPort1.Read(inpacket, inpacketlen, iNewRxCnt)
-                        inpacketlen = CType(inpacketlen + iNewRxCnt, UInt16)
+                        inpacketlen += iNewRxCnt
 
                         ' The length is only taken from offset 0 once more than two bytes are
                         ' buffered. Exactly two bytes waits for the next event.

@@ -253,7 +253,7 @@ Partial Public Class frmSeries_ComW
             EEV1ManualPosition.Text = FormatNumber(obj(70).SingleValue, 0)
         Else
             ' Setting Text here does not raise Validating, so nothing is sent by this line.
-            EEV1ManualPosition.Text = CInt(0)
+            EEV1ManualPosition.Text = "0"
         End If
     End Sub
 
@@ -284,7 +284,7 @@ Partial Public Class frmSeries_ComW
         If Not A_EEV2.Checked Then
             EEV2ManualPosition.Text = FormatNumber(obj(71).SingleValue, 0)
         Else
-            EEV2ManualPosition.Text = CInt(0)
+            EEV2ManualPosition.Text = "0"
         End If
     End Sub
 
@@ -311,7 +311,7 @@ Partial Public Class frmSeries_ComW
         If Not A_ESX1.Checked Then
             ESX1ManualPosition.Text = FormatNumber(obj(72).SingleValue, 0)
         Else
-            ESX1ManualPosition.Text = CInt(0)
+            ESX1ManualPosition.Text = "0"
         End If
     End Sub
 
@@ -340,7 +340,7 @@ Partial Public Class frmSeries_ComW
         If Not A_ESX2.Checked Then
             ESX2ManualPosition.Text = FormatNumber(obj(73).SingleValue, 0)
         Else
-            ESX2ManualPosition.Text = CInt(0)
+            ESX2ManualPosition.Text = "0"
         End If
     End Sub
 
@@ -368,7 +368,7 @@ Partial Public Class frmSeries_ComW
         If Not A_ESX3.Checked Then
             ESX3ManualPosition.Text = FormatNumber(obj(74).SingleValue, 0)
         Else
-            ESX3ManualPosition.Text = CInt(0)
+            ESX3ManualPosition.Text = "0"
         End If
     End Sub
 
@@ -396,7 +396,7 @@ Partial Public Class frmSeries_ComW
         If Not A_ESX4.Checked Then
             ESX4ManualPosition.Text = FormatNumber(obj(75).SingleValue, 0)
         Else
-            ESX4ManualPosition.Text = CInt(0)
+            ESX4ManualPosition.Text = "0"
         End If
     End Sub
 
