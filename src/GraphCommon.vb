@@ -92,7 +92,7 @@ Module GraphCommon
     ' As frmAnalogInputs shows them, the tanks (AI5 with bit 6 of parameter 6, AI4 with bits 6 and
     ' 1) are temperatures in °F or °C, whatever their unit.
     Private Function GraphTank(i As Integer) As Boolean
-        Return CheckBitParameter(6, 6) And (i = 61 Or (i = 60 And CheckBitParameter(6, 1)))
+        Return CheckBitParameter(6, 6) And (i = OBJECT_INDEX_E.AI5 Or (i = OBJECT_INDEX_E.AI4 And CheckBitParameter(6, 1)))
     End Function
 
     ' An analog input in its own unit, formatted as frmAnalogInputs does.

@@ -154,7 +154,7 @@ Public Class frmAnalogInputs
 
         ' The value is stored in hundredths, so "2.5" becomes 250. Each input's parameters are
         ' three apart, from 108/109 for AI0 up to 123/124 for AI5.
-        ChangeParameterValue(108, Val(AI0_Mult.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_MULT, Val(AI0_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -173,7 +173,7 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
         offset = Val(AI0_Offset.Text) * 100
-        ChangeParameterValue(109, offset)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_OFFSET, offset)
         SendReadParameters()
     End Sub
 
@@ -184,7 +184,7 @@ Public Class frmAnalogInputs
 
         ' The local obj entry is updated before the WU is queued, so UpdateForm switches its
         ' unit-dependent display straight away. obj(56) to obj(61) are AI0 to AI5.
-        obj(56).unit = UnitNames(AI0_Units.SelectedIndex).Unit
+        obj(OBJECT_INDEX_E.AI0).unit = UnitNames(AI0_Units.SelectedIndex).Unit
         PushComd("WU", "WU " + Trim(Str(OBJECT_INDEX_E.AI0)) + " " + Str(UnitNames(AI0_Units.SelectedIndex).Unit))
     End Sub
 
@@ -212,7 +212,7 @@ Public Class frmAnalogInputs
             AI1_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(111, Val(AI1_Mult.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_MULT, Val(AI1_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -227,7 +227,7 @@ Public Class frmAnalogInputs
             MsgBox("Offset out of range")
             Exit Sub
         End If
-        ChangeParameterValue(112, Val(AI1_Offset.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_OFFSET, Val(AI1_Offset.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -235,7 +235,7 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then Exit Sub
 
-        obj(57).unit = UnitNames(AI1_Units.SelectedIndex).Unit
+        obj(OBJECT_INDEX_E.AI1).unit = UnitNames(AI1_Units.SelectedIndex).Unit
         PushComd("WU", "WU " + Trim(Str(OBJECT_INDEX_E.AI1)) + " " + Str(UnitNames(AI1_Units.SelectedIndex).Unit))
     End Sub
 
@@ -262,7 +262,7 @@ Public Class frmAnalogInputs
             AI2_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(114, Val(AI2_Mult.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, Val(AI2_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -276,7 +276,7 @@ Public Class frmAnalogInputs
             MsgBox("Offset out of range")
             Exit Sub
         End If
-        ChangeParameterValue(115, Val(AI2_Offset.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, Val(AI2_Offset.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -284,7 +284,7 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then Exit Sub
 
-        obj(58).unit = UnitNames(AI2_Units.SelectedIndex).Unit
+        obj(OBJECT_INDEX_E.AI2).unit = UnitNames(AI2_Units.SelectedIndex).Unit
         PushComd("WU", "WU " + Trim(Str(OBJECT_INDEX_E.AI2)) + " " + Str(UnitNames(AI2_Units.SelectedIndex).Unit))
 
     End Sub
@@ -330,7 +330,7 @@ Public Class frmAnalogInputs
             AI3_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(117, Val(AI3_Mult.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_MULT, Val(AI3_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -344,7 +344,7 @@ Public Class frmAnalogInputs
             MsgBox("Offset out of range")
             Exit Sub
         End If
-        ChangeParameterValue(118, Val(AI3_Offset.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_OFFSET, Val(AI3_Offset.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -352,12 +352,12 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then Exit Sub
 
-        obj(59).unit = UnitNames(AI3_Units.SelectedIndex).Unit
+        obj(OBJECT_INDEX_E.AI3).unit = UnitNames(AI3_Units.SelectedIndex).Unit
         ' On AI3 to AI5, choosing unit 62 or 64 also resets the multiplier to 100 (1.00) and the
         ' offset to 0. AI2 has no such reset.
-        If obj(59).unit = 62 Or obj(59).unit = 64 Then
-            ChangeParameterValue(117, 100)
-            ChangeParameterValue(118, 0)
+        If obj(OBJECT_INDEX_E.AI3).unit = 62 Or obj(OBJECT_INDEX_E.AI3).unit = 64 Then
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_MULT, 100)
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_OFFSET, 0)
             SendReadParameters()
         End If
         PushComd("WU", "WU " + Trim(Str(OBJECT_INDEX_E.AI3)) + " " + Str(UnitNames(AI3_Units.SelectedIndex).Unit))
@@ -399,7 +399,7 @@ Public Class frmAnalogInputs
             AI4_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(120, Val(AI4_Mult.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_MULT, Val(AI4_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -413,7 +413,7 @@ Public Class frmAnalogInputs
             MsgBox("Offset out of range")
             Exit Sub
         End If
-        ChangeParameterValue(121, Val(AI4_Offset.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_OFFSET, Val(AI4_Offset.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -421,10 +421,10 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then Exit Sub
 
-        obj(60).unit = UnitNames(AI4_Units.SelectedIndex).Unit
-        If obj(60).unit = 62 Or obj(60).unit = 64 Then
-            ChangeParameterValue(120, 100)
-            ChangeParameterValue(121, 0)
+        obj(OBJECT_INDEX_E.AI4).unit = UnitNames(AI4_Units.SelectedIndex).Unit
+        If obj(OBJECT_INDEX_E.AI4).unit = 62 Or obj(OBJECT_INDEX_E.AI4).unit = 64 Then
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_MULT, 100)
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_OFFSET, 0)
             SendReadParameters()
         End If
         PushComd("WU", "WU " + Trim(Str(OBJECT_INDEX_E.AI4)) + " " + Str(UnitNames(AI4_Units.SelectedIndex).Unit))
@@ -466,7 +466,7 @@ Public Class frmAnalogInputs
             AI5_Mult.Text = "1"
         End If
 
-        ChangeParameterValue(123, Val(AI5_Mult.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_MULT, Val(AI5_Mult.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -481,7 +481,7 @@ Public Class frmAnalogInputs
             MsgBox("Offset out of range")
             Exit Sub
         End If
-        ChangeParameterValue(124, Val(AI5_Offset.Text) * 100)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_OFFSET, Val(AI5_Offset.Text) * 100)
         SendReadParameters()
     End Sub
 
@@ -489,10 +489,10 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then Exit Sub
 
-        obj(61).unit = UnitNames(AI5_Units.SelectedIndex).Unit
-        If obj(61).unit = 62 Or obj(61).unit = 64 Then
-            ChangeParameterValue(123, 100)
-            ChangeParameterValue(124, 0)
+        obj(OBJECT_INDEX_E.AI5).unit = UnitNames(AI5_Units.SelectedIndex).Unit
+        If obj(OBJECT_INDEX_E.AI5).unit = 62 Or obj(OBJECT_INDEX_E.AI5).unit = 64 Then
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_MULT, 100)
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_OFFSET, 0)
             SendReadParameters()
         End If
         PushComd("WU", "WU " + Trim(Str(OBJECT_INDEX_E.AI5)) + " " + Str(UnitNames(AI5_Units.SelectedIndex).Unit))
@@ -518,9 +518,9 @@ Public Class frmAnalogInputs
         ' they keep what the user typed, while the live Value labels still update.
         If AI_Edit.Checked = True Then
             AI0_Name.Text = obj(56).devName
-            AI0_Mult.Text = FormatNumber((eepromparameters(108)) / 100, 2)
+            AI0_Mult.Text = FormatNumber((eepromparameters(PARAMETERS_INDEX_E.ADD_AI_0_MULT)) / 100, 2)
             AI0_Offset.Text = FormatNumber(GetFloatParameter(PARAMETERS_INDEX_E.ADD_AI_0_OFFSET, 100), 2)
-            AI0_Units.SelectedIndex = GetUnitIndex(obj(56).unit)
+            AI0_Units.SelectedIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI0).unit)
         End If
         AI0_Value.Text = FormatNumber(obj(56).SingleValue, 2)
 
@@ -535,9 +535,9 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then
             AI1_Name.Text = obj(57).devName
-            AI1_Mult.Text = FormatNumber((eepromparameters(111)) / 100, 2)
+            AI1_Mult.Text = FormatNumber((eepromparameters(PARAMETERS_INDEX_E.ADD_AI_1_MULT)) / 100, 2)
             AI1_Offset.Text = FormatNumber(GetFloatParameter(PARAMETERS_INDEX_E.ADD_AI_1_OFFSET, 100), 2)
-            AI1_Units.SelectedIndex = GetUnitIndex(obj(57).unit)
+            AI1_Units.SelectedIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI1).unit)
         End If
 
         AI1_Value.Text = FormatNumber(obj(57).SingleValue, 2)
@@ -550,10 +550,10 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then
             AI2_Name.Text = obj(58).devName
-            AI2_Mult.Text = FormatNumber((eepromparameters(114)) / 100, 2)
+            AI2_Mult.Text = FormatNumber((eepromparameters(PARAMETERS_INDEX_E.ADD_AI_2_MULT)) / 100, 2)
             AI2_Offset.Text = FormatNumber(GetFloatParameter(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 100), 2)
 
-            AI2_Units.SelectedIndex = GetUnitIndex(obj(58).unit)
+            AI2_Units.SelectedIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI2).unit)
 
         End If
 
@@ -566,7 +566,7 @@ Public Class frmAnalogInputs
         ' 62 and 64 blank Raw and enable the thermistor type box. Other units disable that box and
         ' clear its selection.
         If AI_Edit.Checked = True Then
-            If (obj(58).unit = 62) Or (obj(58).unit = 64) Then
+            If (obj(OBJECT_INDEX_E.AI2).unit = 62) Or (obj(OBJECT_INDEX_E.AI2).unit = 64) Then
                 AI2_Raw.Text = " "
                 AI2_10K_SELbox.Enabled = True
                 If CheckBitParameter(84, AI2_10K_SEL) = True Then AI2_10K_SELbox.SelectedIndex = 1 Else AI2_10K_SELbox.SelectedIndex = 0
@@ -580,9 +580,9 @@ Public Class frmAnalogInputs
 
         ' Unit 62 is shown through (v - 32) * 5 / 9 with one decimal, so 77 shows 25.0. Unit 64 is
         ' shown unconverted with one decimal, and all other units with two.
-        If obj(58).unit = 62 Then
+        If obj(OBJECT_INDEX_E.AI2).unit = 62 Then
             AI2_Value.Text = FormatNumber(((obj(58).SingleValue - 32) * 5 / 9), 1)
-        ElseIf obj(58).unit = 64 Then
+        ElseIf obj(OBJECT_INDEX_E.AI2).unit = 64 Then
             AI2_Value.Text = FormatNumber(obj(58).SingleValue, 1)
         Else
             AI2_Value.Text = FormatNumber(obj(58).SingleValue, 2)
@@ -590,10 +590,10 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then
             AI3_Name.Text = obj(59).devName
-            AI3_Mult.Text = FormatNumber((eepromparameters(117)) / 100, 2)
+            AI3_Mult.Text = FormatNumber((eepromparameters(PARAMETERS_INDEX_E.ADD_AI_3_MULT)) / 100, 2)
             AI3_Offset.Text = FormatNumber(GetFloatParameter(PARAMETERS_INDEX_E.ADD_AI_3_OFFSET, 100), 2)
 
-            AI3_Units.SelectedIndex = GetUnitIndex(obj(59).unit)
+            AI3_Units.SelectedIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI3).unit)
         End If
 
 
@@ -603,7 +603,7 @@ Public Class frmAnalogInputs
         value = value / mult
 
         If AI_Edit.Checked = True Then
-            If (obj(59).unit = 62) Or (obj(59).unit = 64) Then
+            If (obj(OBJECT_INDEX_E.AI3).unit = 62) Or (obj(OBJECT_INDEX_E.AI3).unit = 64) Then
                 AI3_Raw.Text = " "
                 AI3_10K_SELbox.Enabled = True
                 If CheckBitParameter(84, AI3_10K_SEL) = True Then AI3_10K_SELbox.SelectedIndex = 1 Else AI3_10K_SELbox.SelectedIndex = 0
@@ -613,9 +613,9 @@ Public Class frmAnalogInputs
                 AI3_10K_SELbox.SelectedIndex = -1
             End If
         End If
-        If obj(59).unit = 62 Then
+        If obj(OBJECT_INDEX_E.AI3).unit = 62 Then
             AI3_Value.Text = FormatNumber(((obj(59).SingleValue - 32) * 5 / 9), 1)
-        ElseIf obj(59).unit = 64 Then
+        ElseIf obj(OBJECT_INDEX_E.AI3).unit = 64 Then
             AI3_Value.Text = FormatNumber(obj(59).SingleValue, 1)
         Else
             AI3_Value.Text = FormatNumber(obj(59).SingleValue, 2)
@@ -623,9 +623,9 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then
             AI4_Name.Text = obj(60).devName
-            AI4_Mult.Text = FormatNumber((eepromparameters(120)) / 100, 2)
+            AI4_Mult.Text = FormatNumber((eepromparameters(PARAMETERS_INDEX_E.ADD_AI_4_MULT)) / 100, 2)
             AI4_Offset.Text = FormatNumber(GetFloatParameter(PARAMETERS_INDEX_E.ADD_AI_4_OFFSET, 100), 2)
-            AI4_Units.SelectedIndex = GetUnitIndex(obj(60).unit)
+            AI4_Units.SelectedIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI4).unit)
         End If
 
         offset = GetFloatParameter(PARAMETERS_INDEX_E.ADD_AI_4_OFFSET, 100)
@@ -634,7 +634,7 @@ Public Class frmAnalogInputs
         value = value / mult
 
         If AI_Edit.Checked = True Then
-            If (obj(60).unit = 62) Or (obj(60).unit = 64) Then
+            If (obj(OBJECT_INDEX_E.AI4).unit = 62) Or (obj(OBJECT_INDEX_E.AI4).unit = 64) Then
                 AI4_Raw.Text = " "
                 AI4_10K_SELbox.Enabled = True
                 If CheckBitParameter(84, AI4_10K_SEL) = True Then AI4_10K_SELbox.SelectedIndex = 1 Else AI4_10K_SELbox.SelectedIndex = 0
@@ -654,9 +654,9 @@ Public Class frmAnalogInputs
             Else
                 AI4_Value.Text = FormatNumber(obj(60).SingleValue, 1)
             End If
-        ElseIf obj(60).unit = 62 Then
+        ElseIf obj(OBJECT_INDEX_E.AI4).unit = 62 Then
             AI4_Value.Text = FormatNumber(((obj(60).SingleValue - 32) * 5 / 9), 1)
-        ElseIf obj(60).unit = 64 Then
+        ElseIf obj(OBJECT_INDEX_E.AI4).unit = 64 Then
             AI4_Value.Text = FormatNumber(obj(60).SingleValue, 1)
         Else
             AI4_Value.Text = FormatNumber(obj(60).SingleValue, 2)
@@ -664,10 +664,10 @@ Public Class frmAnalogInputs
 
         If AI_Edit.Checked = True Then
             AI5_Name.Text = obj(61).devName
-            AI5_Mult.Text = FormatNumber((eepromparameters(123)) / 100, 2)
+            AI5_Mult.Text = FormatNumber((eepromparameters(PARAMETERS_INDEX_E.ADD_AI_5_MULT)) / 100, 2)
             AI5_Offset.Text = FormatNumber(GetFloatParameter(PARAMETERS_INDEX_E.ADD_AI_5_OFFSET, 100), 2)
 
-            AI5_Units.SelectedIndex = GetUnitIndex(obj(61).unit)
+            AI5_Units.SelectedIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI5).unit)
         End If
 
 
@@ -677,7 +677,7 @@ Public Class frmAnalogInputs
         value = value / mult
 
         If AI_Edit.Checked = True Then
-            If (obj(61).unit = 62) Or (obj(61).unit = 64) Then
+            If (obj(OBJECT_INDEX_E.AI5).unit = 62) Or (obj(OBJECT_INDEX_E.AI5).unit = 64) Then
                 AI5_Raw.Text = " "
                 AI5_10K_SELbox.Enabled = True
                 If CheckBitParameter(84, AI5_10K_SEL) = True Then AI5_10K_SELbox.SelectedIndex = 1 Else AI5_10K_SELbox.SelectedIndex = 0
@@ -698,9 +698,9 @@ Public Class frmAnalogInputs
             End If
 
         Else
-            If obj(61).unit = 62 Then
+            If obj(OBJECT_INDEX_E.AI5).unit = 62 Then
                 AI5_Value.Text = FormatNumber(((obj(61).SingleValue - 32) * 5 / 9), 1)
-            ElseIf obj(61).unit = 64 Then
+            ElseIf obj(OBJECT_INDEX_E.AI5).unit = 64 Then
                 AI5_Value.Text = FormatNumber(obj(61).SingleValue, 1)
             Else
                 AI5_Value.Text = FormatNumber(obj(61).SingleValue, 2)

@@ -450,8 +450,8 @@ Partial Public Class frmConfiguration
             'setup analog 3  for low temp
             PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI3)) & " Discharge_Temp1")
             PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI3)) & " 64")
-            ChangeParameterValue(117, 100)
-            ChangeParameterValue(118, 0)
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_MULT, 100)
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_OFFSET, 0)
             SetBitParameter(84, AI3_10K_SEL)
             ' For parameter 0 of 18 or 4, bits 7 and 11 are set without looking at the stage bit.
             ' For 20 (below) they follow bit 12 of parameter 6, so the stage count must already be
@@ -461,8 +461,8 @@ Partial Public Class frmConfiguration
                 SetBitParameter(8, 11)
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI2)) & " Discharge_Temp2")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 64")
-                ChangeParameterValue(114, 100)
-                ChangeParameterValue(115, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, 100)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 0)
                 SetBitParameter(84, AI2_10K_SEL)
             End If
 
@@ -470,8 +470,8 @@ Partial Public Class frmConfiguration
                 'now setup analog 2 for high temp
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI2)) & " Discharge_Temp2")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 64")
-                ChangeParameterValue(114, 100)
-                ChangeParameterValue(115, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, 100)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 0)
                 SetBitParameter(84, AI2_10K_SEL)
                 ' The stage handler later changes bit 7 of parameter 8 but never bit 11.
                 If CheckBitParameter(6, 12) = True Then

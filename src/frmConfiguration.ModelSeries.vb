@@ -80,8 +80,8 @@ Partial Public Class frmConfiguration
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI2)) & " Condensate_Alarm")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 5")
 
-                ChangeParameterValue(114, 100)
-                ChangeParameterValue(115, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, 100)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 0)
                 ChangeParameterValue(0, 0)
                 ChangeParameterValue(1, 8)
                 ChangeParameterValue(2, 3)
@@ -163,8 +163,8 @@ Partial Public Class frmConfiguration
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI2)) & " Condensate_Alarm")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 5")
 
-                ChangeParameterValue(114, 100)
-                ChangeParameterValue(115, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, 100)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 0)
                 ChangeParameterValue(0, 1)
                 ChangeParameterValue(1, 8)
                 ChangeParameterValue(2, 3)
@@ -320,8 +320,8 @@ Partial Public Class frmConfiguration
                 ' in this method sends an AI1 label.
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI1)) & " Stage2_Current")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI1)) & " 3")
-                ChangeParameterValue(111, 1000)
-                ChangeParameterValue(112, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_MULT, 1000)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_OFFSET, 0)
                 ChangeParameterValue(0, 4)
                 ChangeParameterValue(1, 9)
                 ChangeParameterValue(2, 3)
@@ -397,8 +397,8 @@ Partial Public Class frmConfiguration
             Case 4
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI1)) & " Stage2_Current")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI1)) & " 3")
-                ChangeParameterValue(111, 1000)
-                ChangeParameterValue(112, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_MULT, 1000)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_OFFSET, 0)
 
                 ChangeParameterValue(0, 5)
                 ChangeParameterValue(1, 8)
@@ -566,8 +566,8 @@ Partial Public Class frmConfiguration
             Case 5, 9
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI2)) & " Condensate_Alarm")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 5")
-                ChangeParameterValue(114, 100)
-                ChangeParameterValue(115, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, 100)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 0)
                 ChangeParameterValue(0, 12)
                 ChangeParameterValue(1, 8)
                 ChangeParameterValue(2, 0)
@@ -651,8 +651,8 @@ Partial Public Class frmConfiguration
             Case 10, 11
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI2)) & " Condensate_Alarm")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 5")
-                ChangeParameterValue(114, 100)
-                ChangeParameterValue(115, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, 100)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 0)
                 ' Index 11 writes 14 to parameter 0 and index 10 writes 13; all other values in
                 ' this arm are shared.
                 If (ModelSeriesDropBox.SelectedIndex = 11) Then
@@ -738,8 +738,8 @@ Partial Public Class frmConfiguration
             Case 12
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI2)) & " Condensate_Alarm")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 5")
-                ChangeParameterValue(114, 100)
-                ChangeParameterValue(115, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, 100)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 0)
                 ChangeParameterValue(0, 15)
                 ChangeParameterValue(1, 8)
                 ChangeParameterValue(2, 3)
@@ -823,8 +823,8 @@ Partial Public Class frmConfiguration
             Case 15
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI1)) & " Stage2_Current")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI1)) & " 3")
-                ChangeParameterValue(111, 1000)
-                ChangeParameterValue(112, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_MULT, 1000)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_OFFSET, 0)
                 ChangeParameterValue(0, 18)
                 ChangeParameterValue(1, 9)
                 ChangeParameterValue(2, 0)
@@ -979,8 +979,8 @@ Partial Public Class frmConfiguration
                     ChangeParameterValue(1, 14)
                     ChangeParameterValue(71, 132)
                     ChangeParameterValue(203, 350)
-                    ChangeParameterValue(111, 1000)
-                    ChangeParameterValue(112, 0)
+                    ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_MULT, 1000)
+                    ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_OFFSET, 0)
                     PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI1)) & " Stage2_Current")
                     PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI1)) & " 3")
                 Else
@@ -1064,8 +1064,8 @@ Partial Public Class frmConfiguration
             Case 19
                 PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI2)) & " Condensate_Alarm")
                 PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI2)) & " 5")
-                ChangeParameterValue(114, 100)
-                ChangeParameterValue(115, 0)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, 100)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, 0)
                 ChangeParameterValue(0, 3)
                 ChangeParameterValue(1, 3)
                 ChangeParameterValue(2, 3)
@@ -1265,8 +1265,8 @@ Partial Public Class frmConfiguration
             frmJALNODEXMain.ManualOverrideButton.Checked = False
             frmJALNODEXMain.Manual_Override_Mode()
         End If
-        ChangeParameterValue(108, 1000)
-        ChangeParameterValue(109, 0)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_MULT, 1000)
+        ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_OFFSET, 0)
         ' The AI0 label and unit are sent for every model. This follows the same pairing of scale
         ' parameters and label seen for AI1 with 111 and 112, and for AI2 with 114 and 115.
         PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI0)) & " Stage1_Current")

@@ -213,9 +213,9 @@ Partial Public Class frmJALNODEXMain
         ' Each tick reopens the file with append set to False, so the file only ever holds the
         ' latest sample: a blank line, the channel-count line, the EEV1/EEV2 header and one data
         ' row. Readers of this file must poll it rather than expect a growing log.
-        EEV1_Pos = FormatNumber(obj(70).SingleValue, 1)
+        EEV1_Pos = FormatNumber(obj(OBJECT_INDEX_E.EEV1_POS).SingleValue, 1)
         ' Both positions are formatted to one decimal place, so 12.345 is written as "12.3".
-        EEV2_Pos = FormatNumber(obj(71).SingleValue, 1)
+        EEV2_Pos = FormatNumber(obj(OBJECT_INDEX_E.EEV2_POS).SingleValue, 1)
         Try
             DasylabWriter = My.Computer.FileSystem.OpenTextFileWriter(SelectedFilename, False)
             DasylabWriter.WriteLine("")

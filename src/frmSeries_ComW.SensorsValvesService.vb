@@ -250,7 +250,7 @@ Partial Public Class frmSeries_ComW
             ' Going to manual seeds the box with the current reading, rounded to no decimals (45.6
             ' shows "46"). The next validate then sends that position rather than whatever was
             ' left in the box.
-            EEV1ManualPosition.Text = FormatNumber(obj(70).SingleValue, 0)
+            EEV1ManualPosition.Text = FormatNumber(obj(OBJECT_INDEX_E.EEV1_POS).SingleValue, 0)
         Else
             ' Setting Text here does not raise Validating, so nothing is sent by this line.
             EEV1ManualPosition.Text = "0"
@@ -282,7 +282,7 @@ Partial Public Class frmSeries_ComW
         SendBoolean("OS", "EEV2_POS", Not A_EEV2.Checked)
 
         If Not A_EEV2.Checked Then
-            EEV2ManualPosition.Text = FormatNumber(obj(71).SingleValue, 0)
+            EEV2ManualPosition.Text = FormatNumber(obj(OBJECT_INDEX_E.EEV2_POS).SingleValue, 0)
         Else
             EEV2ManualPosition.Text = "0"
         End If
@@ -309,7 +309,7 @@ Partial Public Class frmSeries_ComW
         SendBoolean("OS", "ESX1_POS", Not A_ESX1.Checked)
 
         If Not A_ESX1.Checked Then
-            ESX1ManualPosition.Text = FormatNumber(obj(72).SingleValue, 0)
+            ESX1ManualPosition.Text = FormatNumber(obj(OBJECT_INDEX_E.ESX1_POS).SingleValue, 0)
         Else
             ESX1ManualPosition.Text = "0"
         End If
@@ -338,7 +338,7 @@ Partial Public Class frmSeries_ComW
         SendBoolean("OS", "ESX2_POS", Not A_ESX2.Checked)
 
         If Not A_ESX2.Checked Then
-            ESX2ManualPosition.Text = FormatNumber(obj(73).SingleValue, 0)
+            ESX2ManualPosition.Text = FormatNumber(obj(OBJECT_INDEX_E.ESX2_POS).SingleValue, 0)
         Else
             ESX2ManualPosition.Text = "0"
         End If
@@ -366,7 +366,7 @@ Partial Public Class frmSeries_ComW
         SendBoolean("OS", "ESX3_POS", Not A_ESX3.Checked)
 
         If Not A_ESX3.Checked Then
-            ESX3ManualPosition.Text = FormatNumber(obj(74).SingleValue, 0)
+            ESX3ManualPosition.Text = FormatNumber(obj(OBJECT_INDEX_E.ESX3_POS).SingleValue, 0)
         Else
             ESX3ManualPosition.Text = "0"
         End If
@@ -394,7 +394,7 @@ Partial Public Class frmSeries_ComW
         SendBoolean("OS", "ESX4_POS", Not A_ESX4.Checked)
 
         If Not A_ESX4.Checked Then
-            ESX4ManualPosition.Text = FormatNumber(obj(75).SingleValue, 0)
+            ESX4ManualPosition.Text = FormatNumber(obj(OBJECT_INDEX_E.ESX4_POS).SingleValue, 0)
         Else
             ESX4ManualPosition.Text = "0"
         End If

@@ -52,10 +52,10 @@ Partial Public Class frmSeries_ComW
         End If
 
         'SC TIMERS
-        If SysTimers(0) = 0 Then
+        If SysTimers(STIMERS_E.SHORT_CYCLE_TIMER1) = 0 Then
             SC_Timer1.Text = "0:00"
         Else
-            SC_Timer1.Text = TimeToStrMins(SysTimers(0))
+            SC_Timer1.Text = TimeToStrMins(SysTimers(STIMERS_E.SHORT_CYCLE_TIMER1))
         End If
 
 
@@ -178,8 +178,8 @@ Partial Public Class frmSeries_ComW
         Else
             'When coming out of DI restart mode or power up waiting for EEV's or water valve
             If CheckBit(obj(17).status, STAGE1_STARTING) Then
-                If SysTimers(29) > 0 Then
-                    Compressor1Group.Text = "Stage1 - Waiting for Water Valves: " + TimeToStrMins(SysTimers(29))
+                If SysTimers(STIMERS_E.WATER_VALVE_DELAY_TIMER) > 0 Then
+                    Compressor1Group.Text = "Stage1 - Waiting for Water Valves: " + TimeToStrMins(SysTimers(STIMERS_E.WATER_VALVE_DELAY_TIMER))
                 Else
                     Compressor1Group.Text = "Stage1 Starting - Please wait..."
                 End If
@@ -196,13 +196,13 @@ Partial Public Class frmSeries_ComW
         Else
             'When coming out of DI restart mode or power up waiting for EEV's or water valve
             If CheckBit(obj(18).status, STAGE2_STARTING) Then
-                If SysTimers(29) > 0 Then
+                If SysTimers(STIMERS_E.WATER_VALVE_DELAY_TIMER) > 0 Then
                     ' Models 4 and 5 report the stage 2 wait as waiting for EEVs; other models say
                     ' water valves.
                     If Unit_Model = 4 Or Unit_Model = 5 Then
-                        Compressor2Group.Text = "Stage2 - Waiting for EEVs: " + TimeToStrMins(SysTimers(29))
+                        Compressor2Group.Text = "Stage2 - Waiting for EEVs: " + TimeToStrMins(SysTimers(STIMERS_E.WATER_VALVE_DELAY_TIMER))
                     Else
-                        Compressor2Group.Text = "Stage2 - Waiting for Water Valves: " + TimeToStrMins(SysTimers(29))
+                        Compressor2Group.Text = "Stage2 - Waiting for Water Valves: " + TimeToStrMins(SysTimers(STIMERS_E.WATER_VALVE_DELAY_TIMER))
                     End If
                 Else
                     Compressor2Group.Text = "Stage2 Starting - Please wait..."
@@ -977,7 +977,7 @@ Partial Public Class frmSeries_ComW
         End If
 
         ' Timers
-        If SysTimers(0) = 0 Then
+        If SysTimers(STIMERS_E.SHORT_CYCLE_TIMER1) = 0 Then
             ' This repeats the early SC timer text and also starts or stops the flash timers. The
             ' flags ensure each timer is enabled once while its count runs, and colours return to
             ' black when the count reaches zero.
@@ -988,7 +988,7 @@ Partial Public Class frmSeries_ComW
             SC_Timer1Label.ForeColor = Color.Black
             SC1_OverrideButton.ForeColor = Color.Black
         Else
-            SC_Timer1.Text = TimeToStrMins(SysTimers(0))
+            SC_Timer1.Text = TimeToStrMins(SysTimers(STIMERS_E.SHORT_CYCLE_TIMER1))
 
             If SC1Flashing = False Then
                 SC1TimerFlash.Enabled = True
@@ -996,7 +996,7 @@ Partial Public Class frmSeries_ComW
             End If
         End If
 
-        If SysTimers(1) = 0 Then
+        If SysTimers(STIMERS_E.SHORT_CYCLE_TIMER2) = 0 Then
             SC_Timer2.Text = "0:00"
             SC2TimerFlash.Enabled = False
             SC2Flashing = False
@@ -1004,7 +1004,7 @@ Partial Public Class frmSeries_ComW
             SC_Timer2Label.ForeColor = Color.Black
             SC2_OverrideButton.ForeColor = Color.Black
         Else
-            SC_Timer2.Text = TimeToStrMins(SysTimers(1))
+            SC_Timer2.Text = TimeToStrMins(SysTimers(STIMERS_E.SHORT_CYCLE_TIMER2))
 
             If SC2Flashing = False Then
                 SC2TimerFlash.Enabled = True
@@ -1355,18 +1355,18 @@ Partial Public Class frmSeries_ComW
 
                 End If
 
-                If SysTimers(11) = 0 Then
+                If SysTimers(STIMERS_E.DEFROST_TIMER) = 0 Then
                     DefrostTimer.Text = "0:00"
                 Else
-                    DefrostTimer.Text = TimeToStrMins(SysTimers(11))
+                    DefrostTimer.Text = TimeToStrMins(SysTimers(STIMERS_E.DEFROST_TIMER))
                 End If
 
             Case 8
                 DefrostTimerLabel.Text = "Disabled for:"
-                If SysTimers(11) = 0 Then
+                If SysTimers(STIMERS_E.DEFROST_TIMER) = 0 Then
                     DefrostTimer.Text = "0:00"
                 Else
-                    DefrostTimer.Text = TimeToStrMins(SysTimers(11))
+                    DefrostTimer.Text = TimeToStrMins(SysTimers(STIMERS_E.DEFROST_TIMER))
                 End If
 
             Case Else
