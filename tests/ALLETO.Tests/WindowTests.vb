@@ -425,7 +425,8 @@ Public Class WindowTests
                            obj(57).unit = 0
                            PushComd("RU", "RU 57")
                        End Sub)
-            program.Idle()
+            ' RU holds no poll, so the queue empties before its reply comes: wait for the reply.
+            ProgramFixture.WaitFor(Function() obj(57).unit <> 0)
             Assert.Equal(UnitNames(GetUnitIndex(unit) + 1).Unit, obj(57).unit)
             ' A multiplier typed with a letter after the number is sent as that number.
             program.Ui(Sub() program.Enter(inputs.AI1_Mult, "2x"))
