@@ -161,10 +161,11 @@ Partial Public Class frmJALNODEXMain
 
             Else
 
-                ' Str puts a leading space before positive numbers, which Trim removes. For
-                ' example, Str(3) is " 3", giving "COM3".
+                ' A port that a Disconnect left open for CloseSerialPortTimer is closed here instead.
                 CloseSerialPortTimer.Enabled = False
                 If SerialPort1.IsOpen Then SerialPort1.Close()
+                ' Str puts a leading space before positive numbers, which Trim removes. For
+                ' example, Str(3) is " 3", giving "COM3".
                 SerialPort1.PortName = "COM" & Trim(Str(Comport))
                 SerialPort1.BaudRate = 115200
                 SerialPort1.Parity = IO.Ports.Parity.None

@@ -372,7 +372,7 @@ Public Class frmParameters
         curRowCell = ParameterList.Item(CurrentColIndex, CurrentRowIndex)
         ' The implicit conversion to UInt16 accepts only 0 to 65535. Non-numeric text throws
         ' InvalidCastException, values outside the range throw OverflowException, and fractions
-        ' are rounded. In each failing case nothing is sent.
+        ' are rounded. In each failing case the handler returns and nothing is sent.
         Try
             CurrentParameterValue = curRowCell.Value
         Catch ex As InvalidCastException
