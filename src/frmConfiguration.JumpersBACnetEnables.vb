@@ -64,13 +64,13 @@ Partial Public Class frmConfiguration
         If SetpointMethodDropBox.SelectedIndex = 1 Then 'setpoint is temp probe
             Call Module2.SetBitParameter(6, 6)
             If CheckBitParameter((6), (8)) Then  'Check to see if unit is in 2 pipe mode
-                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_MULT, 100) 'Assigns default set point 100 (degF)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_MULT, 100) 'Multiplier 1.00, stored in hundredths
                 ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_OFFSET, 0)
                 Call Module2.PushComd("WN", ("WN " + Trim(Str(OBJECT_INDEX_E.AI4)) + " Cold_Tank(CTS)"))
                 Call Module2.PushComd("WU", ("WU " + Trim(Str(OBJECT_INDEX_E.AI4)) + " " + Str(UnitNames(3).Unit)))
                 Call Module2.SetBitParameter(9, 8)
             Else
-                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_MULT, 100) 'Assigns default set point 100 (degF)
+                ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_MULT, 100) 'Multiplier 1.00, stored in hundredths
                 ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_OFFSET, 0)
                 Call Module2.PushComd("WN", ("WN " + Trim(Str(OBJECT_INDEX_E.AI5)) + " Hot_Tank(HTS)"))
                 Call Module2.PushComd("WU", ("WU " + Trim(Str(OBJECT_INDEX_E.AI5)) + " " + Str(UnitNames(3).Unit)))
