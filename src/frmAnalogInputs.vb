@@ -121,6 +121,18 @@ Public Class frmAnalogInputs
 
     End Sub
 
+    ''' <summary>
+    ''' An offset is stored in hundredths as a signed 16-bit parameter. One that does not fit shows
+    ''' a message and gives False, and the caller sends nothing.
+    ''' </summary>
+    Private Function OffsetFits(ByVal box As TextBox) As Boolean
+        If Val(box.Text) * 100 < Int16.MinValue Or Val(box.Text) * 100 > Int16.MaxValue Then
+            MsgBox("Offset out of range")
+            Return False
+        End If
+        Return True
+    End Function
+
     '------------------------------------------------------------------------------------------------------------------
     '                                          AI0
     '------------------------------------------------------------------------------------------------------------------
@@ -168,10 +180,7 @@ Public Class frmAnalogInputs
 
         ' The offset is stored in hundredths through an Int16, so "-1.25" becomes -125. The other
         ' inputs pass the product on without this local.
-        If Val(AI0_Offset.Text) * 100 < Int16.MinValue Or Val(AI0_Offset.Text) * 100 > Int16.MaxValue Then
-            MsgBox("Offset out of range")
-            Exit Sub
-        End If
+        If Not OffsetFits(AI0_Offset) Then Exit Sub
         offset = Val(AI0_Offset.Text) * 100
         ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_OFFSET, offset)
         SendReadParameters()
@@ -223,10 +232,7 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
-        If Val(AI1_Offset.Text) * 100 < Int16.MinValue Or Val(AI1_Offset.Text) * 100 > Int16.MaxValue Then
-            MsgBox("Offset out of range")
-            Exit Sub
-        End If
+        If Not OffsetFits(AI1_Offset) Then Exit Sub
         ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_OFFSET, Val(AI1_Offset.Text) * 100)
         SendReadParameters()
     End Sub
@@ -272,10 +278,7 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
-        If Val(AI2_Offset.Text) * 100 < Int16.MinValue Or Val(AI2_Offset.Text) * 100 > Int16.MaxValue Then
-            MsgBox("Offset out of range")
-            Exit Sub
-        End If
+        If Not OffsetFits(AI2_Offset) Then Exit Sub
         ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_OFFSET, Val(AI2_Offset.Text) * 100)
         SendReadParameters()
     End Sub
@@ -340,10 +343,7 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
-        If Val(AI3_Offset.Text) * 100 < Int16.MinValue Or Val(AI3_Offset.Text) * 100 > Int16.MaxValue Then
-            MsgBox("Offset out of range")
-            Exit Sub
-        End If
+        If Not OffsetFits(AI3_Offset) Then Exit Sub
         ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_OFFSET, Val(AI3_Offset.Text) * 100)
         SendReadParameters()
     End Sub
@@ -409,10 +409,7 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
-        If Val(AI4_Offset.Text) * 100 < Int16.MinValue Or Val(AI4_Offset.Text) * 100 > Int16.MaxValue Then
-            MsgBox("Offset out of range")
-            Exit Sub
-        End If
+        If Not OffsetFits(AI4_Offset) Then Exit Sub
         ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_OFFSET, Val(AI4_Offset.Text) * 100)
         SendReadParameters()
     End Sub
@@ -477,10 +474,7 @@ Public Class frmAnalogInputs
             Exit Sub
         End If
 
-        If Val(AI5_Offset.Text) * 100 < Int16.MinValue Or Val(AI5_Offset.Text) * 100 > Int16.MaxValue Then
-            MsgBox("Offset out of range")
-            Exit Sub
-        End If
+        If Not OffsetFits(AI5_Offset) Then Exit Sub
         ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_OFFSET, Val(AI5_Offset.Text) * 100)
         SendReadParameters()
     End Sub
