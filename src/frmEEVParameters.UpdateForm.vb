@@ -73,8 +73,8 @@ Partial Public Class frmEEVParameters
                         SH2.Text = "-------- "
                         EEV2_SHerror.Text = "-------- "
                         EEV2_SH_Derror.Text = "-------- "
-                        EEV1_Difference.Text = "-------- "
-                        EEV1_DifferencePCT.Text = "-------- "
+                        EEV2_Difference.Text = "-------- "
+                        EEV2_DifferencePCT.Text = "-------- "
                         If CheckBitParameter(6, 9) = True Then
                             ' Fahrenheit to Celsius uses (F - 32) * 5 / 9, where &H20 is 32. For
                             ' example, 50 F shows as 10.0. The setpoint and the errors are
@@ -99,8 +99,8 @@ Partial Public Class frmEEVParameters
                         SH1.Text = "-------- "
                         EEV1_SHerror.Text = "-------- "
                         EEV1_SH_Derror.Text = "-------- "
-                        EEV2_Difference.Text = "-------- "
-                        EEV2_DifferencePCT.Text = "-------- "
+                        EEV1_Difference.Text = "-------- "
+                        EEV1_DifferencePCT.Text = "-------- "
                         If CheckBitParameter(6, 9) = True Then
                             VaporLine2Temp.Text = FormatNumber((obj(37).SingleValue - &H20) * 5 / 9, 1)
                             SH2.Text = FormatNumber(obj(37).setpoint * 5 / 9, 1)

@@ -248,6 +248,18 @@ Public Class WindowTests
             Dim board = program.BoardParameters(133)
             Dim changed = Enumerable.Range(0, sizeofparameters).Where(Function(i) board(i) <> before(i)).ToArray()
             Assert.Equal({133}, changed)
+            ' A single-circuit model (parameter 0 = 2) with only valve 1 in use dashes valve 2's
+            ' difference and shows valve 1's.
+            program.Ui(Sub()
+                           Dim status = obj(71).status
+                           eepromparameters(0) = 2
+                           obj(71).status = CUShort(status And Not (1 << IN_USE))
+                           EEV().UpdateForm()
+                           Assert.Equal("-------- ", EEV().EEV2_Difference.Text)
+                           Assert.NotEqual("-------- ", EEV().EEV1_Difference.Text)
+                           eepromparameters(0) = before(0)
+                           obj(71).status = status
+                       End Sub)
         Finally
             program.RestoreParameters(before)
         End Try
