@@ -179,6 +179,15 @@ Public Class WindowTests
             ' The second is a wheel step up over the focused list.
             program.Ui(Sub() program.Post(y2, &H20A, 120 << 16, 0))
             Assert.Equal(before(6), program.BoardParameters(6)(6))
+            ' A delay box left empty when the write timer fires is skipped; the other delays go out.
+            program.Ui(Sub()
+                           Find(Of NumericUpDown)(Configuration(), "ShortCycleDelay").Controls.OfType(Of TextBox)().Single().Text = ""
+                           Find(Of NumericUpDown)(Configuration(), "HeatCoolDelay").Value = before(52) + 1
+                           MouseUp(Find(Of NumericUpDown)(Configuration(), "HeatCoolDelay"))
+                       End Sub)
+            ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(52) = before(52) + 1))
+            board = program.BoardParameters(52)
+            Assert.Equal({before(34), before(52) + 1US}, {board(34), board(52)})
             ' Closing the page leaves the serial date (parameter 82) as it was.
             program.Ui(Sub() Configuration().Close())
             Assert.Equal(before(82), program.BoardParameters(82)(82))
