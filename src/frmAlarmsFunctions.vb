@@ -1,7 +1,7 @@
 Partial Public Class frmAlarms
     Inherits System.Windows.Forms.Form
 
-    Private Sub ResetStage1Button_Click(sender As Object, e As EventArgs) Handles ResetStage1Button.Click
+    Friend Sub ResetStage1Button_Click(sender As Object, e As EventArgs) Handles ResetStage1Button.Click
         Dim comd As String
         Dim i As Object
 
@@ -108,7 +108,7 @@ Partial Public Class frmAlarms
     ''' This mirrors the stage 1 reset with bit 5 and the stage 2 timers, and it also clears the
     ''' shared flow, limit and fault flags.
     ''' </summary>
-    Private Sub ResetStage2Button_Click(sender As Object, e As EventArgs) Handles ResetStage2Button.Click
+    Friend Sub ResetStage2Button_Click(sender As Object, e As EventArgs) Handles ResetStage2Button.Click
         Dim comd As String
         Dim i As Object
 

@@ -216,8 +216,8 @@ Partial Public Class frmConfiguration
         ChangeParameterValue(80, 15)
         SendReadParameters()
         frmAlarms.Close()
-        frmAlarms.ResetStage1Button.PerformClick()
-        frmAlarms.ResetStage2Button.PerformClick()
+        frmAlarms.ResetStage1Button_Click(Nothing, Nothing)
+        frmAlarms.ResetStage2Button_Click(Nothing, Nothing)
         ' Read after all bit changes, so the stage list matches the final bit 12 of parameter 6:
         ' set gives index 1 (two stages), clear gives index 0.
         If CheckBitParameter(6, 12) = True Then

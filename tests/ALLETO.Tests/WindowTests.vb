@@ -188,6 +188,13 @@ Public Class WindowTests
             ProgramFixture.WaitFor(Function() program.Ui(Function() eepromparameters(52) = before(52) + 1))
             board = program.BoardParameters(52)
             Assert.Equal({before(34), before(52) + 1US}, {board(34), board(52)})
+            ' A model size change writes the size and resets both stages' alarms (bits 4 and 5 of
+            ' parameter 7), after their warnings.
+            program.Later(Sub() Commit(Find(Of ComboBox)(Configuration(), "ModelSizeDropBox"), 15))
+            program.Answer(DialogResult.OK)
+            program.Answer(DialogResult.OK)
+            board = program.BoardParameters()
+            Assert.Equal({15US, 3US}, {board(1), (board(7) >> 4) And 3US})
             ' Closing the page leaves the serial date (parameter 82) as it was.
             program.Ui(Sub() Configuration().Close())
             Assert.Equal(before(82), program.BoardParameters(82)(82))
