@@ -608,7 +608,7 @@ Partial Public Class frmConfiguration
                 ' Parameter 2 holds the model function index written by the model function
                 ' handler.
                 If eepromparameters(2) = 5 Then
-                    'heat pump only = 5
+                    ' Function 5 takes 1, as the model function handler's case 5 writes it.
                     ChangeParameterValue(11, 1)
                 Else
                     ChangeParameterValue(11, 2)
